@@ -8,9 +8,9 @@ Module Module1
         Dim artikel_nr As String
         Dim system As String
         Dim bezeichnung As String
-        Dim Description1 As String
-        Dim Description2 As String
-        Dim Quantity As Double
+        Dim bezeichnung_1 As String
+        Dim bezeichnung_2 As String
+        Dim anzahl As Double
         Dim e_preis As Double
         Dim g_preis As Double
         Dim my_code As String

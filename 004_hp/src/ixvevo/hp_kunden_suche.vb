@@ -32,14 +32,14 @@ Public Class hp_kunden_suche
 
         idx = False
 
-        For i = 1 To hp_kunden_db.gg.Rows.Count - 1 'Gehe alle Zeilen im DGV druch
+        For i = 0 To hp_kunden_db.CustomerGrid.Rows.Count - 1 'Gehe alle Zeilen im DGV druch
             'Lesen den Inhalt der zu untersuchenden Zeile in 
             Dim cells As DataGridViewCellCollection
             Dim such_inhalt As String
 
-            cells = hp_kunden_db.gg.Rows.Item(i).Cells
+            cells = hp_kunden_db.CustomerGrid.Rows.Item(i).Cells
             ' The dropdown position is used as the grid column index, so the item order must match
-            ' the column order of gg. Both sides are upper-cased, so the match ignores case.
+            ' the column order of CustomerGrid. Both sides are upper-cased, so the match ignores case.
             such_inhalt = UCase((cells.Item(hp_ds_l_suchliste.SelectedIndex).value.ToString).ToString)
 
             If (hp_ds_k_suche.Checked = False) Then
