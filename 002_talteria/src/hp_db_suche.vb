@@ -235,7 +235,7 @@ Public Class hp_db_suche
 
             ' Only digits and backspace pass. Every other key, comma and period included, is
             ' replaced by Chr(0) and never reaches the box, so the quantity stays a whole number.
-            Case "0" To "9", Chr(vbKeyBack)
+            Case "0" To "9", Chr(Keys.Back)
                 caseflag = True
 
             Case Else
