@@ -237,7 +237,7 @@ Partial Public Class hp
     Private Sub hp_e_rabatt_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles hp_e_rabatt.LostFocus
         Dim hinweis As Object
         Dim rabatt_max As Object
-        rabatt_max = Val(my_ini_lesen("grund.dat", "zuschlag", "rabatt_luft"))
+        rabatt_max = Val(my_ini_lesen("grund.dat", "rabatt", "rabatt_luft"))
         ' The limit is the smaller of the configured maximum and 90. With 15 configured, 20 is
         ' rejected; with 95 configured, 91 is rejected.
         If Val(hp_e_rabatt.Text) > rabatt_max Or Val(hp_e_rabatt.Text) > 90 Then

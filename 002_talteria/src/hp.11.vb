@@ -88,9 +88,9 @@ Partial Public Class hp
                         my_ini_schreiben(pfad, sek_key, "Bezeichnung_2", teile(teil_nr).bezeichung_2)
                         my_ini_schreiben(pfad, sek_key, "Bezeichnung_3", teile(teil_nr).bezeichung_3)
                         my_ini_schreiben(pfad, sek_key, "Bezeichnung_4", teile(teil_nr).bezeichung_4)
-                        my_ini_schreiben(pfad, sek_key, "Anzahl", CStr(teile(teil_nr).anzahl))
-                        my_ini_schreiben(pfad, sek_key, "e_preis", CStr(teile(teil_nr).e_preis))
-                        my_ini_schreiben(pfad, sek_key, "g_preis", CStr(teile(teil_nr).g_preis))
+                        my_ini_schreiben(pfad, sek_key, "Anzahl", Str(teile(teil_nr).anzahl))
+                        my_ini_schreiben(pfad, sek_key, "e_preis", Str(teile(teil_nr).e_preis))
+                        my_ini_schreiben(pfad, sek_key, "g_preis", Str(teile(teil_nr).g_preis))
                         my_ini_schreiben(pfad, sek_key, "bild", teile(teil_nr).bild)
                     End If
                 Next
@@ -110,10 +110,10 @@ Partial Public Class hp
                         my_ini_schreiben(pfad, sek_key, "Bezeichnung_2", so_teile(teil_nr).bezeichnung_2)
                         my_ini_schreiben(pfad, sek_key, "Bezeichnung_3", so_teile(teil_nr).bezeichnung_3)
                         my_ini_schreiben(pfad, sek_key, "Bezeichnung_4", so_teile(teil_nr).bezeichnung_4)
-                        my_ini_schreiben(pfad, sek_key, "Bezeichnung_5", so_teile(teil_nr).bezeichnung_4)
-                        my_ini_schreiben(pfad, sek_key, "Anzahl", CStr(so_teile(teil_nr).anzahl))
-                        my_ini_schreiben(pfad, sek_key, "e_preis", CStr(so_teile(teil_nr).e_preis))
-                        my_ini_schreiben(pfad, sek_key, "g_preis", CStr(so_teile(teil_nr).g_preis))
+                        my_ini_schreiben(pfad, sek_key, "Bezeichnung_5", so_teile(teil_nr).bezeichnung_5)
+                        my_ini_schreiben(pfad, sek_key, "Anzahl", Str(so_teile(teil_nr).anzahl))
+                        my_ini_schreiben(pfad, sek_key, "e_preis", Str(so_teile(teil_nr).e_preis))
+                        my_ini_schreiben(pfad, sek_key, "g_preis", Str(so_teile(teil_nr).g_preis))
                     End If
                 Next
                 ' Unlike Anzahl_teile, this is the number of Teil_so_ sections actually written.
@@ -135,7 +135,7 @@ Partial Public Class hp
                     my_ini_schreiben(pfad, "zimmerdaten", "og_1_da", "nein")
 
                 End If
-                If hp_p_og1_da.Checked = True Then
+                If hp_p_og2_da.Checked = True Then
                     my_ini_schreiben(pfad, "zimmerdaten", "dach_da", "ja")
                 Else
                     my_ini_schreiben(pfad, "zimmerdaten", "dach_da", "nein")

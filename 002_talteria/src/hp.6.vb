@@ -52,7 +52,7 @@ Partial Public Class hp
 
         ' form_bewegen is set outside this method. "abbruch" ends here before any file is opened,
         ' but the Mwst value above has already been re-read.
-        If form_bewegen = "abbruch" Then Exit Sub
+        If form_bewegen = "abbruch" Then form_bewegen = "" : Exit Sub
         Dim OpenFileDialog1 As New OpenFileDialog()
 
 
@@ -145,9 +145,7 @@ Partial Public Class hp
                     teile(i).bild = my_ini_lesen(load_file, t_nr, "bild")
 
                 Next
-                ' The loop bound anz_so_teile is not read from the file, so the current global
-                ' count decides how many Teil_so_ sections are loaded and must be set before this
-                ' runs.
+                anz_so_teile = Val(Trim(my_ini_lesen(load_file, "Angebotsdaten", "Anzahl_so_teile")))
                 For i = 1 To anz_so_teile
                     t_nr = "Teil_so_" & Trim(Str(i))
 
@@ -158,7 +156,7 @@ Partial Public Class hp
                     so_teile(i).bezeichnung_2 = my_ini_lesen(load_file, t_nr, "Bezeichnung_2")
                     so_teile(i).bezeichnung_3 = my_ini_lesen(load_file, t_nr, "Bezeichnung_3")
                     so_teile(i).bezeichnung_4 = my_ini_lesen(load_file, t_nr, "Bezeichnung_4")
-                    so_teile(i).bezeichnung_4 = my_ini_lesen(load_file, t_nr, "Bezeichnung_4")
+                    so_teile(i).bezeichnung_5 = my_ini_lesen(load_file, t_nr, "Bezeichnung_5")
                     so_teile(i).e_preis = Val(Trim(my_ini_lesen(load_file, t_nr, "e_preis")))
                     so_teile(i).g_preis = Val(Trim(my_ini_lesen(load_file, t_nr, "g_preis")))
                 Next

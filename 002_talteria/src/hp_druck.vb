@@ -50,13 +50,15 @@ Public Class hp_druck
             abschnitt_drucken = 1
             Try
                 pvDialog.Document = PrintDocument1
-                ' Modify the built-in ToolStrip of the PrintPreviewControl.
-                pvToolBar = pvDialog.Controls(1)
-                pvToolBar.Items(3).Visible = False
-                pvToolBar.Items(4).Visible = False
-                pvToolBar.Items(5).Visible = False
-                pvToolBar.Items(6).Visible = False
-                pvToolBar.Items(7).Visible = False
+                ' Modify the built-in ToolStrip of the PrintPreviewControl, where the dialog has one.
+                pvToolBar = TryCast(pvDialog.Controls(1), ToolStrip)
+                If pvToolBar IsNot Nothing Then
+                    pvToolBar.Items(3).Visible = False
+                    pvToolBar.Items(4).Visible = False
+                    pvToolBar.Items(5).Visible = False
+                    pvToolBar.Items(6).Visible = False
+                    pvToolBar.Items(7).Visible = False
+                End If
                 pvToolBar = Nothing
                 ' Show maximized.
                 pvDialog.WindowState = FormWindowState.Maximized
@@ -69,13 +71,15 @@ Public Class hp_druck
         If hp_d_Ausdruck_kurz.Checked = True Then
             Try
                 pvDialog.Document = PrintDocument_kurz
-                ' Modify the built-in ToolStrip of the PrintPreviewControl.
-                pvToolBar = pvDialog.Controls(1)
-                pvToolBar.Items(3).Visible = False
-                pvToolBar.Items(4).Visible = False
-                pvToolBar.Items(5).Visible = False
-                pvToolBar.Items(6).Visible = False
-                pvToolBar.Items(7).Visible = False
+                ' Modify the built-in ToolStrip of the PrintPreviewControl, where the dialog has one.
+                pvToolBar = TryCast(pvDialog.Controls(1), ToolStrip)
+                If pvToolBar IsNot Nothing Then
+                    pvToolBar.Items(3).Visible = False
+                    pvToolBar.Items(4).Visible = False
+                    pvToolBar.Items(5).Visible = False
+                    pvToolBar.Items(6).Visible = False
+                    pvToolBar.Items(7).Visible = False
+                End If
                 pvToolBar = Nothing
                 ' Show maximized.
                 pvDialog.WindowState = FormWindowState.Maximized
@@ -258,6 +262,7 @@ Public Class hp_druck
                 textsize = e.Graphics.MeasureString(x, NormalFont)      ' Spaltenlänge vor ausdruck errechnen
                 e.Graphics.DrawString(x, NormalFont, Brushes.Black, spalte(5) - textsize.Width, y_pos1)
                 ' Endpreiswert
+                x = hp.hp_a_gesamtpreis_wert.Text
                 textsize = e.Graphics.MeasureString(x, NormalFont)      ' Spaltenlänge vor ausdruck errechnen
                 e.Graphics.DrawString(x, ÜberschriftFont, Brushes.Black, spalte(6) - textsize.Width, y_pos1)
 

@@ -326,7 +326,7 @@ Public Class hp_grund
         tabi_2_wert_mwst.Text = my_ini_lesen("grund.dat", "Optionen", "Mwst")
         tabi_3_wert_rabatt.Text = my_ini_lesen("grund.dat", "rabatt", "rabatt_luft")
         tabi_3_wert_zuschlag.Text = my_ini_lesen("grund.dat", "zuschlag", "zuschlag_luft")
-        mein_text = my_ini_lesen("grund.dat", "Montage_luft", "ausweisen")
+        mein_text = my_ini_lesen("grund.dat", "Montage", "ausweisen")
         If UCase(mein_text) = "NEIN" Then
             tabi_4_p_1.Checked = False
             tabi_4_p_2.Checked = True

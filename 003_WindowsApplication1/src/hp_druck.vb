@@ -45,8 +45,8 @@ Public Class hp_druck
 
                 printPreview.Document = PrintDocument1
                 ' This relies on the preview's toolbar being Controls(1) and on its item
-                ' positions. Any exception here, including a failed cast, ends in the printer
-                ' message below.
+                ' positions, where that toolbar is a ToolStrip.
+                If TypeOf printPreview.Controls(1) Is ToolStrip Then
                 With CType(printPreview.Controls(1), ToolStrip)
                     .Items(3).Visible = False
                     .Items(4).Visible = False
@@ -54,6 +54,7 @@ Public Class hp_druck
                     .Items(6).Visible = False
                     .Items(7).Visible = False
                 End With
+                End If
                 printPreview.WindowState = FormWindowState.Maximized
                 printPreview.ShowDialog()
             Catch ex As Exception
@@ -66,6 +67,7 @@ Public Class hp_druck
         If hp_d_Ausdruck_kurz.Checked = True Then
             Try
                 printPreview.Document = PrintDocument_kurz
+                If TypeOf printPreview.Controls(1) Is ToolStrip Then
                 With CType(printPreview.Controls(1), ToolStrip)
                     .Items(3).Visible = False
                     .Items(4).Visible = False
@@ -73,6 +75,7 @@ Public Class hp_druck
                     .Items(6).Visible = False
                     .Items(7).Visible = False
                 End With
+                End If
                 printPreview.WindowState = FormWindowState.Maximized
                 printPreview.ShowDialog()
             Catch ex As Exception

@@ -34,14 +34,16 @@ Partial Public Class MainForm
 
         Try
             preview.Document = PrintDocument1
-            ' The toolbar is taken as the second control of the preview dialog. If the cast fails,
-            ' tlstrip is Nothing and the Catch below shows the printer message.
+            ' The toolbar is taken as the second control of the preview dialog, where that control
+            ' is a ToolStrip.
             Dim tlstrip As ToolStrip = TryCast(preview.Controls(1), ToolStrip)
-            tlstrip.Items(3).Visible = False
-            tlstrip.Items(4).Visible = False
-            tlstrip.Items(5).Visible = False
-            tlstrip.Items(6).Visible = False
-            tlstrip.Items(7).Visible = False
+            If tlstrip IsNot Nothing Then
+                tlstrip.Items(3).Visible = False
+                tlstrip.Items(4).Visible = False
+                tlstrip.Items(5).Visible = False
+                tlstrip.Items(6).Visible = False
+                tlstrip.Items(7).Visible = False
+            End If
             preview.WindowState = FormWindowState.Maximized
             preview.ShowDialog()
 
