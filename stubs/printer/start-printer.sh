@@ -1,0 +1,6 @@
+#!/bin/sh
+# Stand-in printer for the suite: CUPS with a cups-pdf queue "PDF" as the default printer, so that
+# Mono's print preview has a printer to lay the pages out for and a print lands as a PDF in ~/PDF.
+pgrep -x cupsd > /dev/null || cupsd
+lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
+lpadmin -d PDF
