@@ -14,7 +14,7 @@ for project in tests/*/*.Tests.vbproj; do
     dotnet build -m:1 -nologo -v q "$project" || exit 1
     out=$(dirname "$project")/bin
     name=$(basename "$project" .vbproj)
-    (cd "$out" && xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe "$name.dll" -noappdomain -xml result.xml)
+    (cd "$out" && timeout 900 xvfb-run -a -s "-screen 0 1280x1024x24" mono xunit.console.exe "$name.dll" -noappdomain -xml result.xml)
     if [ -f "$out/result.xml" ]; then
         passed=$((passed + $(grep -o 'passed="[0-9]*"' "$out/result.xml" | head -1 | tr -dc 0-9)))
         failed=$((failed + $(grep -o 'failed="[0-9]*"' "$out/result.xml" | head -1 | tr -dc 0-9)))

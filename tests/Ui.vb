@@ -6,6 +6,12 @@ Imports System.Threading
 
 Public Module Ui
     Public ReadOnly Messages As New List(Of String)
+    ' How the next message box is answered, the path that the next file dialog is given (Nothing
+    ' cancels it), and what is done in a dialog of the program's once it shows.
+    Public Answer As DialogResult
+    Public FileName As String
+    Private ReadOnly inDialog As New Dictionary(Of String, Action(Of Form))
+    Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     Public Sub Run(ByVal body As Action)
         Dim failure As Exception = Nothing
@@ -22,25 +28,65 @@ Public Module Ui
                 closer.Stop()
             End Sub)
         Messages.Clear()
+        inDialog.Clear()
+        Answer = DialogResult.Yes
+        FileName = Nothing
         worker.SetApartmentState(ApartmentState.STA)
         worker.Start()
         worker.Join()
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
+    Public Sub OnDialog(ByVal formName As String, ByVal action As Action(Of Form))
+        inDialog(formName) = action
+    End Sub
+
     Private Sub CloseMessageBoxes(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In New List(Of Form)(Application.OpenForms.Cast(Of Form)())
-            If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
-                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If Not f.Visible Then Continue For
+            If f.GetType().Name = "MessageBoxForm" Then
+                Dim text As FieldInfo = f.GetType().GetField("msgbox_text", Hidden)
                 Messages.Add(If(text Is Nothing, f.Text, CStr(text.GetValue(f))))
-                f.Close()
+                f.DialogResult = Answer
+            ElseIf f.GetType().Name = "DialogForm" Then
+                Dim owner As Object = f.GetType().GetField("owner", Hidden).GetValue(f)
+                If TypeOf owner Is FileDialog AndAlso FileName IsNot Nothing Then
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", Hidden).GetValue(owner), ComboBox).Text = FileName
+                    GetType(FileDialog).GetMethod("OnClickOpenSaveButton", Hidden).Invoke(owner, {Nothing, EventArgs.Empty})
+                Else
+                    f.DialogResult = If(TypeOf owner Is FileDialog, DialogResult.Cancel, DialogResult.OK)
+                End If
+            ElseIf inDialog.ContainsKey(f.Name) Then
+                Dim action As Action(Of Form) = inDialog(f.Name)
+                inDialog.Remove(f.Name)
+                ' Run from the dialog's message loop, not inside this tick, so that the message
+                ' boxes and dialogs it opens are answered too.
+                Dim dialog As Form = f
+                f.BeginInvoke(New MethodInvoker(Sub() action(dialog)))
             End If
         Next
     End Sub
 
+    ' Types a value into a grid cell and leaves it: the grid's begin-edit, validating, commit and
+    ' validated steps in their order; a refused value (Cancel) is not committed.
+    Public Sub TypeIntoCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        Raise(grid, "OnCellBeginEdit", New DataGridViewCellCancelEventArgs(column, row))
+        Dim validating = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Hidden, Nothing, {column, row, CObj(text)}, Nothing), DataGridViewCellValidatingEventArgs)
+        Raise(grid, "OnCellValidating", validating)
+        If validating.Cancel Then Exit Sub
+        grid.Rows(row).Cells(column).Value = text
+        Raise(grid, "OnCellValidated", New DataGridViewCellEventArgs(column, row))
+        Application.DoEvents()
+    End Sub
+
+    Private Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, Hidden, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
     ' A click as the user makes it: the control's own OnClick, which raises Click, also on a hidden form.
     Public Sub Click(ByVal target As Object)
-        target.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
+        target.GetType().GetMethod("OnClick", Hidden, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})
         Application.DoEvents()
     End Sub
 End Module

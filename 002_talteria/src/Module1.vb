@@ -206,6 +206,8 @@ Module Module1
         Return (sbuffer.ToString())
     End Function
     Public Function my_ini_schreiben(ByVal datei As String, ByVal gruppe As String, ByVal inhalt As String, ByVal drine As String)
+        ' Mono cannot hand Nothing through a Declare string; an unset value is written empty.
+        If drine Is Nothing Then drine = ""
         Dim returnwert As Object
 
         If datei = "grund.dat" Then

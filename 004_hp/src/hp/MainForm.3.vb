@@ -87,12 +87,12 @@ Partial Public Class MainForm
             End If
 
             ' A row is dropped if its price is missing or zero. Bauart H rows are dropped when the
-            ' system text in hp_l_system, not hp_l_system_v, contains Unterdruck, and U rows when
-            ' it contains Überdruck.
+            ' system text in hp_l_system_v contains Unterdruck, and U rows when it contains
+            ' Überdruck.
             ok = True
             If temp_object = 0 Then ok = False
-            If InStr(hp_l_system.Text, "Unterdruck") > 0 AndAlso UCase(anfuerung) = "H" Then ok = False
-            If InStr(hp_l_system.Text, "Überdruck") > 0 AndAlso UCase(anfuerung) = "U" Then ok = False
+            If InStr(hp_l_system_v.Text, "Unterdruck") > 0 AndAlso UCase(anfuerung) = "H" Then ok = False
+            If InStr(hp_l_system_v.Text, "Überdruck") > 0 AndAlso UCase(anfuerung) = "U" Then ok = False
 
             If ok = True Then
 

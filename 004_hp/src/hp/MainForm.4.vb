@@ -337,6 +337,7 @@ Partial Public Class MainForm
     End Sub
     Private Sub gg_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemGrid.SelectionChanged
         Dim tit As Object
+        If ItemGrid.CurrentCell Is Nothing Then Exit Sub
         tit = ItemGrid.CurrentCell.RowIndex
         Dim b_name As String
         ' Grid rows start at 0 and teile starts at 1, hence the +1. The resource name is "bild_"

@@ -40,7 +40,7 @@ Partial Public Class MainForm
         ' time instead of failing.
         fi = New System.IO.FileInfo(dn)
         msg = "Datum der Programm-Datei :" & CStr(fi.LastWriteTime) & Chr(13)
-        dn = Application.StartupPath & "\preise-rennelia.mdb"
+        dn = Application.StartupPath & "\Preise-rennelia.mdb"
         fi = New System.IO.FileInfo(dn)
         msg = msg & "Datum der Datenbank-Datei :" & CStr(fi.LastWriteTime) & Chr(13)
         ' The path of grund.dat is only disclosed in test mode.
@@ -65,8 +65,11 @@ Partial Public Class MainForm
         msg = "Damit verlieren Sie alle eingebenen Daten" & Chr(13) & Chr(13) & "Sind sie Sicher ?"
         r = MsgBox(msg, vbYesNo, "Frage")
         If r = vbYes Then
+            ' Back to the placeholder lines as at the start, without the invalid-selection message.
+            form_geladen = "" : alter_select_du_index = 0 : alter_select_sys_index = 0
             DiameterComboBox.SelectedIndex = 0
             hp_l_system.SelectedIndex = 0
+            form_geladen = "ja"
             ' Parts keep their article data here; only their quantities go back to zero before the
             ' grid is rebuilt.
             For a = 1 To anz_teile

@@ -167,6 +167,8 @@ Module Module1
         my_ini_lesen = strinhalt.ToString
     End Function
     Public Function my_ini_schreiben(ByVal datei As String, ByVal gruppe As String, ByVal inhalt As String, ByVal drine As String)
+        ' Mono cannot hand Nothing through a Declare string; an unset value is written empty.
+        If drine Is Nothing Then drine = ""
 
         If datei = "grund.dat" Then
             datei = System.IO.Path.Combine(Application.StartupPath, "grund.dat")
