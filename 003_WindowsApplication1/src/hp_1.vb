@@ -545,6 +545,8 @@ Public Class hp_1
                 teile(i).system = my_ini_lesen(dateiname, index, "system")
                 teile(i).dichtring = my_ini_lesen(dateiname, index, "Dichtring")
                 teile(i).klemmband = my_ini_lesen(dateiname, index, "Klemmband")
+                teile(i).rabatt_code = my_ini_lesen(dateiname, index, "rabatt_code")
+                teile(i).bild = my_ini_lesen(dateiname, index, "Bild")
             Next i
 
             For j = 1 To anz_v_teile

@@ -1126,8 +1126,10 @@ Public Class hp_4
 
         End If
 
+        ' From 3 m above the roof (H2) a bracing is needed; the user chooses it in hp_abspann.
         ' abspannung is reset to 0 on a fresh start. Only a value above 0 adds a matching
         ' abspann-N part.
+        If Val(hp_4_wert_h2.Text) >= 3 Then hp_abspann.ShowDialog()
         If abspannung > 0 Then
             find4 = "abspann-" & Trim(Str(abspannung))
             For a13 = 1 To anz_teile

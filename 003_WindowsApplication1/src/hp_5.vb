@@ -919,7 +919,6 @@ Partial Public Class hp_5
         Dim laengen As Object
         Dim sp0 As Integer
         Dim teil As Double
-        Dim akt_system As String
         ' The system is matched by display name. If two of entries 1 to 10 share a name, the last
         ' one wins.
         akt_system = hp_5_l_system.Text
@@ -1113,7 +1112,6 @@ Partial Public Class hp_5
             End If
         Next
         conn.Close()
-        anz_teile = anz
         anz_v_teile = anz
 
         in_gitter_v("neu")

@@ -994,7 +994,7 @@ Public Class hp_6
         hp_kunden_db.Left = Me.Left + (Me.Width / 2) - (hp_kunden_db.Width / 2)
 
         ' Set before ShowDialog so it is in place while the modal dialog runs.
-        datenbank_aufruf = "Kunde suchen"
+        datenbank_aufruf = "kunde suchen"
         hp_kunden_db.ShowDialog()
 
     End Sub
@@ -1019,7 +1019,7 @@ Public Class hp_6
         hp_kunden_db.Top = Me.Top + ((Me.Height / 2) - (hp_kunden_db.Height / 2))
         hp_kunden_db.Left = Me.Left + (Me.Width / 2) - (hp_kunden_db.Width / 2)
 
-        datenbank_aufruf = "Kunde suchen"
+        datenbank_aufruf = "kunde suchen"
         hp_kunden_db.ShowDialog()
     End Sub
 
@@ -1166,6 +1166,8 @@ Public Class hp_6
                     my_ini_schreiben(my_datei, my_name, "system", teile(my_schleife).system)
                     my_ini_schreiben(my_datei, my_name, "klemmband", teile(my_schleife).klemmband)
                     my_ini_schreiben(my_datei, my_name, "dichtring", teile(my_schleife).dichtring)
+                    my_ini_schreiben(my_datei, my_name, "rabatt_code", teile(my_schleife).rabatt_code)
+                    my_ini_schreiben(my_datei, my_name, "Bild", teile(my_schleife).bild)
                 Next
 
                 ' ##############################################

@@ -467,7 +467,7 @@ Public Class hp_ew
             MsgBox(meldung_txt, MsgBoxStyle.Exclamation, "Hinweis")
         End If
 
-        dumm = my_Left(hp_ew_l_du.Text, 3)
+        dumm = my_Right("00" & Trim(my_Left(hp_ew_l_du.Text, 3)), 3)
 
         ' OLE DB binds "?" placeholders by position, not by name. The Parameters.Add order must
         ' match the order of du and systemcode in the text.

@@ -471,16 +471,16 @@ Public Class hp_schacht
         End If
         ' dachteil nach dachneigung wählen 
         If hp_s_l_dach.SelectedIndex = 1 Then
-            dach_name = "dach-0"
-        End If
-        If hp_s_l_dach.SelectedIndex = 2 Then
             dach_name = "dach-5"
         End If
-        If hp_s_l_dach.SelectedIndex = 3 Then
+        If hp_s_l_dach.SelectedIndex = 2 Then
             dach_name = "dach-16"
         End If
-        If hp_s_l_dach.SelectedIndex = 4 Then
+        If hp_s_l_dach.SelectedIndex = 3 Then
             dach_name = "dach-26"
+        End If
+        If hp_s_l_dach.SelectedIndex = 4 Then
+            dach_name = "dach-36"
         End If
         If hp_s_l_dach.SelectedIndex = 5 Then
             dach_name = "dach-36"
