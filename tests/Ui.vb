@@ -80,7 +80,7 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
-    Private Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, Hidden, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 

@@ -152,7 +152,7 @@ Module Module1
 
     Declare Auto Function WritePrivateProfileString Lib "kernel32" Alias _
       "WritePrivateProfileString" (ByVal lpAppName As String, _
-      ByVal lpKeyName As String, ByVal lpString As String, _
+      ByVal lpKeyName As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpString As String, _
       ByVal lpFileName As String) As Boolean
 
     Public Function my_Left(ByVal sText As String, ByVal nLen As Integer) As String
@@ -206,8 +206,6 @@ Module Module1
         Return (sbuffer.ToString())
     End Function
     Public Function my_ini_schreiben(ByVal datei As String, ByVal gruppe As String, ByVal inhalt As String, ByVal drine As String)
-        ' Mono cannot hand Nothing through a Declare string; an unset value is written empty.
-        If drine Is Nothing Then drine = ""
         Dim returnwert As Object
 
         If datei = "grund.dat" Then

@@ -36,7 +36,7 @@ Module Module1
                                               ByVal nShowCmd As Long) As Long
 
     Public Declare Auto Function WritePrivateProfileString Lib "kernel32" _
-        (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Boolean
+        (ByVal lpAppName As String, ByVal lpKeyName As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpString As String, ByVal lpFileName As String) As Boolean
 
     Public Declare Auto Function GetPrivateProfileString Lib "kernel32" _
         (ByVal lpAppName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
@@ -205,8 +205,6 @@ Module Module1
     End Function
 
     Public Function my_ini_schreiben(ByVal datei As String, ByVal gruppe As String, ByVal inhalt As String, ByVal drine As String)
-        ' Mono cannot hand Nothing through a Declare string; an unset value is written empty.
-        If drine Is Nothing Then drine = ""
 
         If datei = "grund.dat" Then
             datei = Path.Combine(Application.StartupPath, "grund.dat")

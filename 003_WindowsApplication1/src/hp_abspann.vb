@@ -30,7 +30,7 @@ Public Class hp_abspann
         If hp_ap_p_4.Checked = True Then abspannung = 4
         If hp_ap_p_5.Checked = True Then abspannung = 5
         ' Dispose closes the dialog, and this instance cannot be shown again afterwards.
-        Me.Dispose()
+        Me.Close()
 
     End Sub
 

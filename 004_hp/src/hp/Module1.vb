@@ -57,7 +57,7 @@ Module Module1
     Public angebot_geladen As Boolean
     Public Declare Auto Function WritePrivateProfileString Lib "kernel32" (ByVal lpAppName As String, _
             ByVal lpKeyName As String, _
-            ByVal lpString As String, _
+            <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpString As String, _
             ByVal lpFileName As String) As Boolean
     Public Declare Auto Function GetPrivateProfileString Lib _
         "kernel32" Alias "GetPrivateProfileString" (ByVal _
@@ -167,8 +167,6 @@ Module Module1
         my_ini_lesen = strinhalt.ToString
     End Function
     Public Function my_ini_schreiben(ByVal datei As String, ByVal gruppe As String, ByVal inhalt As String, ByVal drine As String)
-        ' Mono cannot hand Nothing through a Declare string; an unset value is written empty.
-        If drine Is Nothing Then drine = ""
 
         If datei = "grund.dat" Then
             datei = System.IO.Path.Combine(Application.StartupPath, "grund.dat")

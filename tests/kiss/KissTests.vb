@@ -1,0 +1,157 @@
+Imports WindowsApplication1
+
+' 003 (rennelia-kiss-2010.exe): each job from the splash on, through the program's own forms.
+Public Class KissTests
+
+    Private Shared ReadOnly Property Forms As Global.WindowsApplication1.My.MyProject.MyForms
+        Get
+            Return Global.WindowsApplication1.My.MyProject.Forms
+        End Get
+    End Property
+
+    ' The splash, as the program starts, and a click on its picture.
+    Private Shared Sub Start()
+        Forms.kiss_start.Show()
+        Ui.Click(Forms.kiss_start.start_pic)
+    End Sub
+
+    ' Double-walled chimney through the wall, with the test fill's inputs (H2 given), to hp_5.
+    Private Shared Sub DoubleWalled(ByVal h2 As String)
+        IO.File.WriteAllText(Path.Combine(Application.StartupPath, "pukpuk.test"), "")
+        Start()
+        Ui.Click(Forms.hp_1.hp_1_b_dw)
+        Ui.Click(Forms.hp_2.ohne_dach_b)
+        Ui.Click(Forms.hp_3_a.hp_3_a_b_1)
+        Ui.Raise(Forms.hp_4, "OnActivated", EventArgs.Empty)
+        Ui.Click(Forms.hp_4.hp_4_test)
+        Forms.hp_4.hp_4_wert_h2.Text = h2
+        Ui.OnDialog("hp_erse", Sub(d) Ui.Click(Forms.hp_erse.hp_erse_b_weiter))
+        Ui.Click(Forms.hp_4.hp_4_b_rechnen)
+        IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
+    End Sub
+
+    Private Shared Function Part(ByVal code As String) As Integer
+        For i = 1 To anz_teile
+            If teile(i).my_code = code Then Return i
+        Next
+        Return 0
+    End Function
+
+    <Fact>
+    Public Sub Start_shows_the_splash_and_then_the_choice_of_construction()
+        Ui.Run(Sub()
+                   Start()
+                   Assert.True(Forms.hp_1.Visible)
+                   Assert.False(Forms.kiss_start.Visible)
+                   Assert.True(Forms.hp_1.hp_1_b_dw.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Double_walled_calculation_gives_the_parts_list_with_quantities_and_price()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Assert.True(Forms.hp_5.Visible)
+                   Assert.True(Forms.hp_5.gg.Rows.Count > 0)
+                   Assert.True(teile(Part("l-100")).anzahl > 0)
+                   Assert.True(teile(Part("ma")).anzahl > 0)
+                   Assert.Equal(0, teile(Part("abspann-2")).anzahl)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Three_metres_above_the_roof_asks_for_a_bracing_and_adds_it()
+        Ui.Run(Sub()
+                   Ui.OnDialog("hp_abspann",
+                       Sub(d)
+                           Forms.hp_abspann.hp_ap_p_2.Checked = True
+                           Ui.Click(Forms.hp_abspann.hp_ap_b_ok)
+                       End Sub)
+                   DoubleWalled("3")
+                   Assert.Equal(1, teile(Part("abspann-2")).anzahl)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Choosing_a_connecting_pipe_keeps_the_chimney_parts()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Dim chimney = anz_teile
+                   Forms.hp_5.hp_5_l_system.SelectedIndex = 1
+                   Forms.hp_5.hp_5_l_du.SelectedIndex = 1
+                   Assert.True(anz_v_teile > 0)
+                   Assert.True(Forms.hp_5.gg_v.Rows.Count > 0)
+                   Assert.Equal(chimney, anz_teile)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Single_walled_liner_calculation_gives_a_parts_list()
+        IO.File.WriteAllText(Path.Combine(Application.StartupPath, "pukpuk.test"), "")
+        Ui.Run(Sub()
+                   Start()
+                   Ui.Click(Forms.hp_1.hp_1_b_ew)
+                   Ui.Raise(Forms.hp_ew, "OnActivated", EventArgs.Empty)
+                   Ui.Click(Forms.hp_ew.test_button)
+                   Ui.OnDialog("hp_erse", Sub(d) Ui.Click(Forms.hp_erse.hp_erse_b_weiter))
+                   Ui.Click(Forms.hp_ew.hp_ew_b_rechnen)
+                   Assert.True(Forms.hp_5.Visible)
+                   Assert.True(anz_teile > 0)
+                   Assert.True(teile(Part("ka")).anzahl > 0)
+               End Sub)
+        IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
+    End Sub
+
+    <Fact>
+    Public Sub Offer_totals_refuse_a_discount_above_the_maximum_and_take_one_below()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                   Dim f = Forms.hp_6
+                   f.hp_6_rabatt_dw.Text = "40"
+                   Ui.Raise(f.hp_6_rabatt_dw, "OnLostFocus", EventArgs.Empty)
+                   Assert.Contains("Maximalrabatt 30 %", Ui.Messages(0))
+                   Assert.Equal("", f.hp_6_rabatt_dw.Text)
+                   f.hp_6_rabatt_dw.Text = "10"
+                   Ui.Raise(f.hp_6_rabatt_dw, "OnLostFocus", EventArgs.Empty)
+                   Assert.Equal("10", f.hp_6_rabatt_dw.Text)
+                   Assert.Single(Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_customer_picked_in_the_database_reaches_the_offer()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.Click(Forms.hp_kunden_db.hp_tool_vor)
+                           Ui.Click(Forms.hp_kunden_db.hp_d_b_save)
+                       End Sub)
+                   Ui.Click(Forms.hp_6.hp_6_b_kunden_db)
+                   Assert.Equal("Schmidt", Forms.hp_6.hp_6_wert_name1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_saved_offer_loads_back_with_its_parts_and_discount_codes()
+        Dim file = Path.Combine(Path.GetTempPath(), "kiss-test.ang")
+        IO.File.Delete(file)
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Forms.hp_5.hp_5_l_system.SelectedIndex = 1
+                   Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                   Dim count = anz_teile
+                   Dim code = teile(1).rabatt_code
+                   Ui.FileName = file
+                   Ui.Click(Forms.hp_6.AngebotSpeichernToolStripMenuItem)
+                   Assert.Equal(Forms.hp_5.hp_5_l_system.Text, my_ini_lesen(file, "Angebotsdaten", "akt_system"))
+                   anz_teile = 0
+                   Ui.Click(Forms.hp_1.AngebotLadenToolStripMenuItem)
+                   Assert.Equal(count, anz_teile)
+                   Assert.Equal(code, teile(1).rabatt_code)
+                   Assert.True(Forms.hp_5.Visible)
+               End Sub)
+    End Sub
+End Class
