@@ -15,6 +15,102 @@ Public Class LuftTests
         Return Forms.hp
     End Function
 
+    ' A one-storey house of 120 m² with a living room, a bedroom, a kitchen and a bath, on the
+    ' rooms tab.
+    Private Shared Function House(ByVal system As Integer) As hp
+        Dim f = Main()
+        f.hp_e_haus_qm.Text = "120"
+        f.hp_l_bauart_haus.SelectedIndex = 1
+        f.hp_l_standort_gerat.SelectedIndex = 2
+        f.hp_l_systemauswahl.SelectedIndex = system
+        Ui.Click(f.tab_1_b_weiter)
+        f.hp_p_keller_noda.Checked = True
+        f.hp_p_og1_noda.Checked = True
+        f.hp_p_og2_noda.Checked = True
+        f.hp_l_zimmer_erd_1.SelectedIndex = 1
+        f.hp_l_zimmer_erd_2.SelectedIndex = 3
+        f.hp_l_zimmer_erd_5.SelectedIndex = 4
+        f.hp_l_zimmer_erd_6.SelectedIndex = 6
+        Return f
+    End Function
+
+    Private Shared Function Part(ByVal number As String) As Integer
+        For i = 1 To anz_teile
+            If teile(i).artikel_nr = number Then Return i
+        Next
+        Return 0
+    End Function
+
+    <Theory>
+    <InlineData(0, "hp_b_berechnen", "100QUADRO3WPP")>
+    <InlineData(1, "hp_b_berechnen_75", "75FLEX50WK")>
+    <InlineData(2, "hp_b_berechnen_metall", "151QUADRO3WV")>
+    Public Sub Each_calculation_gives_its_parts_list_and_price_block(ByVal system As Integer, ByVal button As String, ByVal duct As String)
+        Ui.Run(Sub()
+                   Dim f = House(system)
+                   Ui.Click(f.GetType().GetField("_" & button, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                   Assert.Equal(f.tabi_3_bauteile, f.hp_Tab.SelectedTab)
+                   Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
+                   Assert.True(teile(Part(duct)).anzahl > 0)
+                   Assert.True(f.gg.Rows.Count > 0)
+                   Assert.NotEqual("0,00 €", f.hp_a_gesamtpreis_wert.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub In_profi_mode_the_calculation_takes_the_choices_of_its_basics_dialog()
+        my_ini_schreiben(Path.Combine(Application.StartupPath, "grund.dat"), "optionen_luft", "Modus", "Profi")
+        Try
+            Ui.Run(Sub()
+                       Dim f = House(0)
+                       Ui.OnDialog("hp_grech",
+                           Sub(d)
+                               Forms.hp_grech.hp_gr_k_heizen.Checked = True
+                               Ui.Click(Forms.hp_grech.hp_gr_b_weiter)
+                           End Sub)
+                       Ui.Click(f.hp_b_berechnen)
+                       Assert.Equal(1.0, teile(Part("200EHR")).anzahl)
+                       Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
+                   End Sub)
+        Finally
+            my_ini_schreiben(Path.Combine(Application.StartupPath, "grund.dat"), "optionen_luft", "Modus", "Basic")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_saved_offer_loads_back_with_rooms_customer_parts_and_prices()
+        Dim file = Path.Combine(Path.GetTempPath(), "luft-test.ang")
+        IO.File.Delete(file)
+        Ui.Run(Sub()
+                   Dim f = House(0)
+                   Ui.Click(f.hp_b_berechnen)
+                   f.hp_6_wert_name1.Text = "Bauer"
+                   f.hp_e_rabatt.Text = "5"
+                   ' A part with cents in its price: a loaded offer keeps them.
+                   Dim cents = Enumerable.Range(1, anz_teile).First(Function(i) teile(i).anzahl > 0 AndAlso teile(i).e_preis <> Int(teile(i).e_preis))
+                   Dim number = teile(cents).artikel_nr
+                   Dim price = teile(cents).e_preis
+                   Ui.FileName = file
+                   Ui.Click(f.AngebotSpeichernToolStripMenuItem)
+                   Assert.Equal("nein", my_ini_lesen(file, "zimmerdaten", "dach_da"))
+                   Ui.Click(f.NeuesAngebotToolStripMenuItem)
+                   Assert.Equal("", f.hp_6_wert_name1.Text)
+                   Ui.OnDialog("hp_load",
+                       Sub(d)
+                           Forms.hp_load.hp_load_p_aendern.Checked = True
+                           Ui.Click(Forms.hp_load.hp_load_b_laden)
+                       End Sub)
+                   Ui.Click(f.AngebotLadenToolStripMenuItem)
+                   Assert.Equal("Bauer", f.hp_6_wert_name1.Text)
+                   Assert.Equal("5", f.hp_e_rabatt.Text)
+                   Assert.True(f.hp_p_og2_noda.Checked)
+                   Assert.Equal(3, f.hp_l_zimmer_erd_2.SelectedIndex)
+                   Assert.Equal(price, teile(Part(number)).e_preis, 2)
+                   Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
+                   Assert.Equal(f.tabi_3_bauteile, f.hp_Tab.SelectedTab)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Start_shows_the_main_form_and_the_price_list_age_message()
         Ui.Run(Sub()
@@ -69,6 +165,7 @@ Public Class LuftTests
                        End Sub)
                    g.ShowDialog()
                    Assert.Equal("abbruch", form_bewegen)
+                   form_bewegen = ""
                End Sub)
     End Sub
 
