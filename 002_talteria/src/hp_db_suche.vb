@@ -66,7 +66,7 @@ Public Class hp_db_suche
     End Sub
 
     Private Sub hp_db_suche_b_weg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_db_suche_b_weg.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub hp_db_suche_b_ok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_db_suche_b_ok.Click

@@ -11,7 +11,7 @@ Public Class hp_kunden_suche
 
     Private Sub hp_ds_b_weg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_ds_b_weg.Click
         hp_kunden_db.Enabled = True
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub hp_ds_b_suche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_ds_b_suche.Click

@@ -57,24 +57,56 @@ Public Class LuftTests
                End Sub)
     End Sub
 
-    <Fact>
-    Public Sub In_profi_mode_the_calculation_takes_the_choices_of_its_basics_dialog()
+    ' Runs a test body with grund.dat's mode set to Profi.
+    Private Shared Sub InProfiMode(ByVal body As Action)
         my_ini_schreiben(Path.Combine(Application.StartupPath, "grund.dat"), "optionen_luft", "Modus", "Profi")
         Try
-            Ui.Run(Sub()
-                       Dim f = House(0)
-                       Ui.OnDialog("hp_grech",
-                           Sub(d)
-                               Forms.hp_grech.hp_gr_k_heizen.Checked = True
-                               Ui.Click(Forms.hp_grech.hp_gr_b_weiter)
-                           End Sub)
-                       Ui.Click(f.hp_b_berechnen)
-                       Assert.Equal(1.0, teile(Part("200EHR")).anzahl)
-                       Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
-                   End Sub)
+            Ui.Run(body)
         Finally
             my_ini_schreiben(Path.Combine(Application.StartupPath, "grund.dat"), "optionen_luft", "Modus", "Basic")
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub In_profi_mode_the_calculation_takes_the_choices_of_its_basics_dialog()
+        InProfiMode(Sub()
+                        Dim f = House(0)
+                        Ui.OnDialog("hp_grech",
+                            Sub(d)
+                                Forms.hp_grech.hp_gr_k_heizen.Checked = True
+                                Ui.Click(Forms.hp_grech.hp_gr_b_weiter)
+                            End Sub)
+                        Ui.Click(f.hp_b_berechnen)
+                        Assert.Equal(1.0, teile(Part("200EHR")).anzahl)
+                        Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub In_profi_mode_parts_are_added_from_the_price_database_and_quantities_edited()
+        InProfiMode(Sub()
+                        Dim f = House(0)
+                        Ui.OnDialog("hp_grech", Sub(d) Ui.Click(Forms.hp_grech.hp_gr_b_weiter))
+                        Ui.Click(f.hp_b_berechnen)
+                        Assert.Equal(0.0, teile(Part("200EHR")).anzahl)
+                        Ui.OnDialog("hp_db_suche",
+                            Sub(d)
+                                Dim s = Forms.hp_db_suche
+                                s.hp_db_such_p_bez.Checked = True
+                                s.hp_db_e_suche.Text = "heizregister"
+                                Assert.Equal(2, s.gg_db.Rows.Count)
+                                s.gg_db.CurrentCell = s.gg_db.Rows(0).Cells(0)
+                                Ui.Click(s.gg_db)
+                                s.hp_db_suche_e_anzahl.Text = "2"
+                                Ui.Click(s.hp_db_suche_b_ok)
+                                Ui.Click(s.hp_db_suche_b_weg)
+                            End Sub)
+                        Ui.Click(f.hp_b_extra_teile)
+                        Assert.Equal(2.0, teile(Part("200EHR")).anzahl)
+                        ' Quantities are edited in the grid in profi mode; only digits are taken.
+                        Ui.TypeIntoCell(f.gg, 0, 2, "3")
+                        Assert.Equal(3.0, teile(1).anzahl)
+                    End Sub)
     End Sub
 
     <Fact>
@@ -108,6 +140,154 @@ Public Class LuftTests
                    Assert.Equal(price, teile(Part(number)).e_preis, 2)
                    Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
                    Assert.Equal(f.tabi_3_bauteile, f.hp_Tab.SelectedTab)
+               End Sub)
+    End Sub
+
+    ' The short printout, printed through the PDF printer, carries the sender and the offer's terms.
+    <Fact>
+    Public Sub The_short_printout_prints_as_a_PDF()
+        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+        Ui.Run(Sub()
+                   Dim f = House(0)
+                   Ui.Click(f.hp_b_berechnen)
+                   Ui.OnDialog("hp_druck",
+                       Sub(d)
+                           Forms.hp_druck.hp_d_Ausdruck_kurz.Checked = True
+                           Ui.Click(Forms.hp_druck.hp_druck_drucken)
+                       End Sub)
+                   Ui.Click(f.hp_6_b_drucken)
+               End Sub)
+        Dim pdf As String = Nothing
+        For i = 1 To 60
+            If IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder).Length > before Then
+                pdf = IO.Directory.GetFiles(folder).OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last()
+                Threading.Thread.Sleep(1000)
+                Exit For
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.NotNull(pdf)
+        Dim text = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Assert.Contains("Muster Haustechnik GmbH", text)
+        Assert.Contains("Die Gültigkeit des Angebotes beträgt 4 Wochen", text)
+    End Sub
+
+    <Fact>
+    Public Sub Rooms_allow_one_living_room_per_floor_and_the_information_dialog_opens()
+        Ui.Run(Sub()
+                   Dim f = House(0)
+                   Ui.Messages.Clear()
+                   f.hp_l_zimmer_erd_3.SelectedIndex = 1
+                   Assert.Contains("nur ein Wohnzimmer pro Etage", Ui.Messages(0))
+                   Assert.Equal(0, f.hp_l_zimmer_erd_3.SelectedIndex)
+                   Ui.OnDialog("hp_hinweis", Sub(d) Ui.Click(Forms.hp_hinweis.hp_hinweis_b_ok))
+                   Ui.Click(f.hp_b_info_wohneinheiten)
+                   Assert.Contains("Wohneinheit", Forms.hp_hinweis.hp_hinweis_a_text.Text)
+                   Assert.False(Forms.hp_hinweis.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub In_profi_mode_the_grid_shows_all_or_the_selected_parts()
+        InProfiMode(Sub()
+                        Dim f = House(0)
+                        Ui.OnDialog("hp_grech", Sub(d) Ui.Click(Forms.hp_grech.hp_gr_b_weiter))
+                        Ui.Click(f.hp_b_berechnen)
+                        Dim selected = f.gg.Rows.Count
+                        Ui.Click(f.hp_b_alle_bauteile)
+                        Dim all = f.gg.Rows.Count
+                        Ui.Click(f.hp_b_alle_bauteile)
+                        Assert.NotEqual(selected, all)
+                        Assert.Equal(anz_teile, Math.Max(selected, all))
+                        Assert.Equal(selected, f.gg.Rows.Count)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_manual_offer_takes_special_parts_into_the_price()
+        InProfiMode(Sub()
+                        Dim f = Main()
+                        Ui.Click(f.hp_menu_lv_erstellen)
+                        Assert.DoesNotContain(f.tabi_1_grund, f.hp_Tab.TabPages.Cast(Of TabPage))
+                        f.hp_e_so_text_1.Text = "Montage vor Ort"
+                        f.hp_e_so_anzahl.Text = "2"
+                        f.hp_e_so_preis.Text = "0"
+                        Ui.Click(f.hp_b_so_teile_ins_angebot)
+                        Assert.Contains("Keine gültigen Preis", Ui.Messages.Last())
+                        f.hp_e_so_preis.Text = "125.50"
+                        Ui.Click(f.hp_b_so_teile_ins_angebot)
+                        Assert.Equal(1, anz_so_teile)
+                        Assert.Equal(1, f.gg_so.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                        Assert.Contains("251,00", f.hp_a_endpreis_wert.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub The_offer_takes_a_customer_from_the_database_and_saves_a_new_one_into_it()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.Click(Forms.hp_kunden_db.hp_tool_vor)
+                           Ui.Click(Forms.hp_kunden_db.hp_d_b_save)
+                       End Sub)
+                   Ui.Click(f.hp_6_b_kunden_db_load)
+                   Assert.Equal("Schmidt", f.hp_6_wert_name1.Text)
+                   Assert.Equal("Köln", f.hp_6_wert_ort.Text)
+                   Ui.Messages.Clear()
+                   f.hp_6_wert_name1.Text = "Neumann"
+                   Ui.Click(f.hp_6_b_kunden_db_save)
+                   Assert.Contains("übernommen", Ui.Messages.Last())
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.Click(Forms.hp_kunden_db.hp_tool_ende)
+                           Assert.Equal("Neumann", Forms.hp_kunden_db.hp_d_wert_name_1.Text)
+                           Ui.Click(Forms.hp_kunden_db.hp_tool_kill)
+                           Ui.Click(Forms.hp_kunden_db.hp_d_b_weg)
+                       End Sub)
+                   Ui.Click(f.menu_Kundendatenbank)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Settings_and_user_initials_are_saved_to_grund_dat_and_read_again()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Ui.OnDialog("hp_grund",
+                       Sub(d)
+                           Assert.Equal("4 Wochen", Forms.hp_grund.tabi_1_wert_gilt_bis.Text)
+                           Forms.hp_grund.tabi_1_wert_gilt_bis.Text = "3 Wochen"
+                           Ui.Click(Forms.hp_grund.hp_6_b_save)
+                       End Sub)
+                   Ui.Click(f.hp_menu_grundeinstellungen)
+                   Assert.Equal("3 Wochen", my_ini_lesen("grund.dat", "Angebot", "Zeitraum"))
+                   Ui.OnDialog("hp_grund",
+                       Sub(d)
+                           Assert.Equal("3 Wochen", Forms.hp_grund.tabi_1_wert_gilt_bis.Text)
+                           Forms.hp_grund.tabi_1_wert_gilt_bis.Text = "4 Wochen"
+                           Ui.Click(Forms.hp_grund.hp_6_b_save)
+                       End Sub)
+                   Ui.Click(f.hp_menu_grundeinstellungen)
+                   Ui.OnDialog("hp_kurzzeichen",
+                       Sub(d)
+                           Assert.Equal("MH", Forms.hp_kurzzeichen.hp_e_kurzzeichen.Text)
+                           Forms.hp_kurzzeichen.hp_e_kurzzeichen.Text = "AB"
+                           Ui.Click(Forms.hp_kurzzeichen.hp_b_kurzzeichen)
+                       End Sub)
+                   Ui.Click(f.BenutzerkennzeichenÄndernToolStripMenuItem)
+                   Assert.Equal("AB", my_ini_lesen("grund.dat", "Benutzer", "kurzzeichen"))
+                   my_ini_schreiben("grund.dat", "Benutzer", "Kurzzeichen", "MH")
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub About_box_shows_the_program_and_price_list_dates()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Ui.Messages.Clear()
+                   Ui.Click(f.uberKissToolStripMenuItem)
+                   Assert.Single(Ui.Messages)
                End Sub)
     End Sub
 

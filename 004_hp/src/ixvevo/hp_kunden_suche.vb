@@ -12,7 +12,7 @@ Public Class hp_kunden_suche
 
     Private Sub hp_ds_b_weg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         hp_kunden_db.Enabled = True
-        Dispose()
+        Close()
     End Sub
 
     Private Sub hp_ds_b_suche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_ds_b_suche.Click
