@@ -292,6 +292,31 @@ Public Class LuftTests
     End Sub
 
     <Fact>
+    Public Sub Start_asks_for_the_user_initials_when_grund_dat_has_none()
+        my_ini_schreiben(Path.Combine(Application.StartupPath, "grund.dat"), "Benutzer", "kurzzeichen", "")
+        Ui.Run(Sub()
+                   Ui.OnDialog("hp_kurzzeichen",
+                       Sub(d)
+                           Forms.hp_kurzzeichen.hp_e_kurzzeichen.Text = "MH"
+                           Ui.Click(Forms.hp_kurzzeichen.hp_b_kurzzeichen)
+                       End Sub)
+                   Main()
+               End Sub)
+        Assert.Equal("MH", my_ini_lesen(Path.Combine(Application.StartupPath, "grund.dat"), "Benutzer", "kurzzeichen"))
+    End Sub
+
+    <Fact>
+    Public Sub Test_fill_sets_sample_house_data()
+        IO.File.WriteAllText(Path.Combine(Application.StartupPath, "pukpuk.test"), "")
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Assert.Equal("150", f.hp_e_haus_qm.Text)
+                   Assert.Equal(1, f.hp_l_systemauswahl.SelectedIndex)
+               End Sub)
+        IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
+    End Sub
+
+    <Fact>
     Public Sub Start_shows_the_main_form_and_the_price_list_age_message()
         Ui.Run(Sub()
                    Dim f = Main()
