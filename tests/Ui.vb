@@ -84,6 +84,24 @@ Public Module Ui
         target.GetType().GetMethod(method, Hidden, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub
 
+    ' Runs a test body that prints to the stand-in PDF printer and gives the text of the PDF that
+    ' lands in ~/PDF (Nothing when none comes).
+    Public Function PrintedText(ByVal body As Action) As String
+        Dim folder = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
+        Run(body)
+        For i = 1 To 60
+            If IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder).Length > before Then
+                Threading.Thread.Sleep(1000)
+                Dim pdf = IO.Directory.GetFiles(folder).OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last()
+                Dim reader = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Return reader.StandardOutput.ReadToEnd()
+            End If
+            Threading.Thread.Sleep(500)
+        Next
+        Return Nothing
+    End Function
+
     ' A click as the user makes it: the control's own OnClick, which raises Click, also on a hidden form.
     Public Sub Click(ByVal target As Object)
         target.GetType().GetMethod("OnClick", Hidden, Nothing, {GetType(EventArgs)}, Nothing).Invoke(target, {EventArgs.Empty})

@@ -38,6 +38,98 @@ Public Class KissTests
     End Function
 
     <Fact>
+    Public Sub A_loaded_shaft_offer_leads_back_to_the_shaft_calculation()
+        Dim file = Path.Combine(Path.GetTempPath(), "kiss-schacht.ang")
+        IO.File.Delete(file)
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                   Ui.FileName = file
+                   Ui.Click(Forms.hp_6.AngebotSpeichernToolStripMenuItem)
+                   my_ini_schreiben(file, "Angebotsdaten", "Bauart", "schacht")
+                   Ui.Click(Forms.hp_1.AngebotLadenToolStripMenuItem)
+                   Ui.Click(Forms.hp_5.hp_5_b_weg)
+                   Assert.True(Forms.hp_schacht.Visible)
+                   Ui.Click(Forms.hp_schacht.hp_s_test)
+                   Ui.Click(Forms.hp_schacht.hp_s_b_berechnen)
+                   Assert.True(Forms.hp_5.Visible)
+                   ' The second roof entry (16° - 25°) takes the matching roof part.
+                   Assert.Equal(1.0, teile(Part("dach-16")).anzahl)
+                   Assert.Equal(0.0, teile(Part("dach-5")).anzahl)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Parts_list_shows_all_or_the_chosen_parts_their_picture_and_the_length_layout()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Dim f = Forms.hp_5
+                   Dim chosen = f.gg.Rows.Count
+                   Ui.Click(f.hp_5_b_auswahl)
+                   Assert.NotEqual(chosen, f.gg.Rows.Count)
+                   Ui.Click(f.hp_5_b_auswahl)
+                   Assert.Equal(chosen, f.gg.Rows.Count)
+                   f.gg.CurrentCell = f.gg.Rows(0).Cells(0)
+                   Assert.NotNull(f.bildbox.Image)
+                   ' In Profimodus the quantity is edited in the grid.
+                   Dim number = CStr(f.gg.Rows(0).Cells(0).Value)
+                   Ui.TypeIntoCell(f.gg, 0, 2, "7")
+                   Assert.Equal(7.0, teile(Enumerable.Range(1, anz_teile).First(Function(i) teile(i).artikel_nr = number)).anzahl)
+                   Ui.OnDialog("aufbau", Sub(d) d.Close())
+                   Ui.Click(f.hp_5_b_lang)
+                   Assert.True(Forms.aufbau.gg.Rows.Count > 0)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Settings_are_saved_to_grund_dat_and_read_again()
+        Ui.Run(Sub()
+                   Start()
+                   Ui.OnDialog("hp_grund",
+                       Sub(d)
+                           Forms.hp_grund.tabi_1_wert_gilt_bis.Text = "2 Wochen"
+                           Ui.Click(Forms.hp_grund.hp_6_b_save)
+                       End Sub)
+                   Ui.Click(Forms.hp_1.hp_menu_grundeinstellungen)
+                   Assert.Equal("2 Wochen", my_ini_lesen("grund.dat", "angebot", "zeitraum"))
+                   Ui.OnDialog("hp_grund",
+                       Sub(d)
+                           Assert.Equal("2 Wochen", Forms.hp_grund.tabi_1_wert_gilt_bis.Text)
+                           Forms.hp_grund.tabi_1_wert_gilt_bis.Text = "4 Wochen"
+                           Ui.Click(Forms.hp_grund.hp_6_b_save)
+                       End Sub)
+                   Ui.Click(Forms.hp_1.hp_menu_grundeinstellungen)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub About_shows_the_dates_and_back_buttons_return_through_the_wizard()
+        Ui.Run(Sub()
+                   Start()
+                   Ui.Click(Forms.hp_1.uberKissToolStripMenuItem)
+                   Assert.Single(Ui.Messages)
+                   Assert.DoesNotContain("1601", Ui.Messages(0))
+                   Ui.Click(Forms.hp_1.hp_1_b_dw)
+                   Ui.Click(Forms.hp_2.hp_2_back_b)
+                   Assert.True(Forms.hp_1.Visible)
+                   Assert.False(Forms.hp_2.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub The_offer_prints_as_a_PDF()
+        Dim text = Ui.PrintedText(
+            Sub()
+                DoubleWalled("2.50")
+                Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                Ui.OnDialog("hp_druck", Sub(d) Ui.Click(Forms.hp_druck.hp_druck_drucken))
+                Ui.Click(Forms.hp_6.hp_6_b_drucken)
+            End Sub)
+        Assert.Contains("Muster Haustechnik GmbH", text)
+        Assert.Contains("4 Wochen", text)
+    End Sub
+
+    <Fact>
     Public Sub Start_shows_the_splash_and_then_the_choice_of_construction()
         Ui.Run(Sub()
                    Start()

@@ -146,29 +146,17 @@ Public Class LuftTests
     ' The short printout, printed through the PDF printer, carries the sender and the offer's terms.
     <Fact>
     Public Sub The_short_printout_prints_as_a_PDF()
-        Dim folder = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before = If(IO.Directory.Exists(folder), IO.Directory.GetFiles(folder).Length, 0)
-        Ui.Run(Sub()
-                   Dim f = House(0)
-                   Ui.Click(f.hp_b_berechnen)
-                   Ui.OnDialog("hp_druck",
-                       Sub(d)
-                           Forms.hp_druck.hp_d_Ausdruck_kurz.Checked = True
-                           Ui.Click(Forms.hp_druck.hp_druck_drucken)
-                       End Sub)
-                   Ui.Click(f.hp_6_b_drucken)
-               End Sub)
-        Dim pdf As String = Nothing
-        For i = 1 To 60
-            If IO.Directory.Exists(folder) AndAlso IO.Directory.GetFiles(folder).Length > before Then
-                pdf = IO.Directory.GetFiles(folder).OrderBy(Function(x) IO.File.GetLastWriteTime(x)).Last()
-                Threading.Thread.Sleep(1000)
-                Exit For
-            End If
-            Threading.Thread.Sleep(500)
-        Next
-        Assert.NotNull(pdf)
-        Dim text = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("pdftotext", """" & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Dim text = Ui.PrintedText(
+            Sub()
+                Dim f = House(0)
+                Ui.Click(f.hp_b_berechnen)
+                Ui.OnDialog("hp_druck",
+                    Sub(d)
+                        Forms.hp_druck.hp_d_Ausdruck_kurz.Checked = True
+                        Ui.Click(Forms.hp_druck.hp_druck_drucken)
+                    End Sub)
+                Ui.Click(f.hp_6_b_drucken)
+            End Sub)
         Assert.Contains("Muster Haustechnik GmbH", text)
         Assert.Contains("Die Gültigkeit des Angebotes beträgt 4 Wochen", text)
     End Sub

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports hp
 Imports ixvevo
 
@@ -199,16 +198,16 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub The_offer_prints_its_pages_with_the_parts_and_totals()
-        Ui.Run(Sub()
-                   Dim f = WithParts()
-                   Ui.TypeIntoCell(f.ItemGrid, 0, 2, "2")
-                   Dim pages = 0
-                   AddHandler f.PrintDocument1.EndPrint, Sub(s, e) pages = CType(f.PrintDocument1.PrintController, PreviewPrintController).GetPreviewPageInfo().Length
-                   f.PrintDocument1.PrintController = New PreviewPrintController()
-                   f.PrintDocument1.Print()
-                   Assert.True(pages >= 1)
-               End Sub)
+    Public Sub The_offer_prints_as_a_PDF_with_the_customer_and_parts()
+        Dim text = Ui.PrintedText(
+            Sub()
+                Dim f = WithParts()
+                Ui.TypeIntoCell(f.ItemGrid, 0, 2, "2")
+                f.hp_e_r_name1.Text = "Weber"
+                Ui.Click(f.hp_b_drucken)
+            End Sub)
+        Assert.Contains("Weber", text)
+        Assert.Contains("Längenelement 1000 mm", text)
     End Sub
 
     <Fact>
