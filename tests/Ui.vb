@@ -11,6 +11,7 @@ Public Module Ui
     Public Answer As DialogResult
     Public FileName As String
     Private ReadOnly inDialog As New Dictionary(Of String, Action(Of Form))
+    Private dialogFailure As Exception
     Private Const Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     Public Sub Run(ByVal body As Action)
@@ -29,11 +30,13 @@ Public Module Ui
             End Sub)
         Messages.Clear()
         inDialog.Clear()
+        dialogFailure = Nothing
         Answer = DialogResult.Yes
         FileName = Nothing
         worker.SetApartmentState(ApartmentState.STA)
         worker.Start()
         worker.Join()
+        If failure Is Nothing Then failure = dialogFailure
         If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
     End Sub
 
@@ -62,7 +65,15 @@ Public Module Ui
                 ' Run from the dialog's message loop, not inside this tick, so that the message
                 ' boxes and dialogs it opens are answered too.
                 Dim dialog As Form = f
-                f.BeginInvoke(New MethodInvoker(Sub() action(dialog)))
+                f.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            action(dialog)
+                        Catch ex As Exception
+                            dialogFailure = ex
+                            dialog.Close()
+                        End Try
+                    End Sub))
             End If
         Next
     End Sub

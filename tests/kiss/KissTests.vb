@@ -130,6 +130,34 @@ Public Class KissTests
     End Sub
 
     <Fact>
+    Public Sub Offset_past_the_roof_with_optional_parts_takes_the_offset_length_and_the_chosen_parts()
+        IO.File.WriteAllText(Path.Combine(Application.StartupPath, "pukpuk.test"), "")
+        Ui.Run(Sub()
+                   Start()
+                   Ui.Click(Forms.hp_1.hp_1_b_dw)
+                   Ui.Click(Forms.hp_2.mit_versatz_b)
+                   Ui.Click(Forms.hp_3_c.hp_3_c_b_1)
+                   Ui.Raise(Forms.hp_4, "OnActivated", EventArgs.Empty)
+                   Ui.Click(Forms.hp_4.hp_4_test)
+                   Forms.hp_4.hp_4_l_versatz.SelectedIndex = 2
+                   Ui.OnDialog("hp_erse",
+                       Sub(d)
+                           Ui.Raise(d, "OnActivated", EventArgs.Empty)
+                           Forms.hp_erse.hp_erse_k_wand_500.Checked = True
+                           Forms.hp_erse.hp_erse_k_stutzen.Checked = True
+                           Forms.hp_erse.hp_erse_l_du_stutzen.SelectedIndex = 1
+                           Ui.Click(Forms.hp_erse.hp_erse_b_weiter)
+                       End Sub)
+                   Ui.Click(Forms.hp_4.hp_4_b_rechnen)
+                   Assert.True(Forms.hp_5.Visible)
+                   Assert.Equal(1.0, teile(Part("wand-500")).anzahl)
+                   Assert.Equal(1.0, teile(Enumerable.Range(1, anz_teile).First(Function(i) teile(i).my_code.StartsWith("stutzen-"))).anzahl)
+                   Assert.True(teile(Part("b-30")).anzahl > 0)
+               End Sub)
+        IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
+    End Sub
+
+    <Fact>
     Public Sub Start_shows_the_splash_and_then_the_choice_of_construction()
         Ui.Run(Sub()
                    Start()
