@@ -28,8 +28,8 @@ Public Class hp_kunden_suche
             len_f = Len(suchfeld)
             gefunden = False
             feld_index = hp_ds_l_suchliste.SelectedIndex
-            ' Row 0 is never searched; the loop runs from row 1 through the last row.
-            For i = 1 To hp_kunden_db.gg.Rows.Count - 1
+            ' The loop runs over every row, from the first through the last.
+            For i = 0 To hp_kunden_db.gg.Rows.Count - 1
                 Dim such_in_array As String
                 ' The list position picks the column, so the list order must match the column
                 ' order.

@@ -229,6 +229,14 @@ Public Class LuftTests
                    Assert.Contains("übernommen", Ui.Messages.Last())
                    Ui.OnDialog("hp_kunden_db",
                        Sub(d)
+                           ' The search finds the first customer too.
+                           Ui.OnDialog("hp_kunden_suche",
+                               Sub(s)
+                                   Forms.hp_kunden_suche.hp_ds_wert_suche.Text = "bauer"
+                                   Ui.Click(Forms.hp_kunden_suche.hp_ds_b_suche)
+                               End Sub)
+                           Ui.Click(Forms.hp_kunden_db.hp_tool_suche)
+                           Assert.Equal("Bauer", Forms.hp_kunden_db.hp_d_wert_name_1.Text)
                            Ui.Click(Forms.hp_kunden_db.hp_tool_ende)
                            Assert.Equal("Neumann", Forms.hp_kunden_db.hp_d_wert_name_1.Text)
                            Ui.Click(Forms.hp_kunden_db.hp_tool_kill)
