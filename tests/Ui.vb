@@ -7,7 +7,7 @@ Imports System.Threading
 Public Module Ui
     Public ReadOnly Messages As New List(Of String)
     ' How the next message box is answered, the path that the next file dialog is given (Nothing
-    ' cancels it), and what is done in a dialog of the program's once it shows.
+    ' cancels it), and what is done in a dialog (by form name or type name) once it shows.
     Public Answer As DialogResult
     Public FileName As String
     Private ReadOnly inDialog As New Dictionary(Of String, Action(Of Form))
@@ -59,9 +59,10 @@ Public Module Ui
                 Else
                     f.DialogResult = If(TypeOf owner Is FileDialog, DialogResult.Cancel, DialogResult.OK)
                 End If
-            ElseIf inDialog.ContainsKey(f.Name) Then
-                Dim action As Action(Of Form) = inDialog(f.Name)
-                inDialog.Remove(f.Name)
+            ElseIf inDialog.ContainsKey(f.Name) OrElse inDialog.ContainsKey(f.GetType().Name) Then
+                Dim key = If(inDialog.ContainsKey(f.Name), f.Name, f.GetType().Name)
+                Dim action As Action(Of Form) = inDialog(key)
+                inDialog.Remove(key)
                 ' Run from the dialog's message loop, not inside this tick, so that the message
                 ' boxes and dialogs it opens are answered too.
                 Dim dialog As Form = f

@@ -21,12 +21,14 @@ Public Class hp_druck
                 ' The chosen printer is copied to the document first; Print then raises PrintPage
                 ' once per page until a handler leaves HasMorePages False.
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+                PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController ' a preview leaves its own controller
                 PrintDocument1.Print()
             End If
         End If
         If hp_d_Ausdruck_kurz.Checked = True Then
             If PrintDialog1.ShowDialog = DialogResult.OK Then
                 PrintDocument_kurz.PrinterSettings = PrintDialog1.PrinterSettings
+                PrintDocument_kurz.PrintController = New Drawing.Printing.StandardPrintController ' a preview leaves its own controller
                 PrintDocument_kurz.Print()
             End If
         End If
@@ -97,6 +99,8 @@ Public Class hp_druck
     ''' call. It reads no module-level page state and does not store angebot_datum.
     ''' </summary>
     Private Sub PrintDocument_kurz_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument_kurz.PrintPage
+        ' Mono's printer Graphics takes page units (1/100 inch) as points: at 72 % the printed page fits.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not sender.PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         ' Kurzansicht
         Dim spalte(10) As Single
         Dim logo, abs_y, anz_zeilen, f_größe, absender, text As String
@@ -290,6 +294,8 @@ Public Class hp_druck
     ''' handlers reset them before Print or preview.
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Mono's printer Graphics takes page units (1/100 inch) as points: at 72 % the printed page fits.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not sender.PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         ' Programm abschnitt und variablen setzung
         Dim spalte(10) As Single
         Dim dim_4 As Object

@@ -20,6 +20,7 @@ Public Class hp_druck
             ' If the printer dialog is cancelled, nothing is printed and this form stays hidden.
             If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+                PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController ' a preview leaves its own controller
                 PrintDocument1.Print()
             End If
         End If
@@ -27,6 +28,7 @@ Public Class hp_druck
         If hp_d_Ausdruck_kurz.Checked = True Then
             If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 PrintDocument_kurz.PrinterSettings = PrintDialog1.PrinterSettings
+                PrintDocument_kurz.PrintController = New Drawing.Printing.StandardPrintController ' a preview leaves its own controller
                 PrintDocument_kurz.Print()
             End If
         End If
@@ -90,6 +92,8 @@ Public Class hp_druck
     ''' block is drawn unless the short option is checked.
     ''' </summary>
     Private Sub PrintDocument_kurz_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument_kurz.PrintPage
+        ' Mono's printer Graphics takes page units (1/100 inch) as points: at 72 % the printed page fits.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not sender.PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         Dim summe As Double
         Dim can_zeichnen As Integer
         Dim wert, wert1 As String
@@ -360,6 +364,8 @@ Public Class hp_druck
     End Sub
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Mono's printer Graphics takes page units (1/100 inch) as points: at 72 % the printed page fits.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not sender.PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         Dim summe_neu As Object
         Dim gleiche_seite As Object
         Dim tern_beginn As String

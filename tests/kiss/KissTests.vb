@@ -117,16 +117,22 @@ Public Class KissTests
     End Sub
 
     <Fact>
-    Public Sub The_offer_prints_as_a_PDF()
+    Public Sub The_offer_prints_after_a_preview_as_a_PDF_with_its_gross_total()
+        Dim total As String = Nothing
         Dim text = Ui.PrintedText(
             Sub()
                 DoubleWalled("2.50")
                 Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                total = Forms.hp_6.hp_6_summe_bruttoendpreis.Text
+                Ui.OnDialog("hp_druck", Sub(d) Ui.Click(Forms.hp_druck.hp_druck_vorschau))
+                Ui.OnDialog("PrintPreviewDialog", Sub(d) d.Close())
+                Ui.Click(Forms.hp_6.hp_6_b_drucken)
                 Ui.OnDialog("hp_druck", Sub(d) Ui.Click(Forms.hp_druck.hp_druck_drucken))
                 Ui.Click(Forms.hp_6.hp_6_b_drucken)
             End Sub)
         Assert.Contains("Muster Haustechnik GmbH", text)
         Assert.Contains("4 Wochen", text)
+        Assert.Contains(total, text)
     End Sub
 
     <Fact>

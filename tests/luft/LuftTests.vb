@@ -143,22 +143,30 @@ Public Class LuftTests
                End Sub)
     End Sub
 
-    ' The short printout, printed through the PDF printer, carries the sender and the offer's terms.
+    ' The short printout, previewed and then printed through the PDF printer, carries the sender,
+    ' the offer's terms and the gross total of the right-hand column.
     <Fact>
-    Public Sub The_short_printout_prints_as_a_PDF()
+    Public Sub The_short_printout_prints_after_a_preview_as_a_PDF()
+        Dim total As String = Nothing
         Dim text = Ui.PrintedText(
             Sub()
                 Dim f = House(0)
                 Ui.Click(f.hp_b_berechnen)
-                Ui.OnDialog("hp_druck",
-                    Sub(d)
-                        Forms.hp_druck.hp_d_Ausdruck_kurz.Checked = True
-                        Ui.Click(Forms.hp_druck.hp_druck_drucken)
-                    End Sub)
-                Ui.Click(f.hp_6_b_drucken)
+                total = f.hp_a_gesamtpreis_wert.Text
+                For Each button In {"hp_druck_vorschau", "hp_druck_drucken"}
+                    Dim name = button
+                    Ui.OnDialog("hp_druck",
+                        Sub(d)
+                            Forms.hp_druck.hp_d_Ausdruck_kurz.Checked = True
+                            Ui.Click(d.GetType().GetField("_" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d))
+                        End Sub)
+                    Ui.OnDialog("PrintPreviewDialog", Sub(d) d.Close())
+                    Ui.Click(f.hp_6_b_drucken)
+                Next
             End Sub)
         Assert.Contains("Muster Haustechnik GmbH", text)
         Assert.Contains("Die Gültigkeit des Angebotes beträgt 4 Wochen", text)
+        Assert.Contains(total, text)
     End Sub
 
     <Fact>

@@ -198,16 +198,22 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
-    Public Sub The_offer_prints_as_a_PDF_with_the_customer_and_parts()
+    Public Sub The_offer_prints_after_a_preview_as_a_PDF_with_the_customer_parts_and_gross_total()
+        Dim total As String = Nothing
         Dim text = Ui.PrintedText(
             Sub()
                 Dim f = WithParts()
                 Ui.TypeIntoCell(f.ItemGrid, 0, 2, "2")
                 f.hp_e_r_name1.Text = "Weber"
+                total = f.ges_preis_all.Text
+                Ui.OnDialog("PrintPreviewDialog", Sub(d) d.Close())
+                Ui.Click(f.hp_b_drucken_vorschau)
                 Ui.Click(f.hp_b_drucken)
             End Sub)
         Assert.Contains("Weber", text)
         Assert.Contains("Längenelement 1000 mm", text)
+        Assert.Contains(total, text)
+        Assert.Contains("67,90 €", text)          ' unit price, right-hand side of the parts list
     End Sub
 
     <Fact>

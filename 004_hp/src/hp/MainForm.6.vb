@@ -10,6 +10,8 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, _
     ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Mono's printer Graphics takes page units (1/100 inch) as points: at 72 % the printed page fits.
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso Not sender.PrintController.IsPreview Then e.Graphics.ScaleTransform(0.72F, 0.72F)
 
         ' Wir müssen denken als würden wir auf ein Stück Papier schreiben!
 

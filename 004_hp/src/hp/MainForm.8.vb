@@ -69,6 +69,7 @@ Partial Public Class MainForm
         If result = DialogResult.OK Then
 
             PrintDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            PrintDocument1.PrintController = New Drawing.Printing.StandardPrintController ' a preview leaves its own controller
             PrintDocument1.Print()
 
         End If
