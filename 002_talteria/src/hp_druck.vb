@@ -10,7 +10,7 @@ Public Class hp_druck
     ''' mid-list or at the notes page. Cancelling the dialog prints nothing.
     ''' </summary>
     Private Sub hp_druck_drucken_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_druck_drucken.Click
-        Me.Visible = False
+        Me.Close()
         abschnitt_summe = 0
         abschnitt_wert = 0
         abschnitt_drucken = 1
@@ -40,7 +40,7 @@ Public Class hp_druck
     ''' </summary>
     Private Sub hp_druck_vorschau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_druck_vorschau.Click
 
-        Me.Visible = False
+        Me.Close()
         ' Create a PrintPreviewDialog to show the PrintPreviewControl.
         Dim pvDialog As New PrintPreviewDialog
         Dim pvToolBar As ToolStrip

@@ -29,11 +29,11 @@ Public Class hp_grech
         If hp_gr_k_schall.Checked = True Then alternative.schall = "ja"
 
         form_bewegen = "weiter"
-        Me.Visible = False
+        Me.Close()
     End Sub
 
     Private Sub hp_gr_b_weg_Click(sender As System.Object, e As System.EventArgs) Handles hp_gr_b_weg.Click
         form_bewegen = "abbruch"
-        Me.Visible = False
+        Me.Close()
     End Sub
 End Class

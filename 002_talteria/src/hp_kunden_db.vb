@@ -250,7 +250,7 @@ Public Class hp_kunden_db
                 hp.Enabled = True
                 hp.Enabled = True
 
-                Me.Visible = False
+                Me.Close()
             Else
                 Call gitter_laden()
             End If
@@ -354,7 +354,7 @@ Public Class hp_kunden_db
             daten_lesen(satz_nr)
         Else
             hp.Enabled = True
-            Me.Visible = False
+            Me.Close()
         End If
     End Sub
 

@@ -13,7 +13,7 @@ Public Class hp_erse
 
     Private Sub hp_erse_b_weg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_erse_b_weg.Click
 
-        Me.Visible = False
+        Me.Close()
 
 
         ' Going back clears every stored choice, so the next Activated shows nothing checked.
@@ -282,7 +282,7 @@ Public Class hp_erse
 
         End If
 
-        Me.Visible = False
+        Me.Close()
         erse.control = "weiter"
 
     End Sub

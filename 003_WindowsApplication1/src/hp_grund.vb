@@ -458,6 +458,7 @@ Public Class hp_grund
         hp_5.Enabled = True
         hp_6.Enabled = True
         hp_schacht.Enabled = True
+        hp_ew.Enabled = True
 
         ' The form is hidden, not closed. The instance, its captured layout and its field contents
         ' survive until it is shown again.
@@ -586,6 +587,7 @@ Public Class hp_grund
         hp_5.Enabled = True
         hp_6.Enabled = True
         hp_schacht.Enabled = True
+        hp_ew.Enabled = True
 
         Me.Visible = False
 

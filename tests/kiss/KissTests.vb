@@ -185,6 +185,22 @@ Public Class KissTests
                End Sub)
     End Sub
 
+    ' Back from the parts list, the wizard's height form takes new heights and calculates again.
+    <Fact>
+    Public Sub A_second_calculation_after_going_back_from_the_parts_list_gives_the_new_parts()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Dim first = teile(Part("l-100")).anzahl
+                   Ui.Click(Forms.hp_5.hp_5_b_weg)
+                   Assert.True(Forms.hp_4.Visible)
+                   Forms.hp_4.hp_4_wert_h1.Text = "6.10"
+                   Ui.OnDialog("hp_erse", Sub(d) Ui.Click(Forms.hp_erse.hp_erse_b_weiter))
+                   Forms.hp_4.hp_4_b_rechnen.PerformClick()     ' as a user's click: only on an enabled form
+                   Assert.True(Forms.hp_5.Visible)
+                   Assert.True(teile(Part("l-100")).anzahl < first)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Three_metres_above_the_roof_asks_for_a_bracing_and_adds_it()
         Ui.Run(Sub()
@@ -257,6 +273,7 @@ Public Class KissTests
                        End Sub)
                    Ui.Click(Forms.hp_6.hp_6_b_kunden_db)
                    Assert.Equal("Schmidt", Forms.hp_6.hp_6_wert_name1.Text)
+                   Assert.True(Forms.hp_5.Enabled)              ' the way back through the wizard stays usable
                End Sub)
     End Sub
 

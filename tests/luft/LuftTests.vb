@@ -79,6 +79,7 @@ Public Class LuftTests
                         Ui.Click(f.hp_b_berechnen)
                         Assert.Equal(1.0, teile(Part("200EHR")).anzahl)
                         Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
+                        Assert.True(f.Enabled)                  ' the offer goes on after the dialog
                     End Sub)
     End Sub
 
@@ -162,6 +163,7 @@ Public Class LuftTests
                         End Sub)
                     Ui.OnDialog("PrintPreviewDialog", Sub(d) d.Close())
                     Ui.Click(f.hp_6_b_drucken)
+                    Assert.True(f.Enabled)
                 Next
             End Sub)
         Assert.Contains("Muster Haustechnik GmbH", text)
