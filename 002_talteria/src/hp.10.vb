@@ -243,9 +243,8 @@ Partial Public Class hp
         If Val(hp_e_rabatt.Text) > rabatt_max Or Val(hp_e_rabatt.Text) > 90 Then
             hinweis = "Der angebenene Rabatt überschreiten den max. Rabatt." & Chr(13) & "Die Eingabe wird gelöscht."
             MsgBox(hinweis, MsgBoxStyle.Exclamation, "Hinweis")
-            ' A rejected value is cleared and the price is not recalculated.
+            ' A rejected value is cleared, and the price is worked out without it.
             hp_e_rabatt.Text = ""
-            Exit Sub
         End If
         preis_rechnen()
     End Sub

@@ -138,7 +138,7 @@ abc:
         hp_e_so_text_3.Text = so_teile(edit_teil_nr).bezeichnung_3
         hp_e_so_text_4.Text = so_teile(edit_teil_nr).bezeichnung_4
         hp_e_so_text_5.Text = so_teile(edit_teil_nr).bezeichnung_5
-        hp_e_so_preis.Text = so_teile(edit_teil_nr).e_preis
+        hp_e_so_preis.Text = Trim(Str(so_teile(edit_teil_nr).e_preis))   ' with a point, as Val reads it back
         hp_e_so_anzahl.Text = so_teile(edit_teil_nr).anzahl
 
     End Sub

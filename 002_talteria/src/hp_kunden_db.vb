@@ -130,6 +130,7 @@ Public Class hp_kunden_db
 #Region " Eigentliches lesen einer Zeile "
 
     Sub daten_lesen(ByVal satz_nr As Double)
+        Me.satz_nr = satz_nr                   ' the shown record is the form's position, also for the search
         neuer_datensatz = False
         ' With no rows loaded, there is no grid row to read, so only these fields are blanked.
         If max_satz_nr <= 0 Then
@@ -253,6 +254,9 @@ Public Class hp_kunden_db
                 Me.Close()
             Else
                 Call gitter_laden()
+                ' A new customer is the last row; the saved row is shown, which ends new-record mode.
+                If neuer_datensatz = True Then satz_nr = max_satz_nr
+                daten_lesen(satz_nr)
             End If
 
             hp_tool_neu.Enabled = True

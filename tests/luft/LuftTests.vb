@@ -256,6 +256,79 @@ Public Class LuftTests
                End Sub)
     End Sub
 
+    ' Neu and Speichern: the saved customer is shown with its own key, a second save updates it,
+    ' and Abbrechen then closes the database.
+    <Fact>
+    Public Sub A_new_customer_saved_in_the_database_is_shown_and_kept_once()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Dim k = Forms.hp_kunden_db
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.Click(k.hp_tool_neu)
+                           k.hp_d_wert_name_1.Text = "Lorenz"
+                           Ui.Click(k.hp_d_b_save)
+                           Assert.Equal(CStr(k.gg.Rows(k.gg.Rows.Count - 1).Cells(9).Value), k.hp_d_wert_auto_nr.Text)
+                           k.hp_d_wert_ort.Text = "Bonn"
+                           Ui.Click(k.hp_d_b_save)
+                           Assert.Equal(1, k.gg.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(0).Value) = "Lorenz"))
+                           Ui.Click(k.hp_d_b_weg)
+                           Assert.False(k.Visible)
+                       End Sub)
+                   Ui.Click(f.menu_Kundendatenbank)
+                   ' The database as it was for the other tests.
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.Click(k.hp_tool_ende)
+                           If k.hp_d_wert_name_1.Text = "Lorenz" Then Ui.Click(k.hp_tool_kill)
+                           d.Close()
+                       End Sub)
+                   Ui.Click(f.menu_Kundendatenbank)
+               End Sub)
+    End Sub
+
+    ' Back and forth go on from the customer that the search found.
+    <Fact>
+    Public Sub After_a_search_hit_back_goes_on_from_the_customer_found()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Dim k = Forms.hp_kunden_db
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.OnDialog("hp_kunden_suche",
+                               Sub(s)
+                                   Forms.hp_kunden_suche.hp_ds_wert_suche.Text = "weber"
+                                   Ui.Click(Forms.hp_kunden_suche.hp_ds_b_suche)
+                               End Sub)
+                           Ui.Click(k.hp_tool_suche)
+                           Ui.Click(k.hp_tool_back)
+                           Assert.Equal("Schmidt", k.hp_d_wert_name_1.Text)
+                           d.Close()
+                       End Sub)
+                   Ui.Click(f.menu_Kundendatenbank)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub An_edited_special_part_keeps_the_cents_of_its_price()
+        InProfiMode(Sub()
+                        Dim f = Main()
+                        Ui.Click(f.hp_menu_lv_erstellen)
+                        f.hp_e_so_text_1.Text = "Montage vor Ort"
+                        f.hp_e_so_anzahl.Text = "2"
+                        f.hp_e_so_preis.Text = "120.50"
+                        Ui.Click(f.hp_b_so_teile_ins_angebot)
+                        Dim n = anz_so_teile
+                        f.gg_so.CurrentCell = f.gg_so.Rows(n - 1).Cells(0)
+                        Ui.Raise(f.gg_so, "OnDoubleClick", EventArgs.Empty)
+                        f.hp_e_so_anzahl.Text = "3"
+                        Ui.Click(f.hp_b_so_teile_ins_angebot)
+                        Assert.Equal(n, anz_so_teile)
+                        Assert.Equal(3.0, so_teile(n).anzahl)
+                        Assert.Equal(120.5, so_teile(n).e_preis)
+                    End Sub)
+    End Sub
+
     <Fact>
     Public Sub Settings_and_user_initials_are_saved_to_grund_dat_and_read_again()
         Ui.Run(Sub()
@@ -380,20 +453,26 @@ Public Class LuftTests
                End Sub)
     End Sub
 
+    ' A discount above the maximum, worked into the prices by Enter, is refused on leaving the
+    ' field and taken out of the prices again.
     <Fact>
     Public Sub Discount_is_refused_above_the_maximum_from_the_settings()
         Ui.Run(Sub()
-                   Dim f = Main()
                    my_ini_schreiben("grund.dat", "rabatt", "Rabatt_luft", "15")
+                   Dim f = House(0)
+                   Ui.Click(f.hp_b_berechnen)
                    Ui.Messages.Clear()
                    f.hp_e_rabatt.Text = "10"
                    Ui.Raise(f.hp_e_rabatt, "OnLostFocus", EventArgs.Empty)
                    Assert.Empty(Ui.Messages)
                    Assert.Equal("10", f.hp_e_rabatt.Text)
                    f.hp_e_rabatt.Text = "20"
+                   Ui.Raise(f.hp_e_rabatt, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
                    Ui.Raise(f.hp_e_rabatt, "OnLostFocus", EventArgs.Empty)
                    Assert.Contains("max. Rabatt", Ui.Messages(0))
                    Assert.Equal("", f.hp_e_rabatt.Text)
+                   Assert.Equal(Format(0, "c"), f.hp_a_rabatt_wert.Text)
+                   Assert.Equal(f.hp_a_listenpreis_wert.Text, f.hp_a_endpreis_wert.Text)
                    my_ini_schreiben("grund.dat", "rabatt", "Rabatt_luft", "0")
                End Sub)
     End Sub
