@@ -287,8 +287,8 @@ Public Class hp_1
 
     ''' <summary>
     ''' This copies state and bounds from the form named by form_bewegen, so this window reappears
-    ''' where the previous one was. It also runs when this form is hidden; "vor" matches no branch,
-    ''' so hiding leaves the bounds as they are.
+    ''' where the previous one was, and clears the discounts of hp_6. It also runs when this form is
+    ''' hidden; "vor" matches no branch, so hiding leaves the bounds and the discounts as they are.
     ''' </summary>
     Private Sub hp_1_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If form_bewegen = "von_hp_2" Then
@@ -323,6 +323,7 @@ Public Class hp_1
             Me.Width = kiss_start.Width
         End If
 
+        If Me.Visible = False Then Exit Sub
         hp_6.hp_6_rabatt_dw.Text = ""
         hp_6.hp_6_rabatt_ew.Text = ""
         hp_6.hp_6_rabatt_schacht.Text = ""

@@ -69,9 +69,9 @@ Public Class hp_erse
         For k = 1 To anz_teile
             If InStr(teile(k).my_code, "erse") > 0 Then
                 suche = (my_Right(teile(k).my_code, 3)) & " mm"
-                If suche > akt_durchmesser Then
-                    ' The item text layout is parsed back by fixed positions in
-                    ' hp_erse_b_weiter_Click, so keep its wording and spacing unchanged.
+                If Val(suche) > Val(akt_durchmesser) Then
+                    ' The item text is parsed back in hp_erse_b_weiter_Click by its wording, so
+                    ' keep "von " and " auf " before the two diameters.
                     suche = "Erweiterung von " & akt_durchmesser & " auf " & suche
                     hp_erse_l_wahl.Items.Add(suche)
                 Else
@@ -237,11 +237,11 @@ Public Class hp_erse
 
             hilf = hp_erse_l_wahl.Text
             ' Both prefixes "Erweiterung von " and "Reduzierung von " are 16 characters long, so
-            ' the first diameter starts at position 17. Position 28 only hits the second diameter
-            ' when akt_durchmesser is six characters, e.g. "Erweiterung von 150 mm auf 180 mm"
-            ' gives "erse-150-180".
-            hilf1 = Mid(hilf, 17, 3)
-            code = Mid(hilf, 28, 3)
+            ' the first diameter starts at position 17; the second follows " auf ". Both are
+            ' padded to three digits as in the part codes, e.g. "Erweiterung von 80 mm auf 100 mm"
+            ' gives "erse-080-100".
+            hilf1 = Format(Val(Mid(hilf, 17)), "000")
+            code = Format(Val(Mid(hilf, InStr(hilf, " auf ") + 5)), "000")
             code = "erse-" & hilf1 & "-" & code
             For k = 1 To anz_teile
                 If teile(k).my_code = code Then

@@ -227,19 +227,28 @@ Public Class KissTests
                End Sub)
     End Sub
 
+    ' The test fill's 80 mm liner, widened to 100 mm in hp_erse.
     <Fact>
-    Public Sub Single_walled_liner_calculation_gives_a_parts_list()
+    Public Sub Single_walled_liner_calculation_gives_a_parts_list_with_the_chosen_widening()
         IO.File.WriteAllText(Path.Combine(Application.StartupPath, "pukpuk.test"), "")
         Ui.Run(Sub()
                    Start()
                    Ui.Click(Forms.hp_1.hp_1_b_ew)
                    Ui.Raise(Forms.hp_ew, "OnActivated", EventArgs.Empty)
                    Ui.Click(Forms.hp_ew.test_button)
-                   Ui.OnDialog("hp_erse", Sub(d) Ui.Click(Forms.hp_erse.hp_erse_b_weiter))
+                   Assert.Equal("80 mm", Forms.hp_ew.hp_ew_l_du.Text)
+                   Ui.OnDialog("hp_erse",
+                       Sub(d)
+                           Ui.Raise(d, "OnActivated", EventArgs.Empty)
+                           Forms.hp_erse.hp_erse_k_wahl.Checked = True
+                           Forms.hp_erse.hp_erse_l_wahl.SelectedItem = "Erweiterung von 80 mm auf 100 mm"
+                           Ui.Click(Forms.hp_erse.hp_erse_b_weiter)
+                       End Sub)
                    Ui.Click(Forms.hp_ew.hp_ew_b_rechnen)
                    Assert.True(Forms.hp_5.Visible)
                    Assert.True(anz_teile > 0)
                    Assert.True(teile(Part("ka")).anzahl > 0)
+                   Assert.Equal(1.0, teile(Part("erse-080-100")).anzahl)
                End Sub)
         IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
     End Sub
@@ -278,23 +287,34 @@ Public Class KissTests
     End Sub
 
     <Fact>
-    Public Sub A_saved_offer_loads_back_with_its_parts_and_discount_codes()
+    Public Sub A_saved_offer_loads_back_with_its_parts_discounts_and_discount_codes()
         Dim file = Path.Combine(Path.GetTempPath(), "kiss-test.ang")
         IO.File.Delete(file)
         Ui.Run(Sub()
                    DoubleWalled("2.50")
                    Forms.hp_5.hp_5_l_system.SelectedIndex = 1
                    Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                   Dim f = Forms.hp_6
+                   f.hp_6_rabatt_dw.Text = "12"
+                   Ui.Raise(f.hp_6_rabatt_dw, "OnLostFocus", EventArgs.Empty)
+                   Dim total = f.hp_6_summe_bruttoendpreis.Text
                    Dim count = anz_teile
                    Dim code = teile(1).rabatt_code
                    Ui.FileName = file
-                   Ui.Click(Forms.hp_6.AngebotSpeichernToolStripMenuItem)
+                   Ui.Click(f.AngebotSpeichernToolStripMenuItem)
                    Assert.Equal(Forms.hp_5.hp_5_l_system.Text, my_ini_lesen(file, "Angebotsdaten", "akt_system"))
                    anz_teile = 0
+                   ' Loaded from the start form, as the user sees it.
+                   f.Visible = False
+                   Forms.hp_1.Visible = True
+                   Assert.Equal("", f.hp_6_rabatt_dw.Text)
                    Ui.Click(Forms.hp_1.AngebotLadenToolStripMenuItem)
                    Assert.Equal(count, anz_teile)
                    Assert.Equal(code, teile(1).rabatt_code)
                    Assert.True(Forms.hp_5.Visible)
+                   Ui.Click(Forms.hp_5.hp_5_b_weiter)
+                   Assert.Equal("12", f.hp_6_rabatt_dw.Text)
+                   Assert.Equal(total, f.hp_6_summe_bruttoendpreis.Text)
                End Sub)
     End Sub
 End Class
