@@ -19,6 +19,14 @@ Public Class MainFormTests
         Return f
     End Function
 
+    ' System 1 at 080 mm for the connecting pipe too.
+    Private Shared Function WithPipeParts() As MainForm
+        Dim f = WithParts()
+        f.hp_l_system_v.SelectedIndex = 1
+        f.SecondaryDiameterList.SelectedIndex = 1
+        Return f
+    End Function
+
     <Fact>
     Public Sub Start_shows_the_menu_both_parts_tabs_and_an_empty_price_block()
         Ui.Run(Sub()
@@ -67,6 +75,45 @@ Public Class MainFormTests
                    Assert.Equal("161,60 €", f.ges_preis_all.Text)
                    Ui.TypeIntoCell(f.ItemGrid, 1, 2, "x1")     ' only digits are taken
                    Assert.Contains("Ungültige Eingabe", Ui.Messages)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub An_emptied_quantity_takes_the_part_out_of_the_totals_in_both_lists()
+        Ui.Run(Sub()
+                   Dim f = WithPipeParts()
+                   Ui.TypeIntoCell(f.ItemGrid, 0, 2, "2")
+                   Ui.TypeIntoCell(f.VariantGrid, 0, 2, "2")
+                   Ui.TypeIntoCell(f.ItemGrid, 0, 2, "")
+                   Ui.TypeIntoCell(f.VariantGrid, 0, 2, "")
+                   Assert.Equal(0.0, CDbl(f.ItemGrid.Rows(0).Cells(2).Value))
+                   Assert.Equal("0,00 €", f.hp_a_wert_listenpreis.Text)
+                   Assert.Equal("0,00 €", f.hp_a_wert_listenpreis_v.Text)
+               End Sub)
+    End Sub
+
+    ' A system chosen in either list resets its diameter list without the invalid-diameter message.
+    <Fact>
+    Public Sub Choosing_a_system_asks_for_a_diameter_without_an_error()
+        Ui.Run(Sub()
+                   Dim f = WithPipeParts()
+                   Assert.DoesNotContain("Bitte wählen Sie ein gültigen Durchmesser aus ", Ui.Messages)
+                   Assert.Equal(1, f.DiameterComboBox.SelectedIndex)
+                   Assert.Equal(1, f.SecondaryDiameterList.SelectedIndex)
+               End Sub)
+    End Sub
+
+    ' After a cancelled load the placeholder diameter is refused as before.
+    <Fact>
+    Public Sub A_cancelled_offer_load_leaves_the_diameter_check_in_force()
+        Ui.Run(Sub()
+                   Dim f = WithParts()
+                   Ui.FileName = Nothing
+                   Ui.Click(f.AngebotLadenToolStripMenuItem)
+                   Ui.Messages.Clear()
+                   f.DiameterComboBox.SelectedIndex = 0
+                   Assert.Equal("Bitte wählen Sie ein gültigen Durchmesser aus ", Ui.Messages.Single())
+                   Assert.Equal("080 mm", f.DiameterComboBox.Text)
                End Sub)
     End Sub
 
@@ -150,10 +197,12 @@ Public Class MainFormTests
         Dim file = Path.Combine(Path.GetTempPath(), "rennelia-test.ang")
         IO.File.Delete(file)
         Ui.Run(Sub()
-                   Dim f = WithParts()
+                   Dim f = WithPipeParts()
                    f.hp_e_r_name1.Text = "Weber"
                    Ui.TypeIntoCell(f.ItemGrid, 2, 2, "3")
+                   Ui.TypeIntoCell(f.VariantGrid, 0, 2, "1")
                    f.hp_e_rabatt.Text = "5"
+                   f.hp_e_rabatt_v.Text = "20"
                    f.hp_e_bauvorhaben.Text = "Neubau Weber"
                    f.hp_e_anmerkungen_1.Text = "Lieferung frei Baustelle"
                    Ui.FileName = file
@@ -161,6 +210,10 @@ Public Class MainFormTests
                    Assert.True(IO.File.Exists(file))
                    Ui.Click(f.NeuesAngebotToolStripMenuItem)
                    Assert.Equal("", f.hp_e_r_name1.Text)
+                   ' Nothing of the connecting pipe stays either.
+                   Assert.Equal("0,00 €", f.ges_preis_all.Text)
+                   Assert.Equal("", f.hp_e_rabatt_v.Text)
+                   Assert.Equal("", f.hp_e_anmerkungen_1.Text)
                    Assert.Equal(0, f.hp_l_system.SelectedIndex)
                    Assert.DoesNotContain("Ungültige Auswahl.  Bitte wählen Sie ein System aus ", Ui.Messages)
                    Ui.Click(f.AngebotLadenToolStripMenuItem)

@@ -284,6 +284,7 @@ Partial Public Class MainForm
             col = ItemGrid.CurrentCell.ColumnIndex
             row = ItemGrid.CurrentCell.RowIndex
             ItemGrid.Rows(row).Cells(col).Value = i_pos
+            in_gitter("update")
             gg_edit = "ok"
         End If
     End Sub

@@ -75,10 +75,15 @@ Partial Public Class MainForm
             For a = 1 To anz_teile
                 teile(a).anzahl = 0
             Next
-            ' The grid is rebuilt with "neu" first and then filled with "update", the same order
+            For a = 1 To anz_teile_v
+                teile_v(a).anzahl = 0
+            Next
+            ' The grids are rebuilt with "neu" first and then filled with "update", the same order
             ' used after loading.
             in_gitter("neu")
             in_gitter("update")
+            in_gitter_v("neu")
+            in_gitter_v("update")
             hp_e_r_name1.Text = ""
             hp_e_r_name2.Text = ""
             hp_e_r_strasse.Text = ""
@@ -89,7 +94,10 @@ Partial Public Class MainForm
             hp_e_r_mail.Text = ""
             hp_e_r_handy.Text = ""
             hp_e_rabatt.Text = ""
+            hp_e_rabatt_v.Text = ""
             hp_e_bauvorhaben.Text = ""
+            hp_e_anmerkungen_1.Text = "" : hp_e_anmerkungen_2.Text = "" : hp_e_anmerkungen_3.Text = ""
+            hp_e_anmerkungen_4.Text = "" : hp_e_anmerkungen_5.Text = ""
             angebot_geladen = False
         End If
 
@@ -196,15 +204,15 @@ Partial Public Class MainForm
         If r = vbYes Then
             OpenFileDialog1 = New OpenFileDialog()
 
-            ' The flag is True while the fields are being filled and is set back to False after
-            ' the recalculation.
-            angebot_geladen = True
             OpenFileDialog1.Filter = "Angebotsdateien(*.ang)|*.ang"
             OpenFileDialog1.FilterIndex = 2
             OpenFileDialog1.RestoreDirectory = True
             OpenFileDialog1.InitialDirectory = Application.StartupPath
 
             If (OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
+                ' The flag is True while the fields are being filled and is set back to False after
+                ' the recalculation.
+                angebot_geladen = True
                 datei_name = OpenFileDialog1.FileName
                 hp_e_r_name1.Text = my_ini_lesen(datei_name, "Rechnungsanschrift", "name_1")
                 hp_e_r_name2.Text = my_ini_lesen(datei_name, "Rechnungsanschrift", "name_2")
@@ -337,7 +345,8 @@ Partial Public Class MainForm
             ' The stored diameter index is reset together with the list, so it never points into
             ' the replaced entries.
             alter_select_du_index = 0
-            DiameterComboBox.SelectedIndex = 0
+            ' Back to the placeholder line as New offer does, without the invalid-selection message.
+            Dim geladen = form_geladen : form_geladen = "" : DiameterComboBox.SelectedIndex = 0 : form_geladen = geladen
         End If
         If test = True Then
             msg = "Damit verlieren Sie alle eingegeben Bauteile. Sind sie Sicher ? "
@@ -357,7 +366,7 @@ Partial Public Class MainForm
                 ItemGrid.Rows.Clear()
                 alter_select_sys_index = hp_l_system.SelectedIndex
                 alter_select_du_index = 0
-                DiameterComboBox.SelectedIndex = 0
+                Dim geladen = form_geladen : form_geladen = "" : DiameterComboBox.SelectedIndex = 0 : form_geladen = geladen
             Else
                 ' Declining reverts the change. The repeated event sees an unchanged index and,
                 ' because this branch only runs when a system was already accepted, does nothing.

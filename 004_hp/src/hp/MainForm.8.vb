@@ -166,7 +166,8 @@ Partial Public Class MainForm
                 ' handler then treats the next choice as the first one and loads data without
                 ' asking.
                 alter_select_du_index_v = 0
-                SecondaryDiameterList.SelectedIndex = 0
+                ' Back to the placeholder line as New offer does, without the invalid-selection message.
+                Dim geladen = form_geladen : form_geladen = "" : SecondaryDiameterList.SelectedIndex = 0 : form_geladen = geladen
 
             End If
 
@@ -190,7 +191,7 @@ Partial Public Class MainForm
                     VariantGrid.Rows.Clear()
                     alter_select_sys_index_v = hp_l_system_v.SelectedIndex
                     alter_select_du_index_v = 0
-                    SecondaryDiameterList.SelectedIndex = 0
+                    Dim geladen = form_geladen : form_geladen = "" : SecondaryDiameterList.SelectedIndex = 0 : form_geladen = geladen
 
                 Else
                     ' Answering No puts back the old system. That re-enters this handler with an
@@ -246,12 +247,13 @@ Partial Public Class MainForm
             in_gitter_v("update")
             gg_edit = "ok"
         End If
-        ' An emptied cell gets 0 written back instead of staying blank.
+        ' An emptied cell gets 0 written back instead of staying blank, and 0 goes into the prices.
         If gg_edit = "getestet-leer" Then        ' Null anschreiben
             Dim q = 0
             Dim c = VariantGrid.CurrentCell.ColumnIndex
             Dim r = VariantGrid.CurrentCell.RowIndex
             VariantGrid.Rows.Item(r).Cells(c).Value = q
+            in_gitter_v("update")
             gg_edit = "ok"
         End If
 
