@@ -154,12 +154,11 @@ Public Class LuftTests
                 Dim f = House(0)
                 Ui.Click(f.hp_b_berechnen)
                 total = f.hp_a_gesamtpreis_wert.Text
-                For Each button In {"hp_druck_vorschau", "hp_druck_drucken"}
-                    Dim name = button
+                For Each preview In {True, False}
                     Ui.OnDialog("hp_druck",
                         Sub(d)
                             Forms.hp_druck.hp_d_Ausdruck_kurz.Checked = True
-                            Ui.Click(d.GetType().GetField("_" & name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d))
+                            Ui.Click(If(preview, Forms.hp_druck.hp_druck_vorschau, Forms.hp_druck.hp_druck_drucken))
                         End Sub)
                     Ui.OnDialog("PrintPreviewDialog", Sub(d) d.Close())
                     Ui.Click(f.hp_6_b_drucken)
