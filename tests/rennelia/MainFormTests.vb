@@ -176,6 +176,61 @@ Public Class MainFormTests
                End Sub)
     End Sub
 
+    ' Neu and Speichern from the menu: the saved customer is shown with its own key, a second save
+    ' updates it, and Abbrechen then closes the database.
+    <Fact>
+    Public Sub A_new_customer_saved_in_the_database_is_shown_and_kept_once()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Dim db As hp_kunden_db = d
+                           Ui.Click(db.hp_tool_neu)
+                           db.hp_d_wert_name_1.Text = "Zimmer"
+                           Ui.Click(db.hp_d_b_save)
+                           Assert.Equal(CStr(db.CustomerGrid.Rows(db.CustomerGrid.Rows.Count - 1).Cells(9).Value), db.hp_d_wert_auto_nr.Text)
+                           db.hp_d_wert_telefon.Text = "040 444444"
+                           Ui.Click(db.hp_d_b_save)
+                           Assert.Equal(1, db.CustomerGrid.Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(0).Value) = "Zimmer"))
+                           Ui.Click(db.CancelButton)
+                           Assert.False(db.Visible)
+                       End Sub)
+                   Ui.Click(f.KundendatenbankToolStripMenuItem)
+                   ' The database as it was for the other tests.
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Dim db As hp_kunden_db = d
+                           Ui.Click(db.hp_tool_ende)
+                           If db.hp_d_wert_name_1.Text = "Zimmer" Then Ui.Click(db.hp_tool_kill)
+                           d.Close()
+                       End Sub)
+                   Ui.Click(f.KundendatenbankToolStripMenuItem)
+               End Sub)
+    End Sub
+
+    ' Back and forth go on from the customer that the search found.
+    <Fact>
+    Public Sub After_a_search_hit_back_goes_on_from_the_customer_found()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Dim db As hp_kunden_db = d
+                           Ui.OnDialog("hp_kunden_suche",
+                               Sub(s)
+                                   Dim search As hp_kunden_suche = s
+                                   search.hp_ds_wert_suche.Text = "web"
+                                   Ui.Click(search.hp_ds_b_suche)
+                               End Sub)
+                           Ui.Click(db.hp_tool_suche)
+                           Ui.Click(db.hp_tool_back)
+                           Assert.Equal("Schmidt", db.hp_d_wert_name_1.Text)
+                           d.Close()
+                       End Sub)
+                   Ui.Click(f.KundendatenbankToolStripMenuItem)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub A_customer_from_the_database_fills_the_offer_address()
         Ui.Run(Sub()

@@ -136,6 +136,7 @@ Public Class hp_kunden_db
     End Sub
 
     Sub daten_lesen(ByVal satz_nr As Double)
+        Me.satz_nr = satz_nr                   ' the shown record is the form's position, also for the search
 
         neuer_datensatz = False
         ' On an empty table no grid row is touched. The fields are only blanked.
@@ -257,6 +258,9 @@ Public Class hp_kunden_db
             Me.Visible = False
         Else
             gitter_laden()
+            ' A new customer is the last row; the saved row is shown, which ends new-record mode.
+            If neuer_datensatz = True Then satz_nr = max_satz_nr
+            daten_lesen(satz_nr)
         End If
 
         hp_tool_neu.Enabled = True
