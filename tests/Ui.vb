@@ -79,16 +79,14 @@ Public Module Ui
         Next
     End Sub
 
-    ' Types a value into a grid cell and leaves it: the grid's begin-edit, validating, commit and
-    ' validated steps in their order; a refused value (Cancel) is not committed.
+    ' Types a value into a grid cell the way a user does: begins the edit, types into the grid's
+    ' editing control and confirms by moving to another cell of the row; a refused value
+    ' (Cancel) keeps the cell in edit.
     Public Sub TypeIntoCell(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
         grid.CurrentCell = grid.Rows(row).Cells(column)
-        Raise(grid, "OnCellBeginEdit", New DataGridViewCellCancelEventArgs(column, row))
-        Dim validating = CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Hidden, Nothing, {column, row, CObj(text)}, Nothing), DataGridViewCellValidatingEventArgs)
-        Raise(grid, "OnCellValidating", validating)
-        If validating.Cancel Then Exit Sub
-        grid.Rows(row).Cells(column).Value = text
-        Raise(grid, "OnCellValidated", New DataGridViewCellEventArgs(column, row))
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.CurrentCell = grid.Rows(row).Cells(If(column = 0, 1, 0))
         Application.DoEvents()
     End Sub
 

@@ -374,13 +374,16 @@ Partial Public Class hp
     Private Sub gg_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles gg.CellBeginEdit
         ' Marks that a real edit has started; CellValidating checks input only in this state.
         gg_edit = "edit"
+        ' As text, like .NET's Object cell, the entry is parsed as typed, so CellValidating also sees a
+        ' refused or emptied entry (Mono parses it with the converter of the cell's old value).
+        gg.CurrentCell.Value = CStr(gg.CurrentCell.Value)
     End Sub
 
     ''' <summary>
     ''' gg_edit moves from edit to getestet or getestet-leer, then to ok. CellValidating sets the
     ''' middle state, and this handler acts on it once and closes it.
     ''' </summary>
-    Private Sub gg_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gg.CellValidated
+    Private Sub gg_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles gg.CellEndEdit
         If gg_edit = "getestet" Then
             in_gitter("update")
             gg_edit = "ok"

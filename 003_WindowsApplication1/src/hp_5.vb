@@ -689,6 +689,9 @@ Partial Public Class hp_5
 
     Private Sub gg_CellBeginEdit(ByVal sender As System.Object, ByVal e As DataGridViewCellCancelEventArgs) Handles gg.CellBeginEdit
         gg_edit = "edit"
+        ' As text, like .NET's Object cell, the entry is parsed as typed, so CellValidating also sees a
+        ' refused or emptied entry (Mono parses it with the converter of the cell's old value).
+        gg.CurrentCell.Value = CStr(gg.CurrentCell.Value)
     End Sub
 
 
@@ -696,7 +699,7 @@ Partial Public Class hp_5
     ''' gg_edit is shared by both grids and moves from edit to getestet or getestet-leer to ok. It
     ''' is set only by the BeginEdit and Validating handlers.
     ''' </summary>
-    Private Sub gg_CellValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles gg.CellValidated
+    Private Sub gg_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles gg.CellEndEdit
         If gg_edit = "getestet" Then
             in_gitter("update")
             gg_edit = "ok"
@@ -1119,8 +1122,11 @@ Partial Public Class hp_5
 
     Private Sub gg_v_CellBeginEdit(ByVal sender As System.Object, ByVal e As DataGridViewCellCancelEventArgs) Handles gg_v.CellBeginEdit
         gg_edit = "edit"
+        ' As text, like .NET's Object cell, the entry is parsed as typed, so CellValidating also sees a
+        ' refused or emptied entry (Mono parses it with the converter of the cell's old value).
+        gg_v.CurrentCell.Value = CStr(gg_v.CurrentCell.Value)
     End Sub
-    Private Sub gg_v_CellValidated(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles gg_v.CellValidated
+    Private Sub gg_v_CellEndEdit(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles gg_v.CellEndEdit
         If gg_edit = "getestet" Then
             in_gitter_v("update")
             ' The second call is needed: each call runs klemmband_rechnen before it reads the

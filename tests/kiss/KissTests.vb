@@ -71,10 +71,15 @@ Public Class KissTests
                    Assert.Equal(chosen, f.gg.Rows.Count)
                    f.gg.CurrentCell = f.gg.Rows(0).Cells(0)
                    Assert.NotNull(f.bildbox.Image)
-                   ' In Profimodus the quantity is edited in the grid.
+                   ' In Profimodus the quantity is edited in the grid, typed as a user does; the row and
+                   ' the list price take it at once.
                    Dim number = CStr(f.gg.Rows(0).Cells(0).Value)
+                   Dim part = Enumerable.Range(1, anz_teile).First(Function(i) teile(i).artikel_nr = number)
+                   Dim total = Enumerable.Range(1, anz_teile).Sum(Function(i) CDbl(teile(i).anzahl * teile(i).e_preis)) + (7 - teile(part).anzahl) * teile(part).e_preis
                    Ui.TypeIntoCell(f.gg, 0, 2, "7")
-                   Assert.Equal(7.0, teile(Enumerable.Range(1, anz_teile).First(Function(i) teile(i).artikel_nr = number)).anzahl)
+                   Assert.Equal(7.0, teile(part).anzahl)
+                   Assert.Equal(7 * teile(part).e_preis, CDbl(f.gg.Rows(0).Cells(4).Value), 2)
+                   Assert.Contains(Format(total, "c"), f.hp_5_hoch_bruttopreis.Text)
                    Ui.OnDialog("aufbau", Sub(d) d.Close())
                    Ui.Click(f.hp_5_b_lang)
                    Assert.True(Forms.aufbau.gg.Rows.Count > 0)

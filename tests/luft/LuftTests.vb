@@ -104,9 +104,14 @@ Public Class LuftTests
                             End Sub)
                         Ui.Click(f.hp_b_extra_teile)
                         Assert.Equal(2.0, teile(Part("200EHR")).anzahl)
-                        ' Quantities are edited in the grid in profi mode; only digits are taken.
+                        ' Quantities are edited in the grid in profi mode, typed as a user does; the row and
+                        ' the gross total (19 % VAT) take the quantity at once.
+                        Dim gross = CDbl(f.hp_a_gesamtpreis_wert.Text.Replace("€", ""))
+                        Dim added = (3 - teile(1).anzahl) * teile(1).e_preis
                         Ui.TypeIntoCell(f.gg, 0, 2, "3")
                         Assert.Equal(3.0, teile(1).anzahl)
+                        Assert.Equal(3 * teile(1).e_preis, CDbl(f.gg.Rows(0).Cells(4).Value), 2)
+                        Assert.Equal(gross + added * 1.19, CDbl(f.hp_a_gesamtpreis_wert.Text.Replace("€", "")), 2)
                     End Sub)
     End Sub
 

@@ -268,10 +268,13 @@ Partial Public Class MainForm
     End Sub
     Private Sub gg_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles ItemGrid.CellBeginEdit
         gg_edit = "edit"
+        ' As text, like .NET's Object cell, the entry is parsed as typed, so CellValidating also sees a
+        ' refused or emptied entry (Mono parses it with the converter of the cell's old value).
+        ItemGrid.CurrentCell.Value = CStr(ItemGrid.CurrentCell.Value)
     End Sub
     Private Sub gg_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemGrid.CellContentClick
     End Sub
-    Private Sub gg_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemGrid.CellValidated
+    Private Sub gg_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles ItemGrid.CellEndEdit
         If gg_edit = "getestet" Then
             in_gitter("update")
             ' Resetting to "ok" stops later validations from running the update again until the
@@ -326,12 +329,12 @@ Partial Public Class MainForm
                     ' clears it.
                     e.Cancel = True
                 Else
-                    ' CellValidated picks up this state and writes the value through
+                    ' CellEndEdit picks up this state and writes the value through
                     ' in_gitter("update").
                     gg_edit = "getestet"
                 End If
             Else
-                ' An empty entry is not rejected; CellValidated writes 0 into the cell instead.
+                ' An empty entry is not rejected; CellEndEdit writes 0 into the cell instead.
                 gg_edit = "getestet-leer"
             End If
         End If

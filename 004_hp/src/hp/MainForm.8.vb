@@ -239,10 +239,13 @@ Partial Public Class MainForm
     Private Sub gg_v_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles VariantGrid.CellBeginEdit
 
         gg_edit = "edit"
+        ' As text, like .NET's Object cell, the entry is parsed as typed, so CellValidating also sees a
+        ' refused or emptied entry (Mono parses it with the converter of the cell's old value).
+        VariantGrid.CurrentCell.Value = CStr(VariantGrid.CurrentCell.Value)
 
     End Sub
 
-    Private Sub gg_v_CellValidated(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VariantGrid.CellValidated
+    Private Sub gg_v_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles VariantGrid.CellEndEdit
         If gg_edit = "getestet" Then
             in_gitter_v("update")
             gg_edit = "ok"
