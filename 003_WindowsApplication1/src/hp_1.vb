@@ -111,10 +111,11 @@ Public Class hp_1
         my_faktor = Me.FontHeight
 
         ' Only font heights 13 and 15 pick a fixed reference size. Any other value keeps the Width
-        ' and Height read above and leaves global_faktor and gitter_faktor unchanged.
+        ' and Height read above and leaves global_faktor and gitter_faktor unchanged. The size for 13
+        ' is the designed one (6x13), scaled as the form was before Load where its font is larger.
         If my_faktor = 13 Then
-            global_form_breit = 948
-            global_form_hoch = 720
+            global_form_breit = 948 * AutoScaleDimensions.Width / 6
+            global_form_hoch = 720 * AutoScaleDimensions.Height / 13
             global_faktor = 1
             gitter_faktor = 1
         End If
@@ -237,9 +238,9 @@ Public Class hp_1
                 If m_Con_pos(index).m_font_fett = True Then
                     ' Every control is rebuilt in Arial, whatever its designed family. Int
                     ' truncates the size, and a result of 0 makes the Font constructor throw.
-                    akt_control.Font = New Font("Arial", Int(m_Con_pos(index).m_Font_hoch * faktor_fo), FontStyle.Bold)
+                    akt_control.Font = New Font("Arial", Int(m_Con_pos(index).m_Font_hoch * faktor_gitter), FontStyle.Bold)
                 Else
-                    akt_control.Font = New Font("Arial", Int(m_Con_pos(index).m_Font_hoch * faktor_fo), FontStyle.Regular)
+                    akt_control.Font = New Font("Arial", Int(m_Con_pos(index).m_Font_hoch * faktor_gitter), FontStyle.Regular)
                 End If
                 index = index + 1
             Next akt_control

@@ -10,6 +10,8 @@ Public Class hp_abspann
     End Sub
 
     Private Sub hp_abspann_VisibleChanged(sender As System.Object, e As System.EventArgs) Handles MyBase.VisibleChanged
+        ' The OK button keeps its designed margin below it, also where the window came out lower (Mono).
+        If Me.Visible Then Me.ClientSize = New Size(Me.ClientSize.Width, hp_ap_b_ok.Bottom + 11)
         ' Preselects the stored choice each time the dialog becomes visible; a value outside 0 to
         ' 5 leaves no option checked.
         If abspannung = 0 Then hp_ap_p_0.Checked = True Else hp_ap_p_0.Checked = False

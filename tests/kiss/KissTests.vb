@@ -59,6 +59,33 @@ Public Class KissTests
                End Sub)
     End Sub
 
+    ' Each visible control of a wizard screen, as its Resize lays it out, inside the form's client area.
+    Private Shared Sub AllInside(ByVal f As Form)
+        For Each c As Control In f.Controls
+            If c.Visible Then Assert.True(c.Right <= f.ClientSize.Width AndAlso c.Bottom <= f.ClientSize.Height, f.Name & "." & c.Name & " " & c.Bounds.ToString() & " outside " & f.ClientSize.ToString())
+        Next
+    End Sub
+
+    ' The wizard's screens keep their controls inside the window, with hp_1's captions at their
+    ' designed size (11.25 pt), where the forms were autoscaled to a larger font before Load.
+    <Fact>
+    Public Sub The_wizard_screens_show_their_controls_inside_the_window_at_the_designed_font_size()
+        Ui.Run(Sub()
+                   Start()
+                   Assert.InRange(Forms.hp_1.hp_1_b_dw.Font.Size, 9.0F, 11.25F)
+                   AllInside(Forms.hp_1)
+                   Ui.Click(Forms.hp_1.hp_1_b_dw)
+                   AllInside(Forms.hp_2)
+                   Ui.Click(Forms.hp_2.ohne_dach_b)
+                   AllInside(Forms.hp_3_a)
+                   DoubleWalled("2.50")
+                   AllInside(Forms.hp_4)
+                   AllInside(Forms.hp_5)
+                   Dim columns = Forms.hp_5.gg.Columns.Cast(Of DataGridViewColumn)().Sum(Function(c) c.Width)
+                   Assert.True(columns <= Forms.hp_5.gg.ClientSize.Width, "hp_5.gg columns " & columns)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Parts_list_shows_all_or_the_chosen_parts_their_picture_and_the_length_layout()
         Ui.Run(Sub()
