@@ -292,8 +292,9 @@ Public Class hp_kunden_db
 
     Private Sub hp_tool_suche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_tool_suche.Click
 
-        hp_kunden_suche.Width = 470
-        hp_kunden_suche.Height = 240
+        ' The designed size, scaled as the dialog's controls were where its font is larger (Mono).
+        hp_kunden_suche.Width = 470 * hp_kunden_suche.AutoScaleDimensions.Width / 6
+        hp_kunden_suche.Height = 240 * hp_kunden_suche.AutoScaleDimensions.Height / 13
 
         ' Centres the dialog over this form, e.g. a height of 560 and a dialog height of 240 give
         ' a top offset of 160.
