@@ -120,10 +120,11 @@ Public Class hp_schacht
         Dim max_aa As Object
         Dim control_aa As Control
         Dim aa_ok As Object, font_start As Object, ratio_hoehe As Object, ratio_breite As Object
-        ' 940 x 720 is the outer window size the stored positions refer to; a ratio of 1 puts
-        ' every control back where the designer placed it.
-        ratio_breite = Me.Width / 940
-        ratio_hoehe = Me.Height / 720
+        ' 940 x 720 is the outer window size the stored positions refer to, scaled as the form was
+        ' autoscaled before Load where its font is larger; a ratio of 1 puts every control back where
+        ' the designer placed it.
+        ratio_breite = Me.Width / (940 * AutoScaleDimensions.Width / 6)
+        ratio_hoehe = Me.Height / (720 * AutoScaleDimensions.Height / 13)
 
         ' make the font bigger or smaller (whichever's needed) by the smallest of the width or height
         If ratio_breite > ratio_hoehe Then
@@ -159,9 +160,9 @@ Public Class hp_schacht
                     control_aa.Height = m_Con_pos(i).m_Height * ratio_hoehe
 
                     If m_Con_pos(i).m_font_fett = True Then
-                        control_aa.Font = New Drawing.Font("Arial", m_Con_pos(i).m_Font_hoch * font_start, FontStyle.Bold)
+                        control_aa.Font = New Drawing.Font("Arial", m_Con_pos(i).m_Font_hoch * max_aa, FontStyle.Bold)
                     Else
-                        control_aa.Font = New Drawing.Font("Arial", m_Con_pos(i).m_Font_hoch * font_start, FontStyle.Regular)
+                        control_aa.Font = New Drawing.Font("Arial", m_Con_pos(i).m_Font_hoch * max_aa, FontStyle.Regular)
                     End If
                 End If
 

@@ -50,6 +50,9 @@ Public Class KissTests
                    Ui.Click(Forms.hp_1.AngebotLadenToolStripMenuItem)
                    Ui.Click(Forms.hp_5.hp_5_b_weg)
                    Assert.True(Forms.hp_schacht.Visible)
+                   Forms.hp_schacht.Width += 10             ' laid out again by its Resize
+                   AllInside(Forms.hp_schacht)
+                   Assert.InRange(Forms.hp_schacht.hp_s_b_berechnen.Font.Size, 6.0F, 12.0F)
                    Ui.Click(Forms.hp_schacht.hp_s_test)
                    Ui.Click(Forms.hp_schacht.hp_s_b_berechnen)
                    Assert.True(Forms.hp_5.Visible)
