@@ -388,14 +388,14 @@ Partial Public Class hp
             in_gitter("update")
             gg_edit = "ok"
         End If
-        ' An emptied cell is set to 0 here, but in_gitter is not called, so teile keeps its
-        ' previous anzahl until the next update.
+        ' An emptied cell is set to 0 and taken over into teile like a typed quantity.
         If gg_edit = "getestet-leer" Then
             Dim sp, wert, ze
             wert = 0
             sp = gg.CurrentCell.ColumnIndex
             ze = gg.CurrentCell.RowIndex
             gg.Rows(ze).Cells(sp).Value = wert
+            in_gitter("update")
             gg_edit = "ok"
         End If
 

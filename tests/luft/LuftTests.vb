@@ -116,6 +116,23 @@ Public Class LuftTests
     End Sub
 
     <Fact>
+    Public Sub In_profi_mode_an_emptied_quantity_takes_the_part_out_of_the_row_and_the_totals()
+        InProfiMode(Sub()
+                        Dim f = House(0)
+                        Ui.OnDialog("hp_grech", Sub(d) Ui.Click(Forms.hp_grech.hp_gr_b_weiter))
+                        Ui.Click(f.hp_b_berechnen)
+                        Dim nr = CInt(f.gg.Rows(0).Cells(5).Value)
+                        Dim gross = CDbl(f.hp_a_gesamtpreis_wert.Text.Replace("€", ""))
+                        Dim taken = teile(nr).anzahl * teile(nr).e_preis
+                        Ui.TypeIntoCell(f.gg, 0, 2, "")
+                        Assert.Equal(0.0, CDbl(f.gg.Rows(0).Cells(2).Value))
+                        Assert.Equal(0.0, teile(nr).anzahl)
+                        Assert.Equal(0.0, CDbl(f.gg.Rows(0).Cells(4).Value))
+                        Assert.Equal(gross - taken * 1.19, CDbl(f.hp_a_gesamtpreis_wert.Text.Replace("€", "")), 2)
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub A_saved_offer_loads_back_with_rooms_customer_parts_and_prices()
         Dim file = Path.Combine(Path.GetTempPath(), "luft-test.ang")
         IO.File.Delete(file)
