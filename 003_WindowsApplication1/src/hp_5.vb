@@ -711,6 +711,7 @@ Partial Public Class hp_5
             col = gg.CurrentCell.ColumnIndex
             zeile = gg.CurrentCell.RowIndex
             gg.Rows(zeile).Cells.Item(col).Value = test
+            in_gitter("update")
             gg_edit = "ok"
         End If
     End Sub
@@ -1142,6 +1143,9 @@ Partial Public Class hp_5
             col = gg_v.CurrentCell.ColumnIndex
             zeile = gg_v.CurrentCell.RowIndex
             gg_v.Rows(zeile).Cells.Item(col).Value = test
+            ' Twice, as above.
+            in_gitter_v("update")
+            in_gitter_v("update")
             gg_edit = "ok"
         End If
     End Sub

@@ -116,6 +116,34 @@ Public Class KissTests
                End Sub)
     End Sub
 
+    ' Emptied, a quantity is 0 in the cell, in the part and in the list price, in the chimney's grid
+    ' and in the connecting pipe's.
+    <Fact>
+    Public Sub An_emptied_quantity_takes_the_part_out_of_both_grids_and_their_list_prices()
+        Ui.Run(Sub()
+                   DoubleWalled("2.50")
+                   Dim f = Forms.hp_5
+                   Dim number = CStr(f.gg.Rows(0).Cells(0).Value)
+                   Dim part = Enumerable.Range(1, anz_teile).First(Function(i) teile(i).artikel_nr = number)
+                   Dim total = Enumerable.Range(1, anz_teile).Sum(Function(i) CDbl(teile(i).anzahl * teile(i).e_preis)) - teile(part).anzahl * teile(part).e_preis
+                   Ui.TypeIntoCell(f.gg, 0, 2, "")
+                   Assert.Equal(0.0, CDbl(f.gg.Rows(0).Cells(2).Value))
+                   Assert.Equal(0.0, teile(part).anzahl)
+                   Assert.Contains(Format(total, "c"), f.hp_5_hoch_bruttopreis.Text)
+                   f.hp_5_l_system.SelectedIndex = 1
+                   f.hp_5_l_du.SelectedIndex = 1
+                   ' The connecting pipe's parts start at 0, its clamps and seals follow the pipes.
+                   Dim pipe = CInt(f.gg_v.Rows(0).Cells(5).Value)
+                   Ui.TypeIntoCell(f.gg_v, 0, 2, "2")
+                   Assert.NotEqual("", f.hp_5_hoch_bruttopreis_v.Text)
+                   Ui.TypeIntoCell(f.gg_v, 0, 2, "")
+                   Assert.Equal(0.0, CDbl(f.gg_v.Rows(0).Cells(2).Value))
+                   Assert.Equal(0.0, v_teile(pipe).anzahl)
+                   Assert.Equal(0.0, CDbl(f.gg_v.Rows(0).Cells(4).Value))
+                   Assert.Equal("", f.hp_5_hoch_bruttopreis_v.Text)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub Settings_are_saved_to_grund_dat_and_read_again()
         Ui.Run(Sub()
