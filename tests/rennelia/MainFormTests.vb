@@ -231,6 +231,27 @@ Public Class MainFormTests
                End Sub)
     End Sub
 
+    ' Sized from the tool bar, the search dialog holds all its controls.
+    <Fact>
+    Public Sub The_customer_search_shows_all_its_controls_inside_the_dialog()
+        Ui.Run(Sub()
+                   Dim f = Main()
+                   Ui.OnDialog("hp_kunden_db",
+                       Sub(d)
+                           Ui.OnDialog("hp_kunden_suche",
+                               Sub(s)
+                                   For Each c As Control In s.Controls
+                                       Assert.True(c.Right <= s.ClientSize.Width AndAlso c.Bottom <= s.ClientSize.Height, c.Name & " " & c.Bounds.ToString() & " outside " & s.ClientSize.ToString())
+                                   Next
+                                   s.Close()
+                               End Sub)
+                           Ui.Click(CType(d, hp_kunden_db).hp_tool_suche)
+                           d.Close()
+                       End Sub)
+                   Ui.Click(f.KundendatenbankToolStripMenuItem)
+               End Sub)
+    End Sub
+
     <Fact>
     Public Sub A_customer_from_the_database_fills_the_offer_address()
         Ui.Run(Sub()

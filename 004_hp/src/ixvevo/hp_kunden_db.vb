@@ -284,10 +284,11 @@ Public Class hp_kunden_db
 
     Private Sub hp_tool_suche_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_tool_suche.Click
 
-        hp_kunden_suche.Width = 470
-        hp_kunden_suche.Height = 240
-        ' Centres the search dialog over this form. For a height of 554, its top is Me.Top + 277 -
-        ' 120 = Me.Top + 157.
+        ' The designed size, scaled as the dialog's controls were where its font is larger (Mono).
+        hp_kunden_suche.Width = 470 * hp_kunden_suche.AutoScaleDimensions.Width / 6
+        hp_kunden_suche.Height = 240 * hp_kunden_suche.AutoScaleDimensions.Height / 13
+        ' Centres the search dialog over this form. For a height of 554 and a dialog height of 240,
+        ' its top is Me.Top + 277 - 120 = Me.Top + 157.
         hp_kunden_suche.Top = Me.Top + (Me.Height / 2 - hp_kunden_suche.Height / 2)
         hp_kunden_suche.Left = Me.Left + (Me.Width / 2) - (hp_kunden_suche.Width / 2)
 
