@@ -90,6 +90,13 @@ Public Module Ui
         Application.DoEvents()
     End Sub
 
+    ' Each visible control of a form, as laid out, inside the form's client area.
+    Public Sub AllInside(ByVal f As Form)
+        For Each c As Control In f.Controls
+            If c.Visible Then Assert.True(c.Right <= f.ClientSize.Width AndAlso c.Bottom <= f.ClientSize.Height, f.Name & "." & c.Name & " " & c.Bounds.ToString() & " outside " & f.ClientSize.ToString())
+        Next
+    End Sub
+
     Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
         target.GetType().GetMethod(method, Hidden, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
     End Sub

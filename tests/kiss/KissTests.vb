@@ -51,7 +51,7 @@ Public Class KissTests
                    Ui.Click(Forms.hp_5.hp_5_b_weg)
                    Assert.True(Forms.hp_schacht.Visible)
                    Forms.hp_schacht.Width += 10             ' laid out again by its Resize
-                   AllInside(Forms.hp_schacht)
+                   Ui.AllInside(Forms.hp_schacht)
                    Assert.InRange(Forms.hp_schacht.hp_s_b_berechnen.Font.Size, 6.0F, 12.0F)
                    Ui.Click(Forms.hp_schacht.hp_s_test)
                    Ui.Click(Forms.hp_schacht.hp_s_b_berechnen)
@@ -62,13 +62,6 @@ Public Class KissTests
                End Sub)
     End Sub
 
-    ' Each visible control of a wizard screen, as its Resize lays it out, inside the form's client area.
-    Private Shared Sub AllInside(ByVal f As Form)
-        For Each c As Control In f.Controls
-            If c.Visible Then Assert.True(c.Right <= f.ClientSize.Width AndAlso c.Bottom <= f.ClientSize.Height, f.Name & "." & c.Name & " " & c.Bounds.ToString() & " outside " & f.ClientSize.ToString())
-        Next
-    End Sub
-
     ' The wizard's screens keep their controls inside the window, with hp_1's captions at their
     ' designed size (11.25 pt), where the forms were autoscaled to a larger font before Load.
     <Fact>
@@ -76,14 +69,14 @@ Public Class KissTests
         Ui.Run(Sub()
                    Start()
                    Assert.InRange(Forms.hp_1.hp_1_b_dw.Font.Size, 9.0F, 11.25F)
-                   AllInside(Forms.hp_1)
+                   Ui.AllInside(Forms.hp_1)
                    Ui.Click(Forms.hp_1.hp_1_b_dw)
-                   AllInside(Forms.hp_2)
+                   Ui.AllInside(Forms.hp_2)
                    Ui.Click(Forms.hp_2.ohne_dach_b)
-                   AllInside(Forms.hp_3_a)
+                   Ui.AllInside(Forms.hp_3_a)
                    DoubleWalled("2.50")
-                   AllInside(Forms.hp_4)
-                   AllInside(Forms.hp_5)
+                   Ui.AllInside(Forms.hp_4)
+                   Ui.AllInside(Forms.hp_5)
                    Dim columns = Forms.hp_5.gg.Columns.Cast(Of DataGridViewColumn)().Sum(Function(c) c.Width)
                    Assert.True(columns <= Forms.hp_5.gg.ClientSize.Width, "hp_5.gg columns " & columns)
                End Sub)

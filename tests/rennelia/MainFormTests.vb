@@ -240,9 +240,7 @@ Public Class MainFormTests
                        Sub(d)
                            Ui.OnDialog("hp_kunden_suche",
                                Sub(s)
-                                   For Each c As Control In s.Controls
-                                       Assert.True(c.Right <= s.ClientSize.Width AndAlso c.Bottom <= s.ClientSize.Height, c.Name & " " & c.Bounds.ToString() & " outside " & s.ClientSize.ToString())
-                                   Next
+                                   Ui.AllInside(s)
                                    s.Close()
                                End Sub)
                            Ui.Click(CType(d, hp_kunden_db).hp_tool_suche)
