@@ -134,9 +134,9 @@ Module Module1
 
 #Region "Funktionen Abkuerzungen"
     Public Declare Function ShellExecute Lib "shell32.dll" Alias _
-    "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, _
+    "ShellExecuteA" (ByVal hwnd As IntPtr, ByVal lpOperation As String, _
     ByVal lpFile As String, ByVal lpParameters As String, _
-    ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+    ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
     Public Declare Function ReleaseCapture Lib "user32.dll" Alias _
     "ReleaseCapture" () As Boolean
