@@ -132,6 +132,7 @@ Partial Public Class hp
         Dim exit_bildschirm As String
         Dim zeile, spalte, i As Object
         Dim datei_bild As String
+        If gg.CurrentCell Is Nothing Then Exit Sub
         zeile = gg.CurrentCell.RowIndex
         ' Column 5 of the grid holds the index into teile, not a displayed value.
         i = gg.Rows(zeile).Cells(5).Value
