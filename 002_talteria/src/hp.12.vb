@@ -69,6 +69,7 @@ Partial Public Class hp
             stopover = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             stopover = MsgBox(stopover, vbExclamation, "Fehler")
             Me.hp_l_zimmer_k_3.SelectedIndex = 0
+            Exit Sub
         End If
 
 
@@ -161,6 +162,7 @@ Partial Public Class hp
             stopover = MsgBox(stopover, vbExclamation, "Fehler")
             ' Clears this picker itself, which raises this handler again with index 0.
             Me.hp_l_zimmer_k_4.SelectedIndex = 0
+            Exit Sub
         End If
 
 
@@ -247,6 +249,7 @@ Partial Public Class hp
             ' Setting erd_1 back to 0 raises this handler again, and the nested run recounts the
             ' floor.
             Me.hp_l_zimmer_erd_1.SelectedIndex = 0
+            Exit Sub
         End If
 
 
@@ -330,6 +333,7 @@ Partial Public Class hp
             stopover = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             stopover = MsgBox(stopover, vbExclamation, "Fehler")
             Me.hp_l_zimmer_erd_2.SelectedIndex = 0
+            Exit Sub
         End If
 
 
@@ -410,6 +414,7 @@ Partial Public Class hp
             stopover = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             stopover = MsgBox(stopover, vbExclamation, "Fehler")
             Me.hp_l_zimmer_erd_3.SelectedIndex = 0
+            Exit Sub
         End If
 
 
@@ -491,6 +496,7 @@ Partial Public Class hp
             stopover = MsgBox(stopover, vbExclamation, "Fehler")
             ' Clears this picker itself, which raises this handler again with index 0.
             Me.hp_l_zimmer_erd_4.SelectedIndex = 0
+            Exit Sub
         End If
 
 
@@ -574,6 +580,7 @@ Partial Public Class hp
             ' Setting og1_1 back to 0 raises this handler again, and the nested run recounts the
             ' floor.
             Me.hp_l_zimmer_og1_1.SelectedIndex = 0
+            Exit Sub
         End If
 
 
