@@ -88,22 +88,25 @@ Partial Public Class hp
             Dim antwort
             Dim myData As New DataSet()
             k_conn.Open()
+            Try
 
-            ' OleDb binds "?" placeholders by position and ignores the parameter names, so the
-            ' order of the AddWithValue calls must match the column list.
-            MySQLCommand.CommandText = "insert into kunden (name_1, name_2,strasse,plz,ort,telefon,fax,mobil,email) values (?, ?, ?, ?, ?, ?, ?, ?, ?)"
-            MySQLCommand.Parameters.AddWithValue("@name_1", hp_6_wert_name1.Text)
-            MySQLCommand.Parameters.AddWithValue("@name_2", hp_6_wert_name2.Text)
-            MySQLCommand.Parameters.AddWithValue("@strasse", hp_6_wert_strasse.Text)
-            MySQLCommand.Parameters.AddWithValue("@plz", hp_6_wert_plz.Text)
-            MySQLCommand.Parameters.AddWithValue("@ort", hp_6_wert_ort.Text)
-            MySQLCommand.Parameters.AddWithValue("@telefon", hp_6_wert_tele.Text)
-            MySQLCommand.Parameters.AddWithValue("@fax", hp_6_wert_fax.Text)
-            MySQLCommand.Parameters.AddWithValue("@mobil", hp_6_wert_handy.Text)
-            MySQLCommand.Parameters.AddWithValue("@email", hp_6_wert_mail.Text)
+                ' OleDb binds "?" placeholders by position and ignores the parameter names, so the
+                ' order of the AddWithValue calls must match the column list.
+                MySQLCommand.CommandText = "insert into kunden (name_1, name_2,strasse,plz,ort,telefon,fax,mobil,email) values (?, ?, ?, ?, ?, ?, ?, ?, ?)"
+                MySQLCommand.Parameters.AddWithValue("@name_1", hp_6_wert_name1.Text)
+                MySQLCommand.Parameters.AddWithValue("@name_2", hp_6_wert_name2.Text)
+                MySQLCommand.Parameters.AddWithValue("@strasse", hp_6_wert_strasse.Text)
+                MySQLCommand.Parameters.AddWithValue("@plz", hp_6_wert_plz.Text)
+                MySQLCommand.Parameters.AddWithValue("@ort", hp_6_wert_ort.Text)
+                MySQLCommand.Parameters.AddWithValue("@telefon", hp_6_wert_tele.Text)
+                MySQLCommand.Parameters.AddWithValue("@fax", hp_6_wert_fax.Text)
+                MySQLCommand.Parameters.AddWithValue("@mobil", hp_6_wert_handy.Text)
+                MySQLCommand.Parameters.AddWithValue("@email", hp_6_wert_mail.Text)
 
-            antwort = MySQLCommand.ExecuteNonQuery
-            k_conn.Close()
+                antwort = MySQLCommand.ExecuteNonQuery
+            Finally
+                k_conn.Close()
+            End Try
             MsgBox("Kunde wurde in die Datenbank übernommen", MsgBoxStyle.Exclamation, "Hinweis")
 
         End If
