@@ -328,11 +328,9 @@ Partial Public Class hp
                 End If
 
                 ' Only rows whose kunststoff_75 column holds X, in either letter case, are loaded
-                ' into teile. The value set here is the one tested below, whatever the price and
-                ' WAC checks above set.
-                If UCase(ausschluss) = "X" Then
-                    preis_vorhanden = True
-                Else
+                ' into teile. Rows already excluded by the price and WAC checks above stay
+                ' excluded.
+                If UCase(ausschluss) <> "X" Then
                     preis_vorhanden = False
                 End If
 
