@@ -300,11 +300,9 @@ Partial Public Class hp
                 Else
                     wert_art = row.Item("METALL")
                 End If
-                ' The METALL mark alone decides whether a row is taken: only X, in either case,
-                ' keeps it.
-                If UCase(wert_art) = "X" Then
-                    p = True
-                Else
+                ' Besides the checks above, the METALL mark decides whether a row is taken: only X,
+                ' in either case, keeps it.
+                If UCase(wert_art) <> "X" Then
                     p = False
                 End If
                 'Daten ausschließlich Bereich 130qm ausgeben.... 
@@ -612,7 +610,7 @@ Partial Public Class hp
                             If teile(k).artikel_nr = "150COMPD" Then teile(k).anzahl = teile(k).anzahl + 0.5
                             If teile(k).artikel_nr = "151ADBL001" Then teile(k).anzahl = teile(k).anzahl + 3
                             If teile(k).artikel_nr = "151QUADRO3WV" Then teile(k).anzahl = teile(k).anzahl + 1.5
-                            If teile(k).artikel_nr = "151QLVK3WIX003" Then teile(k).anzahl = teile(k).anzahl + 1
+                            If teile(k).artikel_nr = "151QVLK3WIX003" Then teile(k).anzahl = teile(k).anzahl + 1
                         End If
                         If wert_neg_abs = 4 Then
                             If teile(k).artikel_nr = "150COMPD" Then teile(k).anzahl = teile(k).anzahl + 0.5
