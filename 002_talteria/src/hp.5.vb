@@ -67,9 +67,9 @@ Partial Public Class hp
                 If m_Con_pos(i).m_font_fett = True Then
                     ' Int truncates to whole points, so a base of 9 at fon_2 = 1.2 gives 10, not
                     ' 10.8. The product must stay at least 1, because a Font of size 0 throws.
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos(i).m_Font_hoch * fon_2), FontStyle.Bold)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos(i).m_Font_hoch * fon_2), FontStyle.Bold))
                 Else
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos(i).m_Font_hoch * fon_2), FontStyle.Regular)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos(i).m_Font_hoch * fon_2), FontStyle.Regular))
                 End If
                 i = i + 1
             Next Ctrl
@@ -81,9 +81,9 @@ Partial Public Class hp
                 Ctrl.Width = m_Con_pos_1(i).m_Width * w
                 Ctrl.Height = m_Con_pos_1(i).m_Height * h
                 If m_Con_pos_1(i).m_font_fett = True Then
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_1(i).m_Font_hoch * fon_2), FontStyle.Bold)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_1(i).m_Font_hoch * fon_2), FontStyle.Bold))
                 Else
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_1(i).m_Font_hoch * fon_2), FontStyle.Regular)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_1(i).m_Font_hoch * fon_2), FontStyle.Regular))
                 End If
                 i = i + 1
             Next Ctrl
@@ -95,9 +95,9 @@ Partial Public Class hp
                 Ctrl.Width = m_Con_pos_2(i).m_Width * w
                 Ctrl.Height = m_Con_pos_2(i).m_Height * h
                 If m_Con_pos_2(i).m_font_fett = True Then
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_2(i).m_Font_hoch * fon_2), FontStyle.Bold)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_2(i).m_Font_hoch * fon_2), FontStyle.Bold))
                 Else
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_2(i).m_Font_hoch * fon_2), FontStyle.Regular)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_2(i).m_Font_hoch * fon_2), FontStyle.Regular))
                 End If
                 i = i + 1
             Next Ctrl
@@ -109,9 +109,9 @@ Partial Public Class hp
                 Ctrl.Width = m_Con_pos_3(i).m_Width * w
                 Ctrl.Height = m_Con_pos_3(i).m_Height * h
                 If m_Con_pos_3(i).m_font_fett = True Then
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_3(i).m_Font_hoch * fon_2), FontStyle.Bold)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_3(i).m_Font_hoch * fon_2), FontStyle.Bold))
                 Else
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_3(i).m_Font_hoch * fon_2), FontStyle.Regular)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_3(i).m_Font_hoch * fon_2), FontStyle.Regular))
                 End If
                 i = i + 1
             Next Ctrl
@@ -125,9 +125,9 @@ Partial Public Class hp
 
 
                 If m_Con_pos_4(i).m_font_fett = True Then
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_4(i).m_Font_hoch * fon_2), FontStyle.Bold)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_4(i).m_Font_hoch * fon_2), FontStyle.Bold))
                 Else
-                    Ctrl.Font = New Font("Arial", Int(m_Con_pos_4(i).m_Font_hoch * fon_2), FontStyle.Regular)
+                    schrift_setzen(Ctrl, New Font("Arial", Int(m_Con_pos_4(i).m_Font_hoch * fon_2), FontStyle.Regular))
                 End If
                 i = i + 1
             Next Ctrl
@@ -143,9 +143,9 @@ Partial Public Class hp
                 ' sizes, not truncated ones.
                 If Not TypeOf Ctrl Is DataGridView Then
                     If m_Con_pos_5(i).m_font_fett = True Then
-                        Ctrl.Font = New Font("Arial", m_Con_pos_5(i).m_Font_hoch * fon_2, FontStyle.Bold)
+                        schrift_setzen(Ctrl, New Font("Arial", m_Con_pos_5(i).m_Font_hoch * fon_2, FontStyle.Bold))
                     Else
-                        Ctrl.Font = New Font("Arial", m_Con_pos_5(i).m_Font_hoch * fon_2, FontStyle.Regular)
+                        schrift_setzen(Ctrl, New Font("Arial", m_Con_pos_5(i).m_Font_hoch * fon_2, FontStyle.Regular))
                     End If
                 End If
 
@@ -160,9 +160,9 @@ Partial Public Class hp
                 Ctrl.Height = m_Con_pos_6(i).m_Height * h
                 If Not TypeOf Ctrl Is DataGridView Then
                     If m_Con_pos_6(i).m_font_fett = True Then
-                        Ctrl.Font = New Font("Arial", m_Con_pos_6(i).m_Font_hoch * fon_2, FontStyle.Bold)
+                        schrift_setzen(Ctrl, New Font("Arial", m_Con_pos_6(i).m_Font_hoch * fon_2, FontStyle.Bold))
                     Else
-                        Ctrl.Font = New Font("Arial", m_Con_pos_6(i).m_Font_hoch * fon_2, FontStyle.Regular)
+                        schrift_setzen(Ctrl, New Font("Arial", m_Con_pos_6(i).m_Font_hoch * fon_2, FontStyle.Regular))
                     End If
                 End If
 
@@ -200,10 +200,15 @@ Partial Public Class hp
         End If
     End Sub
 
+    Private Sub schrift_setzen(ByVal ctrl As Control, ByVal neu As Font)
+        Dim alt As Font = ctrl.Font
+        ctrl.Font = neu
+        If alt IsNot ctrl.Parent.Font Then alt.Dispose()
+    End Sub
+
     Private Sub hp_1_menu_ende_Click(sender As System.Object, e As System.EventArgs) Handles hp_1_menu_ende.Click
 
 
-        angebot_gespeichert = False
         If angebot_gespeichert = False Then
 
             Dim msg As Object
