@@ -296,9 +296,7 @@ Partial Public Class hp
                 oval = row.Item("oval")
             End If
             ' Only rows whose oval column is X (upper or lower case) are taken into the list.
-            If UCase(oval) = "X" Then
-                vorhanden = True
-            Else
+            If UCase(oval) <> "X" Then
                 vorhanden = False
             End If
 
