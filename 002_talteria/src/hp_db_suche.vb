@@ -52,16 +52,19 @@ Public Class hp_db_suche
         dset = New DataSet
         cmdbuilder = New OleDbCommandBuilder(adapter)
         conn.Open()
-        dset.Clear()
-        adapter.Fill(dset, "preise")
-        ' The lookup uses "Preise", but it still finds the table filled as "preise" because
-        ' DataSet name lookup falls back to ignoring case.
-        table = dset.Tables("Preise")
-        ' With this off, only the two designer columns show, bound by their DataPropertyName to
-        ' art_nr and Bezeichnung_1.
-        gg_db.AutoGenerateColumns = False
-        gg_db.DataSource = table
-        conn.Close()
+        Try
+            dset.Clear()
+            adapter.Fill(dset, "preise")
+            ' The lookup uses "Preise", but it still finds the table filled as "preise" because
+            ' DataSet name lookup falls back to ignoring case.
+            table = dset.Tables("Preise")
+            ' With this off, only the two designer columns show, bound by their DataPropertyName to
+            ' art_nr and Bezeichnung_1.
+            gg_db.AutoGenerateColumns = False
+            gg_db.DataSource = table
+        Finally
+            conn.Close()
+        End Try
 
     End Sub
 
@@ -133,80 +136,83 @@ Public Class hp_db_suche
         adapter = New OleDbDataAdapter(cmd)
         dset = New DataSet
         conn.Open()
-        dset.Clear()
-        adapter.Fill(dset, "preise")
-        table = dset.Tables("Preise")
-        ' New parts are appended after the last used slot. Every database row with a matching
-        ' article number takes its own slot, and anz_teile is moved to the last one at the end.
-        i = anz_teile
-        preis = 0
+        Try
+            dset.Clear()
+            adapter.Fill(dset, "preise")
+            table = dset.Tables("Preise")
+            ' New parts are appended after the last used slot. Every database row with a matching
+            ' article number takes its own slot, and anz_teile is moved to the last one at the end.
+            i = anz_teile
+            preis = 0
 
-        For Each row In table.Rows
-            If (DBNull.Value.Equals(row("Preise_2014"))) Then
-                preis = 0
-            Else
-                preis = row("Preise_2014")
-            End If
-            If (DBNull.Value.Equals(row("Art_Nr"))) Then
-                zeile_art_nr2 = ""
-            Else
-                zeile_art_nr2 = Trim(row("Art_Nr"))
-            End If
-            If zeile_art_nr = zeile_art_nr2 Then
-                i = i + 1
-                id = row("id")
+            For Each row In table.Rows
+                If (DBNull.Value.Equals(row("Preise_2014"))) Then
+                    preis = 0
+                Else
+                    preis = row("Preise_2014")
+                End If
                 If (DBNull.Value.Equals(row("Art_Nr"))) Then
-                    teile(i).artikel_nr = ""
+                    zeile_art_nr2 = ""
                 Else
-                    teile(i).artikel_nr = Trim(row("Art_Nr"))
+                    zeile_art_nr2 = Trim(row("Art_Nr"))
                 End If
-                teile(i).artikel_nr = UCase(teile(i).artikel_nr)
-                If (DBNull.Value.Equals(row("bezeichnung_1"))) Then
-                    teile(i).bezeichung_1 = ""
-                Else
-                    teile(i).bezeichung_1 = Trim(row("bezeichnung_1"))
-                End If
-                If (DBNull.Value.Equals(row("bezeichnung_2"))) Then
-                    teile(i).bezeichung_2 = ""
-                Else
-                    teile(i).bezeichung_2 = Trim(row("bezeichnung_2"))
-                End If
-                If (DBNull.Value.Equals(row("bezeichnung_3"))) Then
-                    teile(i).bezeichung_3 = ""
-                Else
-                    teile(i).bezeichung_3 = Trim(row("bezeichnung_3"))
-                End If
-                If (DBNull.Value.Equals(row("bezeichnung_4"))) Then
-                    teile(i).bezeichung_4 = ""
-                Else
-                    teile(i).bezeichung_4 = Trim(row("bezeichnung_4"))
-                End If
-                If (DBNull.Value.Equals(row("bild"))) Then
-                    teile(i).bild = ""
-                Else
-                    teile(i).bild = Trim(row("bild"))
-                End If
-                ' Parts without an image get "nicht_da" instead of an empty name.
-                If teile(i).bild = "" Then
-                    teile(i).bild = "nicht_da"
+                If zeile_art_nr = zeile_art_nr2 Then
+                    i = i + 1
+                    id = row("id")
+                    If (DBNull.Value.Equals(row("Art_Nr"))) Then
+                        teile(i).artikel_nr = ""
+                    Else
+                        teile(i).artikel_nr = Trim(row("Art_Nr"))
+                    End If
+                    teile(i).artikel_nr = UCase(teile(i).artikel_nr)
+                    If (DBNull.Value.Equals(row("bezeichnung_1"))) Then
+                        teile(i).bezeichung_1 = ""
+                    Else
+                        teile(i).bezeichung_1 = Trim(row("bezeichnung_1"))
+                    End If
+                    If (DBNull.Value.Equals(row("bezeichnung_2"))) Then
+                        teile(i).bezeichung_2 = ""
+                    Else
+                        teile(i).bezeichung_2 = Trim(row("bezeichnung_2"))
+                    End If
+                    If (DBNull.Value.Equals(row("bezeichnung_3"))) Then
+                        teile(i).bezeichung_3 = ""
+                    Else
+                        teile(i).bezeichung_3 = Trim(row("bezeichnung_3"))
+                    End If
+                    If (DBNull.Value.Equals(row("bezeichnung_4"))) Then
+                        teile(i).bezeichung_4 = ""
+                    Else
+                        teile(i).bezeichung_4 = Trim(row("bezeichnung_4"))
+                    End If
+                    If (DBNull.Value.Equals(row("bild"))) Then
+                        teile(i).bild = ""
+                    Else
+                        teile(i).bild = Trim(row("bild"))
+                    End If
+                    ' Parts without an image get "nicht_da" instead of an empty name.
+                    If teile(i).bild = "" Then
+                        teile(i).bild = "nicht_da"
+                    End If
+
+
+                    teile(i).e_preis = preis
+                    ' Empty parts still add their separator, so "A", "", "B", "" gives "A  B". Trim
+                    ' removes only the outer spaces.
+                    teile(i).bezeichung = (Trim(teile(i).bezeichung_1 + " " + teile(i).bezeichung_2 + " " + teile(i).bezeichung_3 + " " + teile(i).bezeichung_4))
+                    ' Val reads the leading digits, so an empty quantity box gives 0.
+                    teile(i).anzahl = Val(hp_db_suche_e_anzahl.Text)
+                    teile(i).pos_nr = hp_db_suche_a_pos_nr.Text
+
                 End If
 
 
-                teile(i).e_preis = preis
-                ' Empty parts still add their separator, so "A", "", "B", "" gives "A  B". Trim
-                ' removes only the outer spaces.
-                teile(i).bezeichung = (Trim(teile(i).bezeichung_1 + " " + teile(i).bezeichung_2 + " " + teile(i).bezeichung_3 + " " + teile(i).bezeichung_4))
-                ' Val reads the leading digits, so an empty quantity box gives 0.
-                teile(i).anzahl = Val(hp_db_suche_e_anzahl.Text)
-                teile(i).pos_nr = hp_db_suche_a_pos_nr.Text
-
-            End If
+            Next
 
 
-        Next
-
-
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
         anz_teile = i
         hp_db_suche_a_OK.Visible = True
         ' Adding stays disabled until the grid is clicked again, so one click adds the part only
