@@ -346,7 +346,9 @@ Public Class hp_grund
         ' grafik laden oder nicht 
         If My.Computer.FileSystem.FileExists(variable_string) = True Then
             ' grafik laden
+            Dim altes_logo As System.Drawing.Image = Me.tabi_5_bild_logo.Image
             Me.tabi_5_bild_logo.Image = New Bitmap(variable_string)
+            If altes_logo IsNot Nothing Then altes_logo.Dispose()
         End If
         ' Wie arbeitet das Programm. ? Lieber Basic .. oder Luxus / Komfort oder gar Profi- Modus.  
         tabi_6_p_1.Checked = False
@@ -558,7 +560,9 @@ Public Class hp_grund
             ' previous logo.
             If My.Computer.FileSystem.FileExists(Datei_komplett) = True Then
                 tabi_5_text_dateipfad.Text = Datei_komplett
+                Dim altes_logo As System.Drawing.Image = tabi_5_bild_logo.Image
                 tabi_5_bild_logo.Image = New Bitmap(Datei_komplett)
+                If altes_logo IsNot Nothing Then altes_logo.Dispose()
             End If
         End If
     End Sub
