@@ -15,6 +15,6 @@ Public Class hp_hinweis
     End Sub
 
     Private Sub hp_hinweis_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-
+        hp_hinweis_a_text.ReadOnly = True
     End Sub
 End Class
