@@ -132,12 +132,18 @@ Public Class hp_kunden_db
     Sub daten_lesen(ByVal satz_nr As Double)
         Me.satz_nr = satz_nr                   ' the shown record is the form's position, also for the search
         neuer_datensatz = False
-        ' With no rows loaded, there is no grid row to read, so only these fields are blanked.
+        ' With no rows loaded, there is no grid row to read, so the fields are blanked.
         If max_satz_nr <= 0 Then
             max_satz_nr = 0
             hp_d_wert_name_1.Text = ""
             hp_d_wert_name_2.Text = ""
             hp_d_wert_strasse.Text = ""
+            hp_d_wert_plz.Text = ""
+            hp_d_wert_ort.Text = ""
+            hp_d_wert_telefon.Text = ""
+            hp_d_wert_fax.Text = ""
+            hp_d_wert_handy.Text = ""
+            hp_d_wert_mail.Text = ""
 
             hp_d_wert_auto_nr.Text = ""
 
@@ -223,12 +229,12 @@ Public Class hp_kunden_db
                 check_update = check_update + "Email = ? "
                 check_update = check_update + "where auto_nr = ?"
 
-                conn.Open()
                 cmd.CommandText = check_update
                 ' The key must be the last value because the WHERE placeholder comes after the
                 ' nine SET placeholders. CLng throws if the hidden key field is empty or not
                 ' numeric.
                 parameter_setzen(hp_d_wert_name_1.Text, hp_d_wert_name_2.Text, hp_d_wert_strasse.Text, hp_d_wert_plz.Text, hp_d_wert_ort.Text, hp_d_wert_telefon.Text, hp_d_wert_fax.Text, hp_d_wert_handy.Text, hp_d_wert_mail.Text, CLng(hp_d_wert_auto_nr.Text))
+                conn.Open()
                 x = cmd.ExecuteNonQuery()
                 conn.Close()
 
@@ -329,9 +335,9 @@ Public Class hp_kunden_db
         If ergebnis = MsgBoxResult.Yes Then
             check_update = "delete from kunden where auto_nr = ?"
 
-            conn.Open()
             cmd.CommandText = check_update
             parameter_setzen(CLng(hp_d_wert_auto_nr.Text))
+            conn.Open()
             x = cmd.ExecuteNonQuery()
             conn.Close()
             ' Steps back one record, since the deleted row is gone and the old position may now be
