@@ -37,6 +37,8 @@ Public Class hp_load
         If datenbank_aktuell = False Then
             hp_load_p_aendern.Enabled = False
             hp_load_p_org.Checked = True
+        Else
+            hp_load_p_aendern.Enabled = True
         End If
 
     End Sub
