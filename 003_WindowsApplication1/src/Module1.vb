@@ -28,12 +28,12 @@ Module Module1
     Public Declare Function ReleaseCapture Lib "user32.dll" () As Boolean
 
     Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" _
-                                             (ByVal hwnd As Long,
+                                             (ByVal hwnd As IntPtr,
                                               ByVal lpOperation As String,
                                               ByVal lpFile As String,
                                               ByVal lpParameters As String,
                                               ByVal lpDirectory As String,
-                                              ByVal nShowCmd As Long) As Long
+                                              ByVal nShowCmd As Integer) As Integer
 
     Public Declare Auto Function WritePrivateProfileString Lib "kernel32" _
         (ByVal lpAppName As String, ByVal lpKeyName As String, <System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.LPStr)> ByVal lpString As String, ByVal lpFileName As String) As Boolean
