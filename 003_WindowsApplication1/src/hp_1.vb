@@ -180,7 +180,7 @@ Public Class hp_1
         hp_ew.Text = my_text
         hp_schacht.Text = my_text
         hp_grund.Text = my_text & " -> Grundeinstellungen"
-        hp_grund.Text = my_text & " -> Verteilung der Längenelemente"
+        aufbau.Text = my_text & " -> Verteilung der Längenelemente"
         hp_kunden_db.Text = my_text & "-> Kundendatenbank"
         hp_kunden_suche.Text = my_text & "-> Suche eines Kunden"
         hp_erse.Text = my_text & "-> Auswahl der Übergänge"
