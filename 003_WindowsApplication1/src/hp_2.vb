@@ -21,7 +21,6 @@ Public Class hp_2
     Private Sub hp_2_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim ein_oder_aus As String, eintrag As Object
         ein_oder_aus = my_ini_lesen("grund.dat", "rabatte", "buttonfarbe")
-        ein_oder_aus = "nein"
         ' Only direct children of the form are visited; buttons inside other containers keep their
         ' style.
         For Each eintrag In Me.Controls
