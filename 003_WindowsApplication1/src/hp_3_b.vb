@@ -2,6 +2,9 @@ Option Compare Text
 
 Public Class hp_3_b
 
+    ' die zuletzt erzeugte Schrift der Buttons
+    Private schrift_alt As Font
+
     Private Sub hp_3_b_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         Dim System_Rabatte_lesen_b As String
@@ -115,6 +118,10 @@ Public Class hp_3_b
         hp_3_b_b_weg.Width = 350 * prozent_quer
         hp_3_b_b_weg.Height = 42 * prozent_hoch
         hp_3_b_b_weg.Font = schrift_mittel_normal
+
+        ' die vorherige Schrift freigeben
+        If schrift_alt IsNot Nothing Then schrift_alt.Dispose()
+        schrift_alt = schrift_mittel_normal
 
     End Sub
 
