@@ -1,6 +1,9 @@
 Option Compare Text
 Public Class hp_3_c
 
+    ' die zuletzt erzeugte Schrift der Buttons
+    Private schrift_alt As Font
+
     Private Sub hp_3_c_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         Dim button_farbe As String = my_ini_lesen("grund.dat", "rabatte", "buttonfarbe")
@@ -83,6 +86,9 @@ Public Class hp_3_c
         Me.hp_3_c_b_weg.Width = 350 * faktor_breit
         Me.hp_3_c_b_weg.Height = 42 * faktor_hoch
         Me.hp_3_c_b_weg.Font = myFont
+        ' die vorherige Schrift freigeben
+        If schrift_alt IsNot Nothing Then schrift_alt.Dispose()
+        schrift_alt = myFont
 
     End Sub
 
