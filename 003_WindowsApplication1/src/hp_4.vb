@@ -1046,7 +1046,7 @@ Public Class hp_4
                         b_teile(4, 2) = 1
                     End If
                 Next
-            Else
+            ElseIf h_teile_i > 0 Then
                 For a13 = 1 To anz_teile
                     If teile(a13).my_code = "l-100" Then
                         teile(a13).anzahl = teile(a13).anzahl + 1
