@@ -362,6 +362,11 @@ Public Class hp_6
                 hp_6_text_rabatt_dw.Visible = True
                 hp_6_text_rabatt_abzug_dw.Visible = True
                 hp_6_summe_rabatt_dw.Visible = True
+            Else
+                hp_6_rabatt_dw.Visible = False
+                hp_6_text_rabatt_dw.Visible = False
+                hp_6_text_rabatt_abzug_dw.Visible = False
+                hp_6_summe_rabatt_dw.Visible = False
             End If
 
             'rabbatt ew
@@ -400,6 +405,11 @@ Public Class hp_6
                 hp_6_text_rabatt_ew.Visible = True
                 hp_6_text_rabatt_abzug_ew.Visible = True
                 hp_6_summe_rabatt_ew.Visible = True
+            Else
+                hp_6_rabatt_ew.Visible = False
+                hp_6_text_rabatt_ew.Visible = False
+                hp_6_text_rabatt_abzug_ew.Visible = False
+                hp_6_summe_rabatt_ew.Visible = False
             End If
 
             'rabbatt wand
@@ -438,6 +448,11 @@ Public Class hp_6
                 hp_6_text_rabatt_wand.Visible = True
                 hp_6_text_rabatt_abzug_wand.Visible = True
                 hp_6_summe_rabatt_wand.Visible = True
+            Else
+                hp_6_rabatt_wand.Visible = False
+                hp_6_text_rabatt_wand.Visible = False
+                hp_6_text_rabatt_abzug_wand.Visible = False
+                hp_6_summe_rabatt_wand.Visible = False
             End If
 
             'rabbatt schacht
@@ -474,6 +489,11 @@ Public Class hp_6
                 hp_6_text_rabatt_schacht.Visible = True
                 hp_6_text_rabatt_abzug_schacht.Visible = True
                 hp_6_summe_rabatt_schacht.Visible = True
+            Else
+                hp_6_rabatt_schacht.Visible = False
+                hp_6_text_rabatt_schacht.Visible = False
+                hp_6_text_rabatt_abzug_schacht.Visible = False
+                hp_6_summe_rabatt_schacht.Visible = False
             End If
 
             hp_6_text_gesamtpreis.Visible = True
@@ -597,13 +617,13 @@ Public Class hp_6
         rabatt_gueltig = False
         Dim rabatt_wert As Object
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "dw")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "ew")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "wand")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "schacht")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
 
         'pfeil nur dann anzeigen wenn rabatte grundsätzlich eingegeben sind
 
@@ -852,13 +872,13 @@ Public Class hp_6
         rabatt_gueltig = False
         Dim rabatt_wert As Object
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "dw")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "ew")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "wand")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
         rabatt_wert = my_ini_lesen("grund.dat", "rabatte", "schacht")
-        If rabatt_wert > 0 Then rabatt_gueltig = True
+        If Val(rabatt_wert) > 0 Then rabatt_gueltig = True
 
         'pfeil nur dann anzeigen wenn rabatte grundsätzlich eingegeben sind
         If rabatt_gueltig = True Then
