@@ -84,6 +84,7 @@ Public Class hp_druck
                 MsgBox("An error occurred while trying to load the document for Print Preview. Make sure you currently have access to a printer. A printer must be connected and accessible for Print Preview to work.", MsgBoxStyle.Critical, Me.Text)
             End Try
         End If
+        printPreview.Dispose()
 
     End Sub
 
@@ -115,10 +116,10 @@ Public Class hp_druck
         spalte_zentimeter(5) = rand_links + 15.7 * tab_org
         spalte_zentimeter(6) = rand_links + 18 * tab_org
         zeile_y = 300.0
-        Dim font As New Font("Arial", 10)
-        Dim font_klein As New Font("Arial", 8)
-        Dim font_bold As New Font("Arial", 10, FontStyle.Bold)
-        pen = New System.Drawing.Pen(Brushes.Black, 1)
+        Static font As New Font("Arial", 10)
+        Static font_klein As New Font("Arial", 8)
+        Static font_bold As New Font("Arial", 10, FontStyle.Bold)
+        pen = Pens.Black
         text_width = e.Graphics.MeasureString("99", font)
         Dim y_wert As Object
         Dim zahl As String
@@ -408,10 +409,10 @@ Public Class hp_druck
         End If
 
 
-        Dim font As New Font("Arial", 10)
-        Dim font_klein As New Font("Arial", 8)
-        Dim font_bold As New Font("Arial", 10, FontStyle.Bold)
-        pen = New System.Drawing.Pen(Brushes.Black, 1)
+        Static font As New Font("Arial", 10)
+        Static font_klein As New Font("Arial", 8)
+        Static font_bold As New Font("Arial", 10, FontStyle.Bold)
+        pen = Pens.Black
         text_width = e.Graphics.MeasureString("99", font)
         Dim y_wert As Object
         Dim zahl As String
@@ -467,7 +468,8 @@ Public Class hp_druck
             If UCase(wert) = "JA" Then
                 wert = my_ini_lesen("grund.dat", "Mini_Absender", "von_oben")
 
-                spalte = 208
+                spalte = Val(wert) * 40
+                If spalte = 0 Then spalte = 208
                 wert = my_ini_lesen("grund.dat", "Mini_Absender", "Text")
                 e.Graphics.DrawString(wert, font_klein, Brushes.Black, spalte_zentimeter(1), spalte)
                 spalte = spalte + y_wert / 2
@@ -640,9 +642,9 @@ Public Class hp_druck
             ' printed adds the double rule above the final component price.
             If hp_6.hp_6_rabatt_dw.Visible = True And Val(Trim(hp_6.hp_6_rabatt_dw.Text)) > 0 Then
                 spalte = spalte + y_wert
-                ' Only this rate is formatted with "##", which drops its decimals. The other rates
+                ' Only this rate is printed as the value Val reads from it. The other rates
                 ' print the textbox text as typed.
-                wert1 = Format(Val(Trim(hp_6.hp_6_rabatt_dw.Text)), "##")
+                wert1 = CStr(Val(Trim(hp_6.hp_6_rabatt_dw.Text)))
                 pfad = "abzüglich " & wert1 & " % Rabatt auf doppelwandige Bauteile :"
                 text_width = e.Graphics.MeasureString(pfad, font)
                 e.Graphics.DrawString(pfad, font, Brushes.Black, spalte_zentimeter(5) - text_width.Width + 4, spalte)
