@@ -35,6 +35,8 @@ Public Class hp_erse
     Private Sub hp_erse_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim suche As String
         Dim my_expr As Object
+        Dim alt_stutzen As String = hp_erse_l_du_stutzen.Text
+        Dim alt_wahl As String = hp_erse_l_wahl.Text
 
 
         'Stutzenliste erstellen
@@ -151,6 +153,7 @@ Public Class hp_erse
                     hp_erse_l_wahl.SelectedIndex = k
                 End If
             Next
+            If hp_erse_l_wahl.Items.Contains(alt_wahl) Then hp_erse_l_wahl.SelectedItem = alt_wahl
         Else
             hp_erse_k_wahl.Checked = False
         End If
@@ -165,6 +168,7 @@ Public Class hp_erse
                     hp_erse_l_du_stutzen.SelectedIndex = k
                 End If
             Next
+            If hp_erse_l_du_stutzen.Items.Contains(alt_stutzen) Then hp_erse_l_du_stutzen.SelectedItem = alt_stutzen
         Else
             hp_erse_k_stutzen.Checked = False
         End If
@@ -210,8 +214,8 @@ Public Class hp_erse
 
         ' Anzahl setzen
         If hp_erse_k_wand_500.Checked = True Then
-            ' Quantities are only raised to 1 here. Unchecked parts keep whatever quantity they
-            ' already had.
+            ' Quantities are only raised to 1 here. Unchecked parts other than wand-500 keep
+            ' whatever quantity they already had.
             For k = 1 To anz_teile
                 If teile(k).my_code = "wand-500" Then
                     teile(k).anzahl = 1
@@ -219,6 +223,14 @@ Public Class hp_erse
             Next
 
             erse.wand_500 = "ja"
+        Else
+            For k = 1 To anz_teile
+                If teile(k).my_code = "wand-500" Then
+                    teile(k).anzahl = 0
+                End If
+            Next
+
+            erse.wand_500 = "no"
         End If
 
         If hp_erse_k_dw_ew.Checked = True Then
