@@ -9,6 +9,7 @@ Public Class hp_ew
     ''' </summary>
     Dim m_Con_pos(100) As ControlPositionType
     Dim form_geladen As String
+    Dim schacht_zu_klein As Boolean
     Dim dbpath As String = System.IO.Path.Combine(Application.StartupPath, "preise_rennelia_kiss.mdb")
     Dim conn As New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0; Jet OLEDB:Database Password=DB_PASSWORD_PLACEHOLDER ; Data Source=" & dbpath & ";")
     ''' <summary>
@@ -153,6 +154,10 @@ Public Class hp_ew
         Dim new_width As Object
         Dim new_hoch As Object
 
+        ' Minimized windows report a tiny size. Clamping it would change the restored size, and
+        ' scaling to it would shrink every control.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' Keeps the window at least 640 x 480.
         If Me.Height < 480 Then Me.Height = 480
         If Me.Width < 640 Then Me.Width = 640
@@ -170,9 +175,6 @@ Public Class hp_ew
             new_hoch = faktor_x
         End If
 
-
-        ' Minimized windows report a tiny size, and scaling to it would shrink every control.
-        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
 
 
         If form_geladen = "ja" Then
@@ -266,8 +268,11 @@ Public Class hp_ew
             hp_ew_text_schacht_ok.Text = "Schachtmaß zu klein " & vbCr & "(mind. 90 mm). "
             hp_ew_text_schacht_ok.Visible = True
             hp_ew_b_rechnen.Enabled = False
+            schacht_zu_klein = True
         Else
             hp_ew_text_schacht_ok.Visible = False
+            schacht_zu_klein = False
+            hp_ew_b_rechnen.Enabled = Val(Trim(hp_ew_wert_gesamthoch.Text)) > 0
         End If
 
         hp_ew_l_du.Items.Clear()
@@ -407,6 +412,7 @@ Public Class hp_ew
             teile(i).my_code = ""
             teile(i).sort_nr = 0
             teile(i).bild = ""
+            teile(i).hoch = 0
         Next
 
         klemm_hoch = 600
@@ -451,7 +457,7 @@ Public Class hp_ew
         End If
 
         ' Heights from 2 m up to 4 m only warn. The calculation still continues.
-        If gesamthoch < 4000 Then
+        If gesamthoch < 4000 And Not error_total = True Then
             meldung_txt = "Gesamthöhe ab Eintritt Schornstein ist kleiner 4 Meter" & vbCr & vbCr
             meldung_txt = meldung_txt + "Zum Betrieb der Anlage ist ein rechnerischer Nachweis zu erbringen !" + Chr(13)
             meldung_txt = meldung_txt + meld_typ
@@ -885,10 +891,11 @@ Public Class hp_ew
     End Sub
 
     ''' <summary>
-    ''' Only the height decides here. Any positive value enables the calculate button.
+    ''' The height and the shaft check decide here. Any positive value enables the calculate
+    ''' button unless the shaft is too small.
     ''' </summary>
     Private Sub hp_ew_wert_gesamthoch_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hp_ew_wert_gesamthoch.TextChanged
-        If Val(Trim(hp_ew_wert_gesamthoch.Text)) > 0 Then
+        If Val(Trim(hp_ew_wert_gesamthoch.Text)) > 0 And Not schacht_zu_klein Then
             hp_ew_b_rechnen.Enabled = True
         Else
             hp_ew_b_rechnen.Enabled = False
