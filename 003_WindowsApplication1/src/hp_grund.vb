@@ -339,7 +339,7 @@ Public Class hp_grund
                 my_err = "kein Eingabe der Position des Logos"
             End If
             '.......................................................................
-            If Val(Trim(tabi_5_wert_vonlinks.Text)) + Val(tabi_5_wert_logo_breit.Text) > 21.5 Then
+            If Val(Trim(tabi_5_wert_vonlinks.Text)) + Val(tabi_5_wert_logo_breit.Text) > 20.9 Then
                 my_err = "Wert : (von links) + (Breite des Logos) ist grösser Papierbreite (20.9 cm)"
             End If
             '.......................................................................
@@ -569,7 +569,9 @@ Public Class hp_grund
         tabi_5_text_dateipfad.Text = my_ipfad
         '...........................................................
         If (My.Computer.FileSystem.FileExists((my_ipfad))) = True Then
+            Dim my_alt_bild As System.Drawing.Image = tabi_5_bild_logo.Image
             tabi_5_bild_logo.Image = CType(New System.Drawing.Bitmap(my_ipfad), System.Drawing.Image)
+            If my_alt_bild IsNot Nothing Then my_alt_bild.Dispose()
         End If
 
     End Sub
@@ -889,7 +891,9 @@ Public Class hp_grund
 
                 tabi_5_text_dateipfad.Text = my_dateiname
 
+                Dim my_alt_bild As System.Drawing.Image = tabi_5_bild_logo.Image
                 tabi_5_bild_logo.Image = CType(New System.Drawing.Bitmap(my_dateiname), System.Drawing.Image)
+                If my_alt_bild IsNot Nothing Then my_alt_bild.Dispose()
 
             End If
 
