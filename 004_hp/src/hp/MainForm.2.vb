@@ -106,71 +106,74 @@ Partial Public Class MainForm
         Dim ok As Boolean
 
         conn.Open()
-        ds.Clear()
-        da.Fill(ds, "preise")
-        dt = ds.Tables("preise")
-        i = 0
-        For Each row In dt.Rows
-            If IsDBNull(row("preis")) = True Then
-                my_preis = 0
-            Else
-                my_preis = Trim(row("preis"))
-            End If
-            If IsDBNull(row("bauart")) Then
-                my_bauart = ""
-            Else
-                my_bauart = Trim(row("bauart")) ' Unter- oder Überdruck
-            End If
-
-            ' Rows with no or zero price are dropped. Unterdruck drops bauart "H", Überdruck drops
-            ' "U", and rows with empty bauart pass both.
-            ok = True
-            If my_preis = 0 Then ok = False
-            If InStr(hp_l_system.Text, "Unterdruck") > 0 Then
-                If UCase(my_bauart) = "H" Then ok = False
-            End If
-            If InStr(hp_l_system.Text, "Überdruck") > 0 Then
-                If UCase(my_bauart) = "U" Then ok = False
-            End If
-
-            If ok = True Then
-                ' i counts only the kept rows, so teile stays packed from index 1 in sort_code
-                ' order.
-                i = i + 1
-                If IsDBNull(row("artikel_nr")) = True Then
-                    teile(i).artikel_nr = ""
+        Try
+            ds.Clear()
+            da.Fill(ds, "preise")
+            dt = ds.Tables("preise")
+            i = 0
+            For Each row In dt.Rows
+                If IsDBNull(row("preis")) = True Then
+                    my_preis = 0
                 Else
-                    teile(i).artikel_nr = Trim(row("artikel_nr"))
+                    my_preis = Trim(row("preis"))
                 End If
-                If IsDBNull(row("beschreibung")) = True Then
-                    teile(i).bezeichnung = ""
+                If IsDBNull(row("bauart")) Then
+                    my_bauart = ""
                 Else
-                    teile(i).bezeichnung = Trim(row("beschreibung"))
-                End If
-                If IsDBNull(row("beschreibung_1")) = True Then
-                    teile(i).bezeichnung_1 = ""
-                Else
-                    teile(i).bezeichnung_1 = Trim(row("beschreibung_1"))
-                End If
-                If IsDBNull(row("beschreibung_2")) = True Then
-                    teile(i).bezeichnung_2 = ""
-                Else
-                    teile(i).bezeichnung_2 = Trim(row("beschreibung_2"))
-                End If
-                If IsDBNull(row("bild")) = True Then
-                    ' A missing picture gets "no_bild"; others are stored uppercased.
-                    teile(i).bild = "no_bild"
-                Else
-                    teile(i).bild = UCase(Trim(row("bild")))
+                    my_bauart = Trim(row("bauart")) ' Unter- oder Überdruck
                 End If
 
-                teile(i).artikel_nr = Trim(teile(i).artikel_nr)
-                teile(i).bezeichnung_1 = Trim(teile(i).bezeichnung_1)
-                teile(i).bezeichnung_2 = Trim(teile(i).bezeichnung_2)
-                teile(i).e_preis = my_preis
-            End If
-        Next
-        conn.Close()
+                ' Rows with no or zero price are dropped. Unterdruck drops bauart "H", Überdruck drops
+                ' "U", and rows with empty bauart pass both.
+                ok = True
+                If my_preis = 0 Then ok = False
+                If InStr(hp_l_system.Text, "Unterdruck") > 0 Then
+                    If UCase(my_bauart) = "H" Then ok = False
+                End If
+                If InStr(hp_l_system.Text, "Überdruck") > 0 Then
+                    If UCase(my_bauart) = "U" Then ok = False
+                End If
+
+                If ok = True Then
+                    ' i counts only the kept rows, so teile stays packed from index 1 in sort_code
+                    ' order.
+                    i = i + 1
+                    If IsDBNull(row("artikel_nr")) = True Then
+                        teile(i).artikel_nr = ""
+                    Else
+                        teile(i).artikel_nr = Trim(row("artikel_nr"))
+                    End If
+                    If IsDBNull(row("beschreibung")) = True Then
+                        teile(i).bezeichnung = ""
+                    Else
+                        teile(i).bezeichnung = Trim(row("beschreibung"))
+                    End If
+                    If IsDBNull(row("beschreibung_1")) = True Then
+                        teile(i).bezeichnung_1 = ""
+                    Else
+                        teile(i).bezeichnung_1 = Trim(row("beschreibung_1"))
+                    End If
+                    If IsDBNull(row("beschreibung_2")) = True Then
+                        teile(i).bezeichnung_2 = ""
+                    Else
+                        teile(i).bezeichnung_2 = Trim(row("beschreibung_2"))
+                    End If
+                    If IsDBNull(row("bild")) = True Then
+                        ' A missing picture gets "no_bild"; others are stored uppercased.
+                        teile(i).bild = "no_bild"
+                    Else
+                        teile(i).bild = UCase(Trim(row("bild")))
+                    End If
+
+                    teile(i).artikel_nr = Trim(teile(i).artikel_nr)
+                    teile(i).bezeichnung_1 = Trim(teile(i).bezeichnung_1)
+                    teile(i).bezeichnung_2 = Trim(teile(i).bezeichnung_2)
+                    teile(i).e_preis = my_preis
+                End If
+            Next
+        Finally
+            conn.Close()
+        End Try
         ' The new count is set before in_gitter runs.
         anz_teile = i
         in_gitter("neu")
