@@ -65,81 +65,84 @@ Partial Public Class MainForm
         dataSet = New DataSet
         ' The connection is opened here, so Fill leaves it open and the Close below is required.
         conn.Open()
-        dataSet.Clear()
-        adapter.Fill(dataSet, "preise")
-        datenTabelle = dataSet.Tables("preise")
+        Try
+            dataSet.Clear()
+            adapter.Fill(dataSet, "preise")
+            datenTabelle = dataSet.Tables("preise")
 
-        ' i counts only accepted rows, so teile_v stays filled from 1 without gaps and i becomes
-        ' anz_teile_v.
-        i = 0
-        For Each row In datenTabelle.Rows
+            ' i counts only accepted rows, so teile_v stays filled from 1 without gaps and i becomes
+            ' anz_teile_v.
+            i = 0
+            For Each row In datenTabelle.Rows
 
-            If row("preis") Is System.DBNull.Value Then
-                temp_object = 0
-            Else
-                temp_object = Trim(row("preis"))
-            End If
-
-            If row("bauart") Is System.DBNull.Value Then
-                anfuerung = ""
-            Else
-                anfuerung = Trim(row("bauart"))
-            End If
-
-            ' A row is dropped if its price is missing or zero. Bauart H rows are dropped when the
-            ' system text in hp_l_system_v contains Unterdruck, and U rows when it contains
-            ' Überdruck.
-            ok = True
-            If temp_object = 0 Then ok = False
-            If InStr(hp_l_system_v.Text, "Unterdruck") > 0 AndAlso UCase(anfuerung) = "H" Then ok = False
-            If InStr(hp_l_system_v.Text, "Überdruck") > 0 AndAlso UCase(anfuerung) = "U" Then ok = False
-
-            If ok = True Then
-
-                i = i + 1
-
-                If row("artikel_nr") Is System.DBNull.Value Then
-                    teile_v(i).artikel_nr = ""
+                If row("preis") Is System.DBNull.Value Then
+                    temp_object = 0
                 Else
-                    teile_v(i).artikel_nr = Trim(row("artikel_nr"))
+                    temp_object = Trim(row("preis"))
                 End If
 
-                If row("beschreibung") Is System.DBNull.Value Then
-                    teile_v(i).bezeichnung = ""
+                If row("bauart") Is System.DBNull.Value Then
+                    anfuerung = ""
                 Else
-                    teile_v(i).bezeichnung = Trim(row("beschreibung"))
+                    anfuerung = Trim(row("bauart"))
                 End If
 
-                If row("beschreibung_1") Is System.DBNull.Value Then
-                    teile_v(i).bezeichnung_1 = ""
-                Else
-                    teile_v(i).bezeichnung_1 = Trim(row("beschreibung_1"))
+                ' A row is dropped if its price is missing or zero. Bauart H rows are dropped when the
+                ' system text in hp_l_system_v contains Unterdruck, and U rows when it contains
+                ' Überdruck.
+                ok = True
+                If temp_object = 0 Then ok = False
+                If InStr(hp_l_system_v.Text, "Unterdruck") > 0 AndAlso UCase(anfuerung) = "H" Then ok = False
+                If InStr(hp_l_system_v.Text, "Überdruck") > 0 AndAlso UCase(anfuerung) = "U" Then ok = False
+
+                If ok = True Then
+
+                    i = i + 1
+
+                    If row("artikel_nr") Is System.DBNull.Value Then
+                        teile_v(i).artikel_nr = ""
+                    Else
+                        teile_v(i).artikel_nr = Trim(row("artikel_nr"))
+                    End If
+
+                    If row("beschreibung") Is System.DBNull.Value Then
+                        teile_v(i).bezeichnung = ""
+                    Else
+                        teile_v(i).bezeichnung = Trim(row("beschreibung"))
+                    End If
+
+                    If row("beschreibung_1") Is System.DBNull.Value Then
+                        teile_v(i).bezeichnung_1 = ""
+                    Else
+                        teile_v(i).bezeichnung_1 = Trim(row("beschreibung_1"))
+                    End If
+
+                    If row("beschreibung_2") Is System.DBNull.Value Then
+                        teile_v(i).bezeichnung_2 = ""
+                    Else
+                        teile_v(i).bezeichnung_2 = Trim(row("beschreibung_2"))
+                    End If
+
+                    If row("bild") Is System.DBNull.Value Then
+                        ' A part without a picture gets "no_bild". Other names are stored in upper
+                        ' case.
+                        teile_v(i).bild = "no_bild"
+                    Else
+                        teile_v(i).bild = UCase(Trim(row("bild")))
+                    End If
+
+                    teile_v(i).artikel_nr = Trim(teile_v(i).artikel_nr)
+                    teile_v(i).bezeichnung_1 = Trim(teile_v(i).bezeichnung_1)
+                    teile_v(i).bezeichnung_2 = Trim(teile_v(i).bezeichnung_2)
+                    teile_v(i).e_preis = CDbl(temp_object)
+
                 End If
 
-                If row("beschreibung_2") Is System.DBNull.Value Then
-                    teile_v(i).bezeichnung_2 = ""
-                Else
-                    teile_v(i).bezeichnung_2 = Trim(row("beschreibung_2"))
-                End If
+            Next row
 
-                If row("bild") Is System.DBNull.Value Then
-                    ' A part without a picture gets "no_bild". Other names are stored in upper
-                    ' case.
-                    teile_v(i).bild = "no_bild"
-                Else
-                    teile_v(i).bild = UCase(Trim(row("bild")))
-                End If
-
-                teile_v(i).artikel_nr = Trim(teile_v(i).artikel_nr)
-                teile_v(i).bezeichnung_1 = Trim(teile_v(i).bezeichnung_1)
-                teile_v(i).bezeichnung_2 = Trim(teile_v(i).bezeichnung_2)
-                teile_v(i).e_preis = CDbl(temp_object)
-
-            End If
-
-        Next row
-
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
         anz_teile_v = i
 
         'Click vor und aufzeichnen der gefundenen Teile
@@ -293,6 +296,8 @@ Partial Public Class MainForm
             If msgbox_answer = MsgBoxResult.Yes Then
                 alter_select_du_index = DiameterComboBox.SelectedIndex
                 daten_lesen()
+            Else
+                DiameterComboBox.SelectedIndex = alter_select_du_index
             End If
         End If
 
