@@ -68,11 +68,11 @@ Partial Public Class MainForm
 
 
         ' Mit welchem Schrifttyp und welcher Schriftgröße soll geschrieben werden?
-        Dim Schriftart_10 As New Font("Arial", 10)
-        Dim Schriftart_8 As New Font("Arial", 8)
-        Dim Schriftart_10_fett As New Font("Arial", 10, FontStyle.Bold)
+        Static Schriftart_10 As New Font("Arial", 10)
+        Static Schriftart_8 As New Font("Arial", 8)
+        Static Schriftart_10_fett As New Font("Arial", 10, FontStyle.Bold)
 
-        Dim fuellerpen As Pen = New Pen(Brushes.Black, 1)
+        Dim fuellerpen As Pen = Pens.Black
         Dim hoehe_zeile As SizeF = Nothing
         ' Pages 2 and 3 keep this plain font height as line spacing. The 1.2 factor is applied
         ' only inside the first-page block.
@@ -129,8 +129,9 @@ Partial Public Class MainForm
                 mein_string = my_ini_lesen("grund.dat", "Logo", "Pfad")
 
                 If My.Computer.FileSystem.FileExists(mein_string) Then
-                    Dim originalImage As Image = Image.FromFile(mein_string)
-                    e.Graphics.DrawImage(originalImage, eschluss, zaehler, laenge, hoehe)
+                    Using originalImage As Image = Image.FromFile(mein_string)
+                        e.Graphics.DrawImage(originalImage, eschluss, zaehler, laenge, hoehe)
+                    End Using
                 End If
 
             End If
@@ -735,14 +736,14 @@ Partial Public Class MainForm
 
             ausgabe_zeile_1 = "Gesamtpreis der Anlage :"
 
-            hoehe_zeile = e.Graphics.MeasureString(ausgabe_zeile_1, Schriftart_10)
+            hoehe_zeile = e.Graphics.MeasureString(ausgabe_zeile_1, Schriftart_10_fett)
 
             e.Graphics.DrawString(ausgabe_zeile_1, Schriftart_10_fett, Brushes.Black, _
             vectorx - hoehe_zeile.Width, abstand)
 
             ausgabe_zeile_1 = ges_preis_all.Text
 
-            hoehe_zeile = e.Graphics.MeasureString(ausgabe_zeile_1, Schriftart_10)
+            hoehe_zeile = e.Graphics.MeasureString(ausgabe_zeile_1, Schriftart_10_fett)
 
             e.Graphics.DrawString(ausgabe_zeile_1, Schriftart_10_fett, Brushes.Black, _
             vectorx_1 - hoehe_zeile.Width, abstand)
@@ -1151,7 +1152,7 @@ Partial Public Class MainForm
 
         abstand = abstand + zeilenabstand / 2
 
-        If Val(hp_e_rabatt.Text) > 0 Then
+        If Val(hp_e_rabatt_v.Text) > 0 Then
 
             e.Graphics.DrawString("Listenpreis der Bauteile der Verbindungsleitung", Schriftart_10, Brushes.Black, vector(1), abstand)
 
