@@ -52,6 +52,7 @@ Partial Public Class MainForm
             ' problems.
             MsgBox("An error occurred while trying to load the document for Print Preview. Make sure you currently have access to a printer. A printer must be connected and accessible for Print Preview to work.", MsgBoxStyle.Critical, Text)
         End Try
+        preview.Dispose()
         Visible = True
 
     End Sub
