@@ -68,8 +68,8 @@ Module Module1
     <DllImport("user32.dll", EntryPoint:="ReleaseCapture")> _
     Public Function ReleaseCapture() As Boolean
     End Function
-    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Long, ByVal lpOperation As String, ByVal lpFile As String, _
-        ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Long) As Long
+    Public Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As IntPtr, ByVal lpOperation As String, ByVal lpFile As String, _
+        ByVal lpParameters As String, ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
     ''' <summary>
     ''' Wraps txx into string_teil(1) to string_teil(20), where l_zeichen is the width of one
