@@ -389,7 +389,11 @@ Public Class hp_grund
             ' Path and preview change together, and only for a file that exists.
             If My.Computer.FileSystem.FileExists(bild_richtig) Then
                 Me.tabi_5_text_dateipfad.Text = bild_richtig
-                Me.tabi_5_bild_logo.Image = New System.Drawing.Bitmap(bild_richtig)
+                Dim alt_bild As System.Drawing.Image = Me.tabi_5_bild_logo.Image
+                Using temp_bild As New System.Drawing.Bitmap(bild_richtig)
+                    Me.tabi_5_bild_logo.Image = New System.Drawing.Bitmap(temp_bild)
+                End Using
+                If alt_bild IsNot Nothing Then alt_bild.Dispose()
             End If
         End If
     End Sub
