@@ -145,6 +145,12 @@ Public Class hp_kunden_db
             hp_d_wert_name_1.Text = ""
             hp_d_wert_name_2.Text = ""
             hp_d_wert_strasse.Text = ""
+            hp_d_wert_plz.Text = ""
+            hp_d_wert_ort.Text = ""
+            hp_d_wert_telefon.Text = ""
+            hp_d_wert_fax.Text = ""
+            hp_d_wert_handy.Text = ""
+            hp_d_wert_mail.Text = ""
             hp_d_wert_auto_nr.Text = ""
 
         Else
@@ -222,7 +228,6 @@ Public Class hp_kunden_db
             sta = sta + "Email = ? "
             ' auto_nr is the last marker, so its parameter must be added last.
             sta = sta + "where auto_nr = ?"
-            conn.Open()
             cmd.CommandText = sta
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("name_1", hp_d_wert_name_1.Text)
@@ -236,6 +241,7 @@ Public Class hp_kunden_db
             cmd.Parameters.AddWithValue("Email", hp_d_wert_mail.Text)
             ' This needs a loaded record. CLng throws on an empty or non-numeric auto_nr box.
             cmd.Parameters.AddWithValue("auto_nr", CLng(hp_d_wert_auto_nr.Text))
+            conn.Open()
             anz = cmd.ExecuteNonQuery
             cmd.Parameters.Clear()
             conn.Close()
@@ -306,10 +312,10 @@ Public Class hp_kunden_db
         antwort = MsgBox("Wollen Sie den angezeigten Kunden wirklich löschen ? ", MsgBoxStyle.YesNo, "Frage")
         If antwort = MsgBoxResult.Yes Then
             sta = "delete from kunden where auto_nr = ?"
-            conn.Open()
             cmd.CommandText = sta
             cmd.Parameters.Clear()
             cmd.Parameters.AddWithValue("auto_nr", CLng(hp_d_wert_auto_nr.Text))
+            conn.Open()
             anz = cmd.ExecuteNonQuery()
             cmd.Parameters.Clear()
             conn.Close()
