@@ -337,6 +337,7 @@ Partial Public Class hp
             ' Setting the index to 0 raises this handler again, which recounts with this box
             ' empty.
             hp_l_zimmer_k_1.SelectedIndex = 0
+            Exit Sub
         End If
         If anzahl = 5 Then
 
@@ -416,6 +417,7 @@ Partial Public Class hp
             zeile = MsgBox(nachricht, MsgBoxStyle.Exclamation, "Fehler")
             ' Setting the index to 0 raises this handler again, which recounts with box 2 empty.
             hp_l_zimmer_k_2.SelectedIndex = 0
+            Exit Sub
         End If
         If anzahl = 5 Then
 

@@ -62,9 +62,9 @@ Partial Public Class hp
             l_msg = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             ' Setting SelectedIndex to a different value raises this handler again, so the recount
-            ' runs once more with the box cleared. The checks below still use the counts taken
-            ' before the reset.
+            ' runs once more with the box cleared and takes over the checks below.
             hp_l_zimmer_og1_2.SelectedIndex = 0
+            Exit Sub
         End If
         ' A count of 5 means a living room plus three more rooms, which fills the four boxes. Box
         ' 4 is then disabled and cleared whether or not it holds the extra room.
@@ -134,6 +134,7 @@ Partial Public Class hp
             l_msg = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             hp_l_zimmer_og1_3.SelectedIndex = 0
+            Exit Sub
         End If
         If l_count = 5 Then
             hp_l_zimmer_og1_4.Enabled = False
@@ -194,6 +195,7 @@ Partial Public Class hp
             l_msg = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             hp_l_zimmer_og1_4.SelectedIndex = 0
+            Exit Sub
         End If
         ' After the reset above, box 4 is at index 0, so no second warning follows for the same
         ' entry.
@@ -256,6 +258,7 @@ Partial Public Class hp
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             ' Only box og2_1 is reset here; the same re-raise of this handler applies.
             hp_l_zimmer_og2_1.SelectedIndex = 0
+            Exit Sub
         End If
         If l_count = 5 Then
             hp_l_zimmer_og2_4.Enabled = False
@@ -313,6 +316,7 @@ Partial Public Class hp
             l_msg = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             hp_l_zimmer_og2_2.SelectedIndex = 0
+            Exit Sub
         End If
         If l_count = 5 Then
             hp_l_zimmer_og2_4.Enabled = False
@@ -371,6 +375,7 @@ Partial Public Class hp
             l_msg = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             hp_l_zimmer_og2_3.SelectedIndex = 0
+            Exit Sub
         End If
         If l_count = 5 Then
             hp_l_zimmer_og2_4.Enabled = False
@@ -430,6 +435,7 @@ Partial Public Class hp
             l_msg = "Es ist nur ein Wohnzimmer pro Etage möglich" & Chr(13) & "Die Eingabe wird gelöscht"
             l_response = MsgBox(l_msg, vbExclamation, "Fehler")
             hp_l_zimmer_og2_4.SelectedIndex = 0
+            Exit Sub
         End If
         If l_count = 5 Then
             hp_l_zimmer_og2_4.Enabled = False
