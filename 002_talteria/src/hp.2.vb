@@ -35,8 +35,6 @@ Partial Public Class hp
     ''' the whole program without reaching the normal close.
     ''' </summary>
     Private Sub hp_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        ' The flag is cleared just before the check, so the save prompt appears on every close.
-        angebot_gespeichert = False
         If angebot_gespeichert = False Then
             Dim antwort_frage As Object = "Das aktuelle Angebot wurde noch nicht gespeichert." & vbLf & _
         "Soll das Angebot gespeichert werden ? "
