@@ -91,6 +91,7 @@ Public Class hp_druck
                 MsgBox("An error occurred while trying to load the document for Print Preview. Make sure you currently have access to a printer. A printer must be connected and accessible for Print Preview to work.", MsgBoxStyle.Critical, Me.Text)
             End Try
         End If
+        pvDialog.Dispose()
     End Sub
 
 
@@ -118,10 +119,10 @@ Public Class hp_druck
         spalte(6) = spalte(1) + (dim_4 * 18)                    ' G. Preis (Spalten Ende)
         ' The date line sits at this fixed height.
         y_pos = 300.0                                           ' Start der Druckposition
-        Dim NormalFont As New Font("Arial", 10)
-        Dim mini_Font As New Font("Arial", 8)
-        Dim ÜberschriftFont As New Font("Arial", 10, FontStyle.Bold)
-        Dim blackPen As New Pen(Brushes.Black, 1)
+        Static NormalFont As New Font("Arial", 10)
+        Static mini_Font As New Font("Arial", 8)
+        Static ÜberschriftFont As New Font("Arial", 10, FontStyle.Bold)
+        Dim blackPen As Pen = Pens.Black
         Dim textsize As New SizeF
         textsize = e.Graphics.MeasureString("99", NormalFont)
         Dim abmessung As Object = NormalFont.Height
@@ -325,10 +326,10 @@ Public Class hp_druck
         '' Seiten länge max.
         Dim seitenende As Object
         seitenende = 1072.5                            'ca. 1200 ist das Seitenende
-        Dim NormalFont As New Font("Arial", 10)
-        Dim mini_Font As New Font("Arial", 8)
-        Dim ÜberschriftFont As New Font("Arial", 10, FontStyle.Bold)
-        Dim blackPen As New Pen(Brushes.Black, 1)
+        Static NormalFont As New Font("Arial", 10)
+        Static mini_Font As New Font("Arial", 8)
+        Static ÜberschriftFont As New Font("Arial", 10, FontStyle.Bold)
+        Dim blackPen As Pen = Pens.Black
         Dim textsize As New SizeF
         textsize = e.Graphics.MeasureString("99", NormalFont)
         ' Font.Height is the line spacing in pixels and is used unchanged as the line step in page
