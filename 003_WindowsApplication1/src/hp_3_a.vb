@@ -1,6 +1,9 @@
 Option Compare Text
 Public Class hp_3_a
 
+    ' die zuletzt erzeugte Schrift der Buttons
+    Private schrift_alt As Font
+
     Private Sub hp_3_a_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
         Dim button_farbe As String
         ' Read on every activation so a colour choice made in the settings dialog applies on
@@ -75,6 +78,9 @@ Public Class hp_3_a
         hp_3_a_b_weg.Width = 350 * s_breit
         hp_3_a_b_weg.Height = 42 * s_hoch
         hp_3_a_b_weg.Font = font_arial
+        ' die vorherige Schrift freigeben
+        If schrift_alt IsNot Nothing Then schrift_alt.Dispose()
+        schrift_alt = font_arial
     End Sub
 
     Private Sub hp_3_a_b_weg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hp_3_a_b_weg.Click
