@@ -200,9 +200,9 @@ Public Class hp_grund
             If Val(Trim(tabi_5_wert_vonoben.Text)) = 0 Then
                 pruefstring = "kein Eingabe der Position des Logos"
             End If
-            ' The position from the left plus the logo width must not exceed 21.5. Example: 5 + 17
-            ' = 22 is rejected, while 4 + 17 = 21 passes.
-            If Val(Trim(tabi_5_wert_vonlinks.Text)) + Val(tabi_5_wert_logo_breit.Text) > 21.5 Then
+            ' The position from the left plus the logo width must not exceed the paper width of
+            ' 20.9 cm. Example: 4 + 17 = 21 is rejected, while 3 + 17 = 20 passes.
+            If Val(Trim(tabi_5_wert_vonlinks.Text)) + Val(tabi_5_wert_logo_breit.Text) > 20.9 Then
                 pruefstring = "Wert : (von links) + (Breite des Logos) ist grösser Papierbreite (20.9 cm)"
             End If
             ' The method returns before the first my_ini_schreiben, so a failed check leaves

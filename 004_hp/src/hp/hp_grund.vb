@@ -127,10 +127,9 @@ Public Class hp_grund
                 fehler_string = "kein Eingabe der Position des Logos"
             End If
 
-            ' Example: von links 3 plus Breite 18.6 gives 21.6 and is rejected, while 3 plus 18.5
-            ' gives exactly 21.5 and is accepted. The limit compared here is 21.5 cm, whatever the
-            ' message text says.
-            If (Val(Trim(tabi_5_wert_vonlinks.Text)) + Val(tabi_5_wert_logo_breit.Text)) > 21.5 Then
+            ' The limit is the paper width of 20.9 cm that the message names. Example: von links 3
+            ' plus Breite 18 gives 21 and is rejected, while 3 plus 17 gives 20 and is accepted.
+            If (Val(Trim(tabi_5_wert_vonlinks.Text)) + Val(tabi_5_wert_logo_breit.Text)) > 20.9 Then
                 fehler_string = "Wert : (von links) + (Breite des Logos) ist grösser Papierbreite (20.9 cm)"
             End If
 
