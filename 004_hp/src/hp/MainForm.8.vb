@@ -231,6 +231,8 @@ Partial Public Class MainForm
             If antwort = vbYes Then
                 alter_select_du_index_v = SecondaryDiameterList.SelectedIndex
                 daten_lesen_v()
+            Else
+                SecondaryDiameterList.SelectedIndex = alter_select_du_index_v
             End If
         End If
         VariantGrid.Select()
