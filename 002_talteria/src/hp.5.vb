@@ -15,6 +15,9 @@ Partial Public Class hp
         Dim fra_ana, fra_gesamt, neu_fra_gesamt, i, mpa As Object
         Dim Ctrl As Control
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' The window is held at 640 x 480 or larger, and w and h are worked out only after that.
         If Height < 480 Then
             Height = 480
@@ -43,9 +46,6 @@ Partial Public Class hp
         a_hoehe = bildbox.Height
         a_oben = bildbox.Top
         a_breit = bildbox.Width
-
-        ' A minimized window is not laid out.
-        If WindowState = FormWindowState.Minimized Then Exit Sub
         ' Scaling runs only once form_geladen is "ja". Until then the position tables are not
         ' applied.
         If form_geladen = "ja" Then

@@ -388,6 +388,9 @@ Public Class hp_grund
     ''' 300.
     ''' </summary>
     Private Sub hp_grund_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' Keeps the form at 640 x 480 or larger. Setting Height or Width here raises Resize again,
         ' and the nested call sees the clamped size.
         If Me.Height < 480 Then Me.Height = 480
@@ -429,10 +432,6 @@ Public Class hp_grund
         gr_tab.Height = 525 * faktor_y
         gr_tab.Width = 660 * faktor_x
         gr_tab.Font = vfont
-        ' When minimized, the page controls keep their last geometry.
-        If Me.WindowState = FormWindowState.Minimized Then
-            Exit Sub
-        End If
         ' wann immer das formular nicht geladen ist ... 
         If form_geladen = "ja" Then
             zaehler_i = 1

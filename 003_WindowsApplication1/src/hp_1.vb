@@ -196,6 +196,9 @@ Public Class hp_1
         Dim index As Object
 
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' Assigning Height or Width here raises Resize again, and the second pass then sees at
         ' least 640 by 480.
         If Me.Height < 480 Then
@@ -218,11 +221,6 @@ Public Class hp_1
         Else
             faktor_fo = 11 * faktor_x
             faktor_gitter = faktor_x
-        End If
-
-        ' Überprüfung, ob das Fenster minimiert wurde
-        If Me.WindowState = FormWindowState.Minimized Then
-            Exit Sub
         End If
 
         If form_geladen = "ja" Then

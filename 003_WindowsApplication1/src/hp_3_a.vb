@@ -35,6 +35,9 @@ Public Class hp_3_a
     End Sub
 
     Private Sub hp_3_a_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' The window is never smaller than 640 by 480, so every scale factor stays at least 0.66
         ' and the font below stays at least 7 points.
         If Me.Height < 480 Then Me.Height = 480

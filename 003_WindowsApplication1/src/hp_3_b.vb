@@ -58,6 +58,9 @@ Public Class hp_3_b
         ' Größe vor der Darstellung anpassen
         '************************************
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' min Höhe einstellen
         If Me.Height < 480 Then Me.Height = 480
 

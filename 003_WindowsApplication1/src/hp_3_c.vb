@@ -40,6 +40,9 @@ Public Class hp_3_c
 
     Private Sub hp_3_c_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' Setting the size here raises Resize again. The second pass then runs with the clamped
         ' values.
         If Me.Height < 480 Then Me.Height = 480

@@ -315,6 +315,9 @@ Public Class hp_4
     ''' × 480.
     ''' </summary>
     Private Sub hp_4_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         If Me.Height < 480 Then Me.Height = 480
         If Me.Width < 640 Then Me.Width = 640
 
@@ -335,8 +338,6 @@ Public Class hp_4
             ratio_font = 11 * ratio_wide
             ratio_klein = ratio_wide
         End If
-        ' Don't change the form when it's minimized. 
-        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
 
         ' Position the controls.
         Dim ctrl As Control

@@ -529,6 +529,9 @@ Partial Public Class hp_5
     End Sub
 
     Private Sub hp_5_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' Setting Height or Width here raises Resize again before this call continues.
         If Me.Height < 480 Then
             Me.Height = 480
@@ -553,9 +556,6 @@ Partial Public Class hp_5
             akt_hoch = faktor_breit
         End If
 
-        If Me.WindowState = FormWindowState.Minimized Then ' verhindern das bei Minimierung Fehler auftretten
-            Exit Sub
-        End If
 
         If form_geladen = "ja" Then
             Dim sp As Object

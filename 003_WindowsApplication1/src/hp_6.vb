@@ -107,6 +107,9 @@ Public Class hp_6
 
     Private Sub hp_6_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Return
+
         ' Setting the size here raises Resize again before the rest of this call runs.
         If Me.Height < 480 Then Me.Height = 480
         If Me.Width < 640 Then Me.Width = 640
@@ -138,10 +141,6 @@ Public Class hp_6
             ' Row tops scale with the height only. At factor 1, row 1 is at 330 and row 10 at 600.
             posi(i) = (300 + (i * 30)) * hoch_faktor
         Next
-
-        ' posi is already updated, but scaling and berechnen are skipped. The Resize on restore
-        ' recomputes both.
-        If Me.WindowState = FormWindowState.Minimized Then Return
 
         ' ----- Skalieren aller controls
         If form_geladen = "ja" Then

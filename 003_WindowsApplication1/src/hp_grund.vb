@@ -605,6 +605,9 @@ Public Class hp_grund
     '-----------------------------------------------------------------------------------------------------
     Private Sub hp_grund_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' The form is held at 640 x 480 or larger. Assigning Height or Width here raises Resize
         ' again, and that call then runs with the clamped size.
         If Me.Height < 480 Then
@@ -666,8 +669,6 @@ Public Class hp_grund
         gr_tab.Width = CInt(660 * faktor_x)
         gr_tab.Font = my_font
 
-        ' Only the per-control scaling is skipped when minimized. The buttons and the tab control
-        ' above have already been set from the current size.
         If Me.WindowState = FormWindowState.Minimized Then
             ' Minimized.  Do nothing.
         Else

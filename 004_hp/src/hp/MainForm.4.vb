@@ -150,6 +150,9 @@ Partial Public Class MainForm
         Dim c As Control
         Dim hf, wf As Object
         Dim h As Object : h = 0
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
+
         'Zu kleine Formulare verhindern
         If Me.Width < 640 Then Me.Width = 640 : h = 1
         If Me.Height < 480 Then Me.Height = 480 : h = 1
@@ -170,8 +173,6 @@ Partial Public Class MainForm
         End If
 
         'Controls auslesen und anpassen
-        If Me.WindowState = FormWindowState.Minimized Then Exit Sub
-
         ' Resize also fires while the form is being built and shown. Until hp_Load has saved the
         ' positions, the arrays hold no layout, so nothing is scaled before then.
         If form_geladen = "ja" Then

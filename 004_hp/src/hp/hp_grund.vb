@@ -244,6 +244,9 @@ Public Class hp_grund
         Dim temp_zaehler
         Dim temp_font As System.Drawing.Font
 
+        ' A minimized window is neither held at its minimum size nor laid out.
+        If WindowState = FormWindowState.Minimized Then Exit Sub
+
         ' Begrenzung nach unten
         If Me.Height < 480 Then
             Me.Height = 480
@@ -287,12 +290,6 @@ Public Class hp_grund
         Me.gr_tab.Height = 525 * wert_hoehe
         Me.gr_tab.Width = 660 * wert_breite
         Me.gr_tab.Font = temp_font
-
-        ' The buttons and the tab control are scaled even when minimized. Only the rescaling of
-        ' controls inside the tabs is skipped.
-        If WindowState = FormWindowState.Minimized Then
-            Exit Sub
-        End If
 
         ' Bleibt hier
         Dim wert As Boolean
