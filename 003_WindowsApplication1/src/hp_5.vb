@@ -1198,6 +1198,7 @@ Partial Public Class hp_5
         Dim kopieren, Beschreibung As String
         Dim akt_row As Object
 
+        If gg.CurrentCell Is Nothing Then Exit Sub
         akt_row = gg.CurrentCell.RowIndex
 
         Dim Lauf As Object
@@ -1233,6 +1234,7 @@ Partial Public Class hp_5
         Dim kopieren, Beschreibung As String
         Dim akt_row As Object
 
+        If gg_v.CurrentCell Is Nothing Then Exit Sub
         akt_row = gg_v.CurrentCell.RowIndex
 
         Dim Lauf As Object
