@@ -51,9 +51,21 @@ Public Class LuftTests
                    Ui.Click(f.GetType().GetField("_" & button, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                    Assert.Equal(f.tabi_3_bauteile, f.hp_Tab.SelectedTab)
                    Assert.Equal(1.0, teile(Part("200WAC")).anzahl)
+                   Assert.Equal(0, Part("350WAC"))     ' the device for more than 130 m² is left out
                    Assert.True(teile(Part(duct)).anzahl > 0)
                    Assert.True(f.gg.Rows.Count > 0)
                    Assert.NotEqual("0,00 €", f.hp_a_gesamtpreis_wert.Text)
+               End Sub)
+    End Sub
+
+    ' Above 130 m², the top floor's three fans (living room and bedroom) take the connector 003.
+    <Fact>
+    Public Sub A_metal_duct_house_above_130_m2_takes_the_connector_for_three_fans_on_its_top_floor()
+        Ui.Run(Sub()
+                   Dim f = House(2)
+                   f.hp_e_haus_qm.Text = "150"
+                   Ui.Click(f.hp_b_berechnen_metall)
+                   Assert.Equal(1.0, teile(Part("151QVLK3WIX003")).anzahl)
                End Sub)
     End Sub
 
@@ -200,6 +212,7 @@ Public Class LuftTests
                    f.hp_l_zimmer_erd_3.SelectedIndex = 1
                    Assert.Contains("nur ein Wohnzimmer pro Etage", Ui.Messages(0))
                    Assert.Equal(0, f.hp_l_zimmer_erd_3.SelectedIndex)
+                   Assert.True(f.hp_l_zimmer_erd_4.Enabled)         ' three fans remain, the fourth room stays free
                    Ui.OnDialog("hp_hinweis", Sub(d) Ui.Click(Forms.hp_hinweis.hp_hinweis_b_ok))
                    Ui.Click(f.hp_b_info_wohneinheiten)
                    Assert.Contains("Wohneinheit", Forms.hp_hinweis.hp_hinweis_a_text.Text)
