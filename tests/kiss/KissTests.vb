@@ -219,6 +219,27 @@ Public Class KissTests
         IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
     End Sub
 
+    ' Above the offset, 1.96 m less the 80 mm to the bracket is two full elements and no rest.
+    <Fact>
+    Public Sub An_offset_length_of_whole_elements_takes_no_further_element()
+        IO.File.WriteAllText(Path.Combine(Application.StartupPath, "pukpuk.test"), "")
+        Ui.Run(Sub()
+                   Start()
+                   Ui.Click(Forms.hp_1.hp_1_b_dw)
+                   Ui.Click(Forms.hp_2.mit_versatz_b)
+                   Ui.Click(Forms.hp_3_c.hp_3_c_b_1)
+                   Ui.Raise(Forms.hp_4, "OnActivated", EventArgs.Empty)
+                   Ui.Click(Forms.hp_4.hp_4_test)
+                   Forms.hp_4.hp_4_l_versatz.SelectedIndex = 2
+                   Forms.hp_4.hp_4_wert_h2.Text = "1.96"
+                   Ui.OnDialog("hp_erse", Sub(d) Ui.Click(Forms.hp_erse.hp_erse_b_weiter))
+                   Ui.Click(Forms.hp_4.hp_4_b_rechnen)
+                   Assert.Equal(2, b_teile(4, 1))
+                   Assert.Equal(0, b_teile(4, 2))
+               End Sub)
+        IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
+    End Sub
+
     <Fact>
     Public Sub Start_shows_the_splash_and_then_the_choice_of_construction()
         Ui.Run(Sub()
@@ -307,6 +328,21 @@ Public Class KissTests
                    Assert.Equal(1.0, teile(Part("erse-080-100")).anzahl)
                End Sub)
         IO.File.Delete(Path.Combine(Application.StartupPath, "pukpuk.test"))
+    End Sub
+
+    <Fact>
+    Public Sub A_too_small_shaft_keeps_the_calculation_off_until_it_is_corrected()
+        Ui.Run(Sub()
+                   Start()
+                   Ui.Click(Forms.hp_1.hp_1_b_ew)
+                   Dim f = Forms.hp_ew
+                   f.hp_ew_wert_mass_a.Text = "150"
+                   f.hp_ew_wert_mass_b.Text = "80"
+                   f.hp_ew_wert_gesamthoch.Text = "10"
+                   Assert.False(f.hp_ew_b_rechnen.Enabled)
+                   f.hp_ew_wert_mass_b.Text = "150"
+                   Assert.True(f.hp_ew_b_rechnen.Enabled)
+               End Sub)
     End Sub
 
     <Fact>

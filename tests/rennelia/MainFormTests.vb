@@ -94,6 +94,18 @@ Public Class MainFormTests
 
     ' A system chosen in either list resets its diameter list without the invalid-diameter message.
     <Fact>
+    Public Sub A_declined_diameter_change_keeps_the_loaded_diameter_in_both_lists()
+        Ui.Run(Sub()
+                   Dim f = WithPipeParts()
+                   Ui.Answer = DialogResult.No
+                   f.DiameterComboBox.SelectedIndex = 2
+                   Assert.Equal(1, f.DiameterComboBox.SelectedIndex)
+                   f.SecondaryDiameterList.SelectedIndex = 2
+                   Assert.Equal(1, f.SecondaryDiameterList.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Choosing_a_system_asks_for_a_diameter_without_an_error()
         Ui.Run(Sub()
                    Dim f = WithPipeParts()
