@@ -89,7 +89,6 @@ Partial Public Class hp
             Dim myData As New DataSet()
             k_conn.Open()
             Try
-
                 ' OleDb binds "?" placeholders by position and ignores the parameter names, so the
                 ' order of the AddWithValue calls must match the column list.
                 MySQLCommand.CommandText = "insert into kunden (name_1, name_2,strasse,plz,ort,telefon,fax,mobil,email) values (?, ?, ?, ?, ?, ?, ?, ?, ?)"
