@@ -669,208 +669,202 @@ Public Class hp_grund
         gr_tab.Width = CInt(660 * faktor_x)
         gr_tab.Font = my_font
 
-        If Me.WindowState = FormWindowState.Minimized Then
-            ' Minimized.  Do nothing.
-        Else
-            ' Not minimized.  Resize.
-            Dim my_erlaubt As Object
-            If form_geladen = "ja" Then
-                m_i = 1
-                For Each m_control In tabi_1.Controls
+        Dim my_erlaubt As Object
+        If form_geladen = "ja" Then
+            m_i = 1
+            For Each m_control In tabi_1.Controls
 
-                    my_erlaubt = False
-                    If TypeOf m_control Is Button Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is Label Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is TextBox Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is CheckBox Then
-                        my_erlaubt = True
-                    End If
+                my_erlaubt = False
+                If TypeOf m_control Is Button Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is Label Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is TextBox Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is CheckBox Then
+                    my_erlaubt = True
+                End If
 
-                    If my_erlaubt = True Then
-                        ' Left and Width scale with faktor_x, Top and Height with faktor_y. For
-                        ' example, a saved Left of 151 becomes CInt(151 x 1.5) = 226 at factor
-                        ' 1.5.
-                        m_control.Left = CInt(m_Con_pos_1(CInt(m_i)).m_Left * faktor_x)
-                        m_control.Top = CInt(m_Con_pos_1(CInt(m_i)).m_Top * faktor_y)
-                        m_control.Width = CInt(m_Con_pos_1(CInt(m_i)).m_Width * faktor_x)
-                        m_control.Height = CInt(m_Con_pos_1(CInt(m_i)).m_Height * faktor_y)
+                If my_erlaubt = True Then
+                    ' Left and Width scale with faktor_x, Top and Height with faktor_y. For
+                    ' example, a saved Left of 151 becomes CInt(151 x 1.5) = 226 at factor
+                    ' 1.5.
+                    m_control.Left = CInt(m_Con_pos_1(CInt(m_i)).m_Left * faktor_x)
+                    m_control.Top = CInt(m_Con_pos_1(CInt(m_i)).m_Top * faktor_y)
+                    m_control.Width = CInt(m_Con_pos_1(CInt(m_i)).m_Width * faktor_x)
+                    m_control.Height = CInt(m_Con_pos_1(CInt(m_i)).m_Height * faktor_y)
 
-                        ' The new font is always Arial and keeps only the bold flag, whatever
-                        ' family or style the designer set. For example, a 9.75-point label at
-                        ' font factor 0.762 becomes about 7.43 points.
-                        If m_Con_pos_1(CInt(m_i)).m_font_fett = True Then
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_1(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
-                        Else
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_1(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
-                        End If
-
+                    ' The new font is always Arial and keeps only the bold flag, whatever
+                    ' family or style the designer set. For example, a 9.75-point label at
+                    ' font factor 0.762 becomes about 7.43 points.
+                    If m_Con_pos_1(CInt(m_i)).m_font_fett = True Then
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_1(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
+                    Else
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_1(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
                     End If
 
-                    m_i = m_i + 1
+                End If
 
-                Next m_control
+                m_i = m_i + 1
 
-                '.................................................................................................
-                m_i = 1
+            Next m_control
 
-                For Each m_control In tabi_2.Controls
+            '.................................................................................................
+            m_i = 1
 
-                    my_erlaubt = False
-                    If TypeOf m_control Is Button Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is Label Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is TextBox Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is CheckBox Then
-                        my_erlaubt = True
-                    End If
+            For Each m_control In tabi_2.Controls
 
-                    If my_erlaubt = True Then
-                        m_control.Left = CInt(m_Con_pos_2(CInt(m_i)).m_Left * faktor_x)
-                        m_control.Top = CInt(m_Con_pos_2(CInt(m_i)).m_Top * faktor_y)
-                        m_control.Width = CInt(m_Con_pos_2(CInt(m_i)).m_Width * faktor_x)
-                        m_control.Height = CInt(m_Con_pos_2(CInt(m_i)).m_Height * faktor_y)
+                my_erlaubt = False
+                If TypeOf m_control Is Button Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is Label Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is TextBox Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is CheckBox Then
+                    my_erlaubt = True
+                End If
 
-                        If m_Con_pos_2(CInt(m_i)).m_font_fett = True Then
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_2(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
-                        Else
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_2(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
-                        End If
+                If my_erlaubt = True Then
+                    m_control.Left = CInt(m_Con_pos_2(CInt(m_i)).m_Left * faktor_x)
+                    m_control.Top = CInt(m_Con_pos_2(CInt(m_i)).m_Top * faktor_y)
+                    m_control.Width = CInt(m_Con_pos_2(CInt(m_i)).m_Width * faktor_x)
+                    m_control.Height = CInt(m_Con_pos_2(CInt(m_i)).m_Height * faktor_y)
 
-                    End If
-
-                    m_i = m_i + 1
-
-                Next m_control
-
-                '.................................................................................................
-                m_i = 1
-
-                For Each m_control In tabi_3.Controls
-
-                    my_erlaubt = False
-                    If TypeOf m_control Is Button Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is Label Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is TextBox Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is CheckBox Then
-                        my_erlaubt = True
+                    If m_Con_pos_2(CInt(m_i)).m_font_fett = True Then
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_2(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
+                    Else
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_2(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
                     End If
 
-                    If my_erlaubt = True Then
-                        m_control.Left = CInt(m_Con_pos_3(CInt(m_i)).m_Left * faktor_x)
-                        m_control.Top = CInt(m_Con_pos_3(CInt(m_i)).m_Top * faktor_y)
-                        m_control.Width = CInt(m_Con_pos_3(CInt(m_i)).m_Width * faktor_x)
-                        m_control.Height = CInt(m_Con_pos_3(CInt(m_i)).m_Height * faktor_y)
+                End If
 
-                        If m_Con_pos_3(CInt(m_i)).m_font_fett = True Then
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_3(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
-                        Else
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_3(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
-                        End If
+                m_i = m_i + 1
 
+            Next m_control
+
+            '.................................................................................................
+            m_i = 1
+
+            For Each m_control In tabi_3.Controls
+
+                my_erlaubt = False
+                If TypeOf m_control Is Button Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is Label Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is TextBox Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is CheckBox Then
+                    my_erlaubt = True
+                End If
+
+                If my_erlaubt = True Then
+                    m_control.Left = CInt(m_Con_pos_3(CInt(m_i)).m_Left * faktor_x)
+                    m_control.Top = CInt(m_Con_pos_3(CInt(m_i)).m_Top * faktor_y)
+                    m_control.Width = CInt(m_Con_pos_3(CInt(m_i)).m_Width * faktor_x)
+                    m_control.Height = CInt(m_Con_pos_3(CInt(m_i)).m_Height * faktor_y)
+
+                    If m_Con_pos_3(CInt(m_i)).m_font_fett = True Then
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_3(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
+                    Else
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_3(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
                     End If
 
-                    m_i = m_i + 1
+                End If
 
-                Next m_control
-                '.................................................................................................
+                m_i = m_i + 1
 
-                m_i = 1
+            Next m_control
+            '.................................................................................................
 
-                For Each m_control In tabi_4.Controls
+            m_i = 1
 
-                    my_erlaubt = False
-                    If TypeOf m_control Is Button Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is Label Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is TextBox Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is CheckBox Then
-                        my_erlaubt = True
-                    End If
+            For Each m_control In tabi_4.Controls
 
-                    If my_erlaubt = True Then
-                        m_control.Left = CInt(m_Con_pos_4(CInt(m_i)).m_Left * faktor_x)
-                        m_control.Top = CInt(m_Con_pos_4(CInt(m_i)).m_Top * faktor_y)
-                        m_control.Width = CInt(m_Con_pos_4(CInt(m_i)).m_Width * faktor_x)
-                        m_control.Height = CInt(m_Con_pos_4(CInt(m_i)).m_Height * faktor_y)
+                my_erlaubt = False
+                If TypeOf m_control Is Button Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is Label Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is TextBox Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is CheckBox Then
+                    my_erlaubt = True
+                End If
 
-                        If m_Con_pos_4(CInt(m_i)).m_font_fett = True Then
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_4(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
-                        Else
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_4(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
-                        End If
+                If my_erlaubt = True Then
+                    m_control.Left = CInt(m_Con_pos_4(CInt(m_i)).m_Left * faktor_x)
+                    m_control.Top = CInt(m_Con_pos_4(CInt(m_i)).m_Top * faktor_y)
+                    m_control.Width = CInt(m_Con_pos_4(CInt(m_i)).m_Width * faktor_x)
+                    m_control.Height = CInt(m_Con_pos_4(CInt(m_i)).m_Height * faktor_y)
 
-                    End If
-
-                    m_i = m_i + 1
-
-                Next m_control
-                '.................................................................................................
-
-                m_i = 1
-
-                For Each m_control In tabi_5.Controls
-
-                    my_erlaubt = False
-                    If TypeOf m_control Is Button Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is Label Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is TextBox Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is CheckBox Then
-                        my_erlaubt = True
-                    End If
-                    If TypeOf m_control Is PictureBox Then
-                        my_erlaubt = True
+                    If m_Con_pos_4(CInt(m_i)).m_font_fett = True Then
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_4(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
+                    Else
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_4(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
                     End If
 
-                    If my_erlaubt = True Then
-                        m_control.Left = CInt(m_Con_pos_5(CInt(m_i)).m_Left * faktor_x)
-                        m_control.Top = CInt(m_Con_pos_5(CInt(m_i)).m_Top * faktor_y)
-                        m_control.Width = CInt(m_Con_pos_5(CInt(m_i)).m_Width * faktor_x)
-                        m_control.Height = CInt(m_Con_pos_5(CInt(m_i)).m_Height * faktor_y)
+                End If
 
-                        If m_Con_pos_5(CInt(m_i)).m_font_fett = True Then
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_5(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
-                        Else
-                            m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_5(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
-                        End If
+                m_i = m_i + 1
 
+            Next m_control
+            '.................................................................................................
+
+            m_i = 1
+
+            For Each m_control In tabi_5.Controls
+
+                my_erlaubt = False
+                If TypeOf m_control Is Button Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is Label Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is TextBox Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is CheckBox Then
+                    my_erlaubt = True
+                End If
+                If TypeOf m_control Is PictureBox Then
+                    my_erlaubt = True
+                End If
+
+                If my_erlaubt = True Then
+                    m_control.Left = CInt(m_Con_pos_5(CInt(m_i)).m_Left * faktor_x)
+                    m_control.Top = CInt(m_Con_pos_5(CInt(m_i)).m_Top * faktor_y)
+                    m_control.Width = CInt(m_Con_pos_5(CInt(m_i)).m_Width * faktor_x)
+                    m_control.Height = CInt(m_Con_pos_5(CInt(m_i)).m_Height * faktor_y)
+
+                    If m_Con_pos_5(CInt(m_i)).m_font_fett = True Then
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_5(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Bold)
+                    Else
+                        m_control.Font = New System.Drawing.Font("Arial", CSng(m_Con_pos_5(CInt(m_i)).m_Font_hoch * schrift_hoch), FontStyle.Regular)
                     End If
 
-                    m_i = m_i + 1
+                End If
 
-                Next m_control
+                m_i = m_i + 1
 
-                '.................................................................................................
+            Next m_control
 
+            '.................................................................................................
 
-            End If
 
         End If
 
