@@ -270,12 +270,12 @@ Partial Public Class hp
         If art = "update" Then
             angebot_gespeichert = False
             k = -1
-            ' This loop walks teile in the same order and with the same filter as the "neu" path,
-            ' so row k must be the k-th part that passes the filter. A change to one loop needs
-            ' the same change in the other.
+            ' This loop walks teile in the same order as the "neu" path. In the filtered view a
+            ' part is read when the next row holds its index in column 5, so a part set to 0 since
+            ' the rows were built keeps its row and the rows after it stay in step.
             For i = 1 To anz_teile
                 If hp_b_alle_bauteile.Text = "Alle Bauteile" Then
-                    If teile(i).anzahl > 0 Then
+                    If k + 1 < gg.Rows.Count AndAlso gg.Rows(k + 1).Cells(5).Value = i Then
                         k = k + 1
                         ' Column 5 holds the teile index written when the row was built. In this
                         ' mode that index, not i, names the part whose anzahl is read back from

@@ -130,6 +130,7 @@ abc:
     Private Sub gg_so_DoubleClick(sender As Object, e As System.EventArgs) Handles gg_so.DoubleClick
         ' Grid rows count from 0 but so_teile counts from 1, so row 0 maps to so_teile(1). This
         ' holds only while the grid rows are in array order, as in_gitter_so("neu") builds them.
+        If gg_so.CurrentCell Is Nothing Then Exit Sub
         Dim edit_teil_nr = gg_so.CurrentCell.RowIndex
         edit_teil_nr = edit_teil_nr + 1
         so_edit_nr = edit_teil_nr

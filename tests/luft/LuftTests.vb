@@ -141,6 +141,12 @@ Public Class LuftTests
                         Assert.Equal(0.0, teile(nr).anzahl)
                         Assert.Equal(0.0, CDbl(f.gg.Rows(0).Cells(4).Value))
                         Assert.Equal(gross - taken * 1.19, CDbl(f.hp_a_gesamtpreis_wert.Text.Replace("€", "")), 2)
+                        ' The emptied part keeps its row, and the last row still takes its quantity.
+                        Dim last = f.gg.Rows.Count - 1
+                        Dim lastNr = CInt(f.gg.Rows(last).Cells(5).Value)
+                        Dim wanted = teile(lastNr).anzahl + 1
+                        Ui.TypeIntoCell(f.gg, last, 2, CStr(wanted))
+                        Assert.Equal(wanted, teile(lastNr).anzahl)
                     End Sub)
     End Sub
 
@@ -348,6 +354,8 @@ Public Class LuftTests
         InProfiMode(Sub()
                         Dim f = Main()
                         Ui.Click(f.hp_menu_lv_erstellen)
+                        ' A double-click on the still empty grid opens nothing.
+                        Ui.Raise(f.gg_so, "OnDoubleClick", EventArgs.Empty)
                         f.hp_e_so_text_1.Text = "Montage vor Ort"
                         f.hp_e_so_anzahl.Text = "2"
                         f.hp_e_so_preis.Text = "120.50"
