@@ -49,11 +49,12 @@ Partial Public Class hp_5
         If art = "update" Then
             zeile = -1
             For sp0 = 1 To anz_teile 'alle Bauteile kopieren
-                ' In this view, rows exist only for parts with a quantity above zero. zeile walks
-                ' them in the order "neu" added them, so the grid must not be rebuilt or reordered
-                ' between the two.
+                ' In this view, rows exist only for parts that had a quantity above zero when "neu"
+                ' added them, in teile order. A part is read when the next row holds its index in
+                ' column 5, so a part set to 0 since then keeps its row and the rows after it stay
+                ' in step.
                 If hp_5_b_auswahl.Text = "Alle Bauteile" Then
-                    If teile(sp0).anzahl > 0.0 Then
+                    If zeile + 1 < gg.Rows.Count AndAlso gg.Rows(zeile + 1).Cells(5).Value = sp0 Then
                         zeile += 1
                         teile(sp0).anzahl = CDbl(gg.Rows(zeile).Cells(2).Value)
                         gg.Rows(zeile).Cells(3).Value = CDbl(teile(sp0).e_preis)

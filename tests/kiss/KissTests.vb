@@ -123,6 +123,12 @@ Public Class KissTests
                    Assert.Equal(0.0, CDbl(f.gg.Rows(0).Cells(2).Value))
                    Assert.Equal(0.0, teile(part).anzahl)
                    Assert.Contains(Format(total, "c"), f.hp_5_hoch_bruttopreis.Text)
+                   ' The emptied part keeps its row, and a later row still takes its quantity.
+                   Dim later = CInt(f.gg.Rows(1).Cells(5).Value)
+                   Dim wanted = teile(later).anzahl + 1
+                   Ui.TypeIntoCell(f.gg, 1, 2, CStr(wanted))
+                   Assert.Equal(wanted, teile(later).anzahl)
+                   Assert.Equal(0.0, teile(part).anzahl)
                    f.hp_5_l_system.SelectedIndex = 1
                    f.hp_5_l_du.SelectedIndex = 1
                    ' The connecting pipe's parts start at 0, its clamps and seals follow the pipes.
