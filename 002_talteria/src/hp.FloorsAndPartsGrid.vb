@@ -278,8 +278,8 @@ Partial Public Class hp
                     If k + 1 < gg.Rows.Count AndAlso gg.Rows(k + 1).Cells(5).Value = i Then
                         k = k + 1
                         ' Column 5 holds the teile index written when the row was built. In this
-                        ' mode that index, not i, names the part whose anzahl is read back from
-                        ' column 2.
+                        ' mode that index, here equal to i, names the part whose anzahl is read
+                        ' back from column 2.
                         nr = gg.Rows(k).Cells(5).Value
                         teile(nr).anzahl = gg.Rows(k).Cells(2).Value
                         ' A unit price of exactly 0.01 is shown as 0 with a total of 0. Otherwise
